@@ -1,0 +1,65 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ssMenu As System.Windows.Forms.StatusStrip
+    Friend WithEvents mnuMain As System.Windows.Forms.MenuStrip
+    Friend WithEvents mnuFile As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuExit As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuAbout As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents imgMain As System.Windows.Forms.ImageList
+    Friend WithEvents tssVersion As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents tssF3NewJob As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents tssF5Refresh As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents tssF6Clients As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents tssF7ToDispatch As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents tssF8Dispatched As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents tssF9Messages As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents mnuView As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuTools As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuMessages As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tabReports As System.Windows.Forms.TabPage
+    Friend WithEvents tabClients As System.Windows.Forms.TabPage
+    Friend WithEvents tabArchived As System.Windows.Forms.TabPage
+    Friend WithEvents tabSearch As System.Windows.Forms.TabPage
+    Friend WithEvents tabClosed As System.Windows.Forms.TabPage
+    Friend WithEvents tabDispatch As System.Windows.Forms.TabPage
+    Friend WithEvents splMain As System.Windows.Forms.SplitContainer
+    Friend WithEvents splDispatching As System.Windows.Forms.SplitContainer
+    Friend WithEvents pnlToDispatch As System.Windows.Forms.Panel
+    Friend WithEvents gexToDispatch As Janus.Windows.GridEX.GridEX
+    Friend WithEvents tsToDispatch As System.Windows.Forms.ToolStrip
+    Friend WithEvents tslToDispatch As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents pnlDispatched As System.Windows.Forms.Panel
+    Friend WithEvents gexDispatched As Janus.Windows.GridEX.GridEX
+    Friend WithEvents tsDispatched As System.Windows.Forms.ToolStrip
+    Friend WithEvents tslDispatched As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents tsDispatching As System.Windows.Forms.ToolStrip
+    Friend WithEvents tsbNewJob As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsbEditJob As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsbCopyJob As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tsbSendMessage As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsbReceivedMessage As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tsbSearch As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsbClients As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents gexMessagesCard As Janus.Windows.GridEX.GridEX
+    Friend WithEvents gexMessages As Janus.Windows.GridEX.GridEX
+    Friend WithEvents tcMain As System.Windows.Forms.TabControl
+    Friend WithEvents tsClosed As System.Windows.Forms.ToolStrip
+    Friend WithEvents tslClosed As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents pnlClosed As System.Windows.Forms.Panel
+    Friend WithEvents gexClosed As Janus.Windows.GridEX.GridEX
+    Friend WithEvents mnuNewJobFilterOn As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsClients As System.Windows.Forms.ToolStrip
+    Friend WithEvents tslClients As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents tsArchived As System.Windows.Forms.ToolStrip
+    Friend WithEvents tslArchived As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents tsSearch As System.Windows.Forms.ToolStrip
+    Friend WithEvents tslSearch As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents pnlClients As System.Windows.Forms.Panel
+    Friend WithEvents pnlArchived As System.Windows.Forms.Panel
+    Friend WithEvents pnlSearch As System.Windows.Forms.Panel
+
+End Class
