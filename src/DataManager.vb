@@ -417,7 +417,7 @@ Public Class DataManager
                 Using taCompletedJobs As New JobsTableAdapter
                     taCompletedJobs.Connection = dispatcherConn
                     Dim dtCompleteJobs As New DispatcherDS.JobsDataTable
-                    taCompletedJobs.FillByStatusIDBeforeLastStatusDate(dtCompleteJobs, DispatchGateEnums.JobStatus.Completed, completeDate)
+                    taCompletedJobs.FillByStatusIDBeforeLastStatusDate(dtCompleteJobs, DispatchGateEnums.JobStatus.Complete, completeDate)
                     Dim iCount As Integer = dtCompleteJobs.Rows.Count
                     If iCount > 0 Then
                         LogMessage("User choose to close {1} completed job records ({0})", Reflection.MethodBase.GetCurrentMethod.Name.ToString, iCount)
@@ -1036,17 +1036,17 @@ Public Class DataManager
                     Dim dtWarnings As New DispatcherDS.WarningsDataTable
 
                     If searchPrecision.Equals(100D) Then
-                        LogMessage("Getting warnings for exact match to [{1}] ({0})", LogSeverity.Debug, Reflection.MethodBase.GetCurrentMethod.Name.ToString, searchText)
+                        LogMessage(LogSeverity.Debug, "Getting warnings for exact match to [{1}] ({0})", Reflection.MethodBase.GetCurrentMethod.Name.ToString, searchText)
                         taWarnings.FillBySearchText(dtWarnings, searchText)
                     Else
                         Dim likeSearchText As String = String.Format("%{0}%", GetFirstFourAlphaChars(LetterPairSimilarity.ToUpperAndReplaceWithAbbrev(searchText)))
-                        LogMessage("Getting warnings for like match to [{1}] ({0})", LogSeverity.Debug, Reflection.MethodBase.GetCurrentMethod.Name.ToString, likeSearchText)
+                        LogMessage(LogSeverity.Debug, "Getting warnings for like match to [{1}] ({0})", Reflection.MethodBase.GetCurrentMethod.Name.ToString, likeSearchText)
                         taWarnings.FillByLikeSearchText(dtWarnings, likeSearchText)
                     End If
 
 
                     If dtWarnings.Rows.Count > 0 Then
-                        LogMessage("Comparing [{1}] warning records ({0})", LogSeverity.Debug, Reflection.MethodBase.GetCurrentMethod.Name.ToString, dtWarnings.Rows.Count)
+                        LogMessage(LogSeverity.Debug, "Comparing [{1}] warning records ({0})", Reflection.MethodBase.GetCurrentMethod.Name.ToString, dtWarnings.Rows.Count)
                         Dim lstWarnings As New List(Of WarningMessage)
                         Dim dWarnCompare As Double
                         For Each drWarning As DispatcherDS.WarningsRow In dtWarnings
@@ -1055,7 +1055,7 @@ Public Class DataManager
                             AndAlso Not String.IsNullOrEmpty(drWarning.wrnMessage.Trim) Then
                                 dWarnCompare = LetterPairSimilarity.CompareStrings(searchText, drWarning.wrnSearchText.Trim)
                                 If dWarnCompare >= searchPrecision Then
-                                    LogMessage("Comparing strings [{1}] [{2}] precision match [{3}]% ({0})", LogSeverity.Debug, Reflection.MethodBase.GetCurrentMethod.Name.ToString, searchText, drWarning.wrnSearchText.Trim, dWarnCompare.ToString("F"))
+                                    LogMessage(LogSeverity.Debug, "Comparing strings [{1}] [{2}] precision match [{3}]% ({0})", Reflection.MethodBase.GetCurrentMethod.Name.ToString, searchText, drWarning.wrnSearchText.Trim, dWarnCompare.ToString("F"))
                                     lstWarnings.Add(New WarningMessage(dWarnCompare, drWarning.wrnSearchText.Trim, drWarning.wrnMessage.Trim))
                                 End If
                             End If
@@ -1139,7 +1139,7 @@ Public Class DataManager
         Dim iVehicleCount As Integer = -1 ' valid vehicle count is greater then 0
         Do
             Try
-                Using taProperty As New LorrinixPropertiesTableAdapter
+                Using taProperty As New DispatcherDSTableAdapters.LorrinixPropertiesTableAdapter
                     taProperty.Connection = DispatcherConn
                     Dim DTProperties As New DispatcherDS.LorrinixPropertiesDataTable
                     taProperty.FillByProperty(DTProperties, "Terminal_Count")

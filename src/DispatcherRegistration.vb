@@ -25,7 +25,7 @@ Module DispatcherRegistration
         If Not String.IsNullOrEmpty(registrationKey) Then
             Dim bResult As Boolean = ICR.SetRegistrationKey(registrationKey)
             If Not bResult Then
-                LogMessage("Set registration key failed : {1} ({0})", MethodBase.GetCurrentMethod().Name.ToString(), LogSeverity.Critical, ICR.ErrorMessage)
+                LogMessage(LogSeverity.Critical, "Set registration key failed : {1} ({0})", MethodBase.GetCurrentMethod().Name.ToString(), ICR.ErrorMessage)
                 MessageBox.Show("Registration has failed" & ICU.NewLine(2) & ICR.ErrorMessage, ProductTitle, MessageBoxButtons.OK, MessageBoxIcon.Error)
             Else
                 'just show a success message

@@ -346,7 +346,7 @@ Public NotInheritable Class LansatoExportReportUtilities
             Using ota As New LorrinixObjectsTableAdapter
                 ota.Connection = modDatabaseLocation.DispatcherConn
                 Dim dt As New LorrinixObjectsDataTable
-                ota.FillByTypeID(dt, LorrinixObjectsType.LansatoExportReport)
+                ota.FillByTypeID(dt, LorrinixObjectsType.ExportReport)
                 For Each row As LorrinixObjectsRow In dt
                     If Not row.IsobjNameNull Then
                         exportReports.Add(New LansatoExportReport(row.objName))

@@ -28,4 +28,12 @@ Public Enum LogSeverity As Integer
     '     Entry being a warning is neither critical to the process however stating that
     '     something that should be taken into account is not correct
     Warning = 5
+    '
+    ' Summary:
+    '     Other names callers use for the members above: a failure is logged as Critical,
+    '     an alert as a Warning.
+    [Error] = Critical
+    HadErrors = Critical
+    WARN = Warning
+    Alert = Warning
 End Enum

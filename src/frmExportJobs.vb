@@ -74,17 +74,16 @@ Public Class frmExportJobs
 
                 End Using
 
-                ' To keep track of the initial database location as we will go
-                ' thru a loop changing the location and the ChangeDatabaseLocation
-                ' function calls this function everytime it switches
-                initialDb = DatabaseLocation
+                ' Left from a removed ChangeDatabaseLocation loop: the initial database
+                ' location is kept but not read again.
+                initialDb = modDatabaseLocation.DispatcherDatabase
                 taZenveraImportExport = New ZenveraLibDSTableAdapters.zenveraImportExportDefTableAdapter
                 taZenveraImportExport.Connection = modDatabaseLocation.ZenveraLibConn
                 dtZenveraImportExport = New ZenveraLibDS.zenveraImportExportDefDataTable
 
                 ' Only definitions of the Jobs type are loaded, so the grid lists the job fields
                 ' and nothing else.
-                taZenveraImportExport.FillByIetRID(dtZenveraImportExport, ImportExportDefType.Jobs)
+                taZenveraImportExport.FillByIetRID(dtZenveraImportExport, DispatchGateEnums.ImportExportTemplate.ExportJobs)
 
                 Me.gexJobsFieldPositions.DataSource = dtZenveraImportExport
 
@@ -349,7 +348,7 @@ Public Class frmExportJobs
                     taZenveraImportExport.Update(dtZenveraImportExport)
                     ' The table is reloaded after Update so the grid shows the rows as the
                     ' database now holds them.
-                    taZenveraImportExport.FillByIetRID(dtZenveraImportExport, ImportExportDefType.Jobs)
+                    taZenveraImportExport.FillByIetRID(dtZenveraImportExport, DispatchGateEnums.ImportExportTemplate.ExportJobs)
 
                 End If
 
@@ -414,9 +413,9 @@ Public Class frmExportJobs
 
                 ' The reset is done in the database for every Jobs definition row, and then the
                 ' grid's table is reloaded from it.
-                RecordsAffected = taZenveraImportExport.UpdateFileIndexToZeroByIetRID(ImportExportDefType.Jobs)
+                RecordsAffected = taZenveraImportExport.UpdateFileIndexToZeroByIetRID(DispatchGateEnums.ImportExportTemplate.ExportJobs)
                 LogMessage("Reset Export Jobs file index to zero affected {1} rows ({0})", System.Reflection.MethodBase.GetCurrentMethod().Name.ToString, RecordsAffected.GetValueOrDefault)
-                taZenveraImportExport.FillByIetRID(dtZenveraImportExport, ImportExportDefType.Jobs)
+                taZenveraImportExport.FillByIetRID(dtZenveraImportExport, DispatchGateEnums.ImportExportTemplate.ExportJobs)
 
                 Exit Do
 
@@ -472,7 +471,7 @@ Public Class frmExportJobs
 
                         Try
 
-                            taZenveraImportExport.FillByIetRIDSelectedFields(dtZenveraImportExport, ImportExportDefType.Jobs)
+                            taZenveraImportExport.FillByIetRIDSelectedFields(dtZenveraImportExport, DispatchGateEnums.ImportExportTemplate.ExportJobs)
 
                             ' Get the header label and the database field name of each field
                             For Each row As ZenveraLibDS.zenveraImportExportDefRow In dtZenveraImportExport
@@ -644,27 +643,27 @@ Public Class frmExportJobs
                                             Case DispatchGateEnums.JobStatus.NewJob
                                                 .jobDTNewJob = dtNow
 
-                                            Case DispatchGateEnums.JobStatus.PendingDispatch
+                                            Case DispatchGateEnums.JobStatus.Dispatch
                                                 .jobDTPendingDispatch = dtNow
 
-                                            Case DispatchGateEnums.JobStatus.JobReceived
+                                            Case DispatchGateEnums.JobStatus.Received
                                                 .jobDTJobReceived = dtNow
 
-                                            ' JobRejected has no dedicated date column set here.
+                                            ' Declined has no dedicated date column set here.
                                             ' For this status only jobDTLatestStatus and the
                                             ' history row get the time.
-                                            Case DispatchGateEnums.JobStatus.JobRejected
+                                            Case DispatchGateEnums.JobStatus.Declined
 
-                                            Case DispatchGateEnums.JobStatus.JobAccepted
+                                            Case DispatchGateEnums.JobStatus.Accepted
                                                 .jobDTJobAccepted = dtNow
 
-                                            Case DispatchGateEnums.JobStatus.JobStarted
+                                            Case DispatchGateEnums.JobStatus.Started
                                                 .jobDTJobStarted = dtNow
 
-                                            Case DispatchGateEnums.JobStatus.JobComplete
+                                            Case DispatchGateEnums.JobStatus.Complete
                                                 .jobDTJobComplete = dtNow
 
-                                            Case DispatchGateEnums.JobStatus.JobClosed
+                                            Case DispatchGateEnums.JobStatus.Closed
                                                 .jobDTJobClosed = dtNow
 
                                         End Select

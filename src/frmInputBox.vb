@@ -33,6 +33,28 @@ Public Class frmInputBox
 
     End Sub
 
+    ''' <summary>
+    ''' title and titleImage head the group box (no image keeps the designer's), dialogTitle is the
+    ''' window caption (empty keeps the designer's), and an xPos or yPos below 0 keeps the
+    ''' designer's CenterParent placement. Until OK is clicked the result reads Cancel.
+    ''' </summary>
+    Public Sub New(ByVal prompt As String, ByVal title As String, ByVal titleImage As Image, ByVal defaultResponse As String, ByVal dialogTitle As String, ByVal usePasswordMask As Boolean, ByVal numericOnly As Boolean, ByVal xPos As Integer, ByVal yPos As Integer)
+        Me.New()
+        m_InputResult = New DispatchGateInputDialogResult
+        m_InputResult.DialogResult = DispatchGateDialogResult.Cancel
+        lblPrompt.Text = prompt
+        grpInputBox.Text = title
+        If titleImage IsNot Nothing Then grpInputBox.Image = titleImage
+        If Not String.IsNullOrEmpty(dialogTitle) Then Me.Text = dialogTitle
+        txtResponse.Text = defaultResponse
+        If usePasswordMask Then txtResponse.PasswordChar = "*"c
+        m_AllowNumericOnly = numericOnly
+        If xPos >= 0 AndAlso yPos >= 0 Then
+            setLocation = New Point(xPos, yPos)
+            Me.StartPosition = FormStartPosition.Manual
+        End If
+    End Sub
+
 #End Region
 
 #Region " Control Event Methods "

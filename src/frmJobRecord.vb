@@ -996,7 +996,7 @@ Public Class frmJobRecord
                 End If
             End If
         Else
-            LogMessage("Use warnings [True] but null or empty searchFieldName or targetFieldName ({0})", LogSeverity.Critical, MethodBase.GetCurrentMethod().Name.ToString())
+            LogMessage(LogSeverity.Critical, "Use warnings [True] but null or empty searchFieldName or targetFieldName ({0})", MethodBase.GetCurrentMethod().Name.ToString())
         End If
     End Sub
 
@@ -1013,22 +1013,22 @@ Public Class frmJobRecord
                     ' Get the current property information value.
                     Dim searchText As Object = pi.GetValue(jobRecords(0), Nothing)
                     If Not searchText Is Nothing AndAlso Not String.IsNullOrEmpty(searchText.ToString()) Then
-                        LogMessage("Get warning for search field [{1}] search text [{2}] ({0})", LogSeverity.Debug, MethodBase.GetCurrentMethod().Name.ToString(), searchFieldName, searchText.ToString())
+                        LogMessage(LogSeverity.Debug, "Get warning for search field [{1}] search text [{2}] ({0})", MethodBase.GetCurrentMethod().Name.ToString(), searchFieldName, searchText.ToString())
                         result = searchText.ToString()
                     Else
-                        LogMessage("Get warning for search field [{1}] returned null of empty search text ({0})", LogSeverity.Debug, MethodBase.GetCurrentMethod().Name.ToString(), searchFieldName)
+                        LogMessage(LogSeverity.Debug, "Get warning for search field [{1}] returned null of empty search text ({0})", MethodBase.GetCurrentMethod().Name.ToString(), searchFieldName)
                         result = String.Empty
                     End If
                 Else
-                    LogMessage("Get warning search text failed for search field [{1}] CanRead [{2}] ({0})", LogSeverity.Critical, MethodBase.GetCurrentMethod().Name.ToString(), searchFieldName, pi.CanRead)
+                    LogMessage(LogSeverity.Critical, "Get warning search text failed for search field [{1}] CanRead [{2}] ({0})", MethodBase.GetCurrentMethod().Name.ToString(), searchFieldName, pi.CanRead)
                     result = String.Empty
                 End If
             Else
-                LogMessage("Get warning search text failed for search field [{1}] property info is nothing ({0})", LogSeverity.Critical, MethodBase.GetCurrentMethod().Name.ToString(), searchFieldName)
+                LogMessage(LogSeverity.Critical, "Get warning search text failed for search field [{1}] property info is nothing ({0})", MethodBase.GetCurrentMethod().Name.ToString(), searchFieldName)
                 result = String.Empty
             End If
         Else
-            LogMessage("Get warning search text failed null or empty search field ({0})", LogSeverity.Critical, MethodBase.GetCurrentMethod().Name.ToString())
+            LogMessage(LogSeverity.Critical, "Get warning search text failed null or empty search field ({0})", MethodBase.GetCurrentMethod().Name.ToString())
             result = String.Empty
         End If
         Return result

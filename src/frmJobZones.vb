@@ -96,9 +96,9 @@ Public Class frmJobZones
             ' HAVING works here because jobVehicle and jobSusRID are both grouped columns. Jobs
             ' with an empty vehicle are left out. This status list must match the one in the
             ' vehicle query, or the two grids will count different jobs.
-            builder.AppendFormat(" HAVING jobs.jobVehicle <> '' AND Jobs.jobSusRID IN ({0},{1},{2},{3},", JobSusRID.Accepted, JobSusRID.Dispatching, JobSusRID.Dispatched, JobSusRID.Received)
-            builder.AppendFormat("{0},{1},{2},{3},", JobSusRID.Stalled, JobSusRID.Started, JobSusRID.User1, JobSusRID.User2)
-            builder.AppendFormat("{0},{1},{2},{3})", JobSusRID.User3, JobSusRID.User4, JobSusRID.User5, JobSusRID.WaitingOnDevice)
+            builder.AppendFormat(" HAVING jobs.jobVehicle <> '' AND Jobs.jobSusRID IN ({0},{1},{2},{3},", CInt(DispatchGateEnums.JobStatus.Accepted), CInt(DispatchGateEnums.JobStatus.Dispatching), CInt(DispatchGateEnums.JobStatus.Dispatch), CInt(DispatchGateEnums.JobStatus.Received))
+            builder.AppendFormat("{0},{1},{2},{3},", CInt(DispatchGateEnums.JobStatus.Stalled), CInt(DispatchGateEnums.JobStatus.Started), CInt(DispatchGateEnums.JobStatus.UserDefined1), CInt(DispatchGateEnums.JobStatus.UserDefined2))
+            builder.AppendFormat("{0},{1},{2},{3})", CInt(DispatchGateEnums.JobStatus.UserDefined3), CInt(DispatchGateEnums.JobStatus.UserDefined4), CInt(DispatchGateEnums.JobStatus.UserDefined5), CInt(DispatchGateEnums.JobStatus.WaitingOnDevice))
 
             builder.Append(" ORDER BY Zones.zonDisplayName, Jobs.jobSusRID")
 
@@ -159,9 +159,9 @@ Public Class frmJobZones
 
             ' This uses the same empty-vehicle rule and status list as the zone query, so the
             ' per-vehicle totals add up to the zone grid's counts.
-            builder.AppendFormat(" WHERE jobs.jobVehicle <> '' AND Jobs.jobSusRID IN ({0},{1},{2},{3},", JobSusRID.Accepted, JobSusRID.Dispatching, JobSusRID.Dispatched, JobSusRID.Received)
-            builder.AppendFormat("{0},{1},{2},{3},", JobSusRID.Stalled, JobSusRID.Started, JobSusRID.User1, JobSusRID.User2)
-            builder.AppendFormat("{0},{1},{2},{3})", JobSusRID.User3, JobSusRID.User4, JobSusRID.User5, JobSusRID.WaitingOnDevice)
+            builder.AppendFormat(" WHERE jobs.jobVehicle <> '' AND Jobs.jobSusRID IN ({0},{1},{2},{3},", CInt(DispatchGateEnums.JobStatus.Accepted), CInt(DispatchGateEnums.JobStatus.Dispatching), CInt(DispatchGateEnums.JobStatus.Dispatch), CInt(DispatchGateEnums.JobStatus.Received))
+            builder.AppendFormat("{0},{1},{2},{3},", CInt(DispatchGateEnums.JobStatus.Stalled), CInt(DispatchGateEnums.JobStatus.Started), CInt(DispatchGateEnums.JobStatus.UserDefined1), CInt(DispatchGateEnums.JobStatus.UserDefined2))
+            builder.AppendFormat("{0},{1},{2},{3})", CInt(DispatchGateEnums.JobStatus.UserDefined3), CInt(DispatchGateEnums.JobStatus.UserDefined4), CInt(DispatchGateEnums.JobStatus.UserDefined5), CInt(DispatchGateEnums.JobStatus.WaitingOnDevice))
 
             builder.Append(" GROUP BY Jobs.jobVehicle")
 
@@ -291,51 +291,51 @@ Public Class frmJobZones
 
                     ' A status not listed here leaves the row with its default style.
                     Select Case susRID
-                        Case JobSusRID.NewJob
+                        Case DispatchGateEnums.JobStatus.NewJob
                             e.Row.RowStyle = gex.FormatStyles("NewJob")
-                        Case JobSusRID.AwaitingDispatch, JobSusRID.PendingJob
+                        Case DispatchGateEnums.JobStatus.Declined, DispatchGateEnums.JobStatus.Failed
                             e.Row.RowStyle = gex.FormatStyles("RedWhiteBold")
-                        Case JobSusRID.Dispatched
+                        Case DispatchGateEnums.JobStatus.Dispatch
                             e.Row.RowStyle = gex.FormatStyles("Dispatch")
-                        Case JobSusRID.Received
+                        Case DispatchGateEnums.JobStatus.Received
                             e.Row.RowStyle = gex.FormatStyles("Received")
-                        Case JobSusRID.Accepted
+                        Case DispatchGateEnums.JobStatus.Accepted
                             e.Row.RowStyle = gex.FormatStyles("Accepted")
-                        Case JobSusRID.Started
+                        Case DispatchGateEnums.JobStatus.Started
                             e.Row.RowStyle = gex.FormatStyles("Started")
-                        Case JobSusRID.Recall
+                        Case DispatchGateEnums.JobStatus.Recall
                             e.Row.RowStyle = gex.FormatStyles("Recall")
-                        Case JobSusRID.ReAward
+                        Case DispatchGateEnums.JobStatus.Recalled
                             e.Row.RowStyle = gex.FormatStyles("RedWhiteBold")
-                        Case JobSusRID.Complete
+                        Case DispatchGateEnums.JobStatus.Complete
                             e.Row.RowStyle = gex.FormatStyles("Complete")
-                        Case JobSusRID.NoShow
+                        Case DispatchGateEnums.JobStatus.NoShow
                             e.Row.RowStyle = gex.FormatStyles("NoShow")
-                        Case JobSusRID.Closed
+                        Case DispatchGateEnums.JobStatus.Closed
                             e.Row.RowStyle = gex.FormatStyles("Closed")
-                        Case JobSusRID.Cancelled
+                        Case DispatchGateEnums.JobStatus.Cancelled
                             e.Row.RowStyle = gex.FormatStyles("Cancelled")
-                        Case JobSusRID.Stalled
+                        Case DispatchGateEnums.JobStatus.Stalled
                             e.Row.RowStyle = gex.FormatStyles("Stalled")
-                        Case JobSusRID.Deleted
+                        Case DispatchGateEnums.JobStatus.Deleted
                             e.Row.RowStyle = gex.FormatStyles("Deleted")
-                        Case JobSusRID.WaitingOnDevice
+                        Case DispatchGateEnums.JobStatus.WaitingOnDevice
                             e.Row.RowStyle = gex.FormatStyles("WaitingOnDevice")
-                        Case JobSusRID.Dispatching
+                        Case DispatchGateEnums.JobStatus.Dispatching
                             e.Row.RowStyle = gex.FormatStyles("Dispatching")
-                        Case JobSusRID.User1
+                        Case DispatchGateEnums.JobStatus.UserDefined1
                             e.Row.RowStyle = gex.FormatStyles("User1")
-                        Case JobSusRID.User2
+                        Case DispatchGateEnums.JobStatus.UserDefined2
                             e.Row.RowStyle = gex.FormatStyles("User2")
-                        Case JobSusRID.User3
+                        Case DispatchGateEnums.JobStatus.UserDefined3
                             e.Row.RowStyle = gex.FormatStyles("User3")
-                        Case JobSusRID.User4
+                        Case DispatchGateEnums.JobStatus.UserDefined4
                             e.Row.RowStyle = gex.FormatStyles("User4")
-                        Case JobSusRID.User5
+                        Case DispatchGateEnums.JobStatus.UserDefined5
                             e.Row.RowStyle = gex.FormatStyles("User5")
-                        Case JobSusRID.Recalling
+                        Case DispatchGateEnums.JobStatus.Recalling
                             e.Row.RowStyle = gex.FormatStyles("Recalling")
-                        Case JobSusRID.NoDebtor
+                        Case DispatchGateEnums.JobStatus.NoDebtor
                             e.Row.RowStyle = gex.FormatStyles("NoDebtor")
                     End Select
 

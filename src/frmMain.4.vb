@@ -382,7 +382,7 @@ Partial Public Class frmMain
 
         Select Case stReply.Result
 
-            Case DGJobResult.eJobOK
+            Case DGJobResult.Success
 
                 LogMessage("New job created successfully RID [{1}] job number [{2}] about to display job record form ({0})", System.Reflection.MethodBase.GetCurrentMethod().Name.ToString, stJob.jobJobRID, stJob.jobJobNumber)
 

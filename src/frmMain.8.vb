@@ -71,7 +71,7 @@ Partial Public Class frmMain
                             LogMessage("Dispatch job number [{1}] assigned vehicle is null or empty, user prompted to continue ({0})", _
                             MethodBase.GetCurrentMethod.Name.ToString, jobNumber)
 
-                            Dim vehMessage As New Text.StringBuilder
+                            Dim vehMessage As New StringBuilder
                             vehMessage.AppendFormat("Job Number {0} has no {1} assigned to it, the job will not be sent to a mobile device.", jobNumber, row.Cells.Item("jobVehicle").Column.Caption)
                             vehMessage.AppendLine()
                             vehMessage.AppendLine()
@@ -93,7 +93,7 @@ Partial Public Class frmMain
                                     LogMessage("Dispatch job number [{1}] assigned vehicle [{2}] has no device assigned, user prompted to continue ({0})", _
                                              MethodBase.GetCurrentMethod.Name.ToString, jobNumber, vehicle)
 
-                                    Dim vehMessage As New Text.StringBuilder
+                                    Dim vehMessage As New StringBuilder
                                     vehMessage.AppendFormat("Job Number {0} is assigned to {1} {2} with no device setup, the job will not be sent to a mobile device.", jobNumber, row.Cells.Item("jobVehicle").Column.Caption, vehicle)
                                     vehMessage.AppendLine()
                                     vehMessage.AppendLine()
@@ -108,7 +108,7 @@ Partial Public Class frmMain
                                 LogMessage("Dispatch job number [{1}] assigned vehicle [{2}] has no vehilce details found, user prompted to continue ({0})", _
                                 MethodBase.GetCurrentMethod.Name.ToString, jobNumber, vehicle)
 
-                                Dim vehMessage As New Text.StringBuilder
+                                Dim vehMessage As New StringBuilder
                                 vehMessage.AppendFormat("Job Number {0} is assigned to {1} {2} with no vehicle details setup, the job will not be sent to a mobile device.", jobNumber, row.Cells.Item("jobVehicle").Column.Caption, vehicle)
                                 vehMessage.AppendLine()
                                 vehMessage.AppendLine()
@@ -201,7 +201,7 @@ Partial Public Class frmMain
                             LogMessage("Recall job number [{1}] assigned vehicle is null or empty, user prompted to continue ({0})", _
                             MethodBase.GetCurrentMethod.Name.ToString, jobNumber)
 
-                            Dim vehMessage As New Text.StringBuilder
+                            Dim vehMessage As New StringBuilder
 
                             vehMessage.AppendFormat("Job Number {0} has no {1} assigned to it, the job will not be recalled from a mobile device.", jobNumber, row.Cells.Item("jobVehicle").Column.Caption)
                             vehMessage.AppendLine()
@@ -220,7 +220,7 @@ Partial Public Class frmMain
                                     LogMessage("Recall job number [{1}] assigned vehicle [{2}] has no device assigned, user prompted to continue ({0})", _
                                              MethodBase.GetCurrentMethod.Name.ToString, jobNumber, vehicle)
 
-                                    Dim vehMessage As New Text.StringBuilder
+                                    Dim vehMessage As New StringBuilder
                                     vehMessage.AppendFormat("Job Number {0} is assigned to {1} {2} with no device setup, the job will not be recalled from a mobile device.", jobNumber, row.Cells.Item("jobVehicle").Column.Caption, vehicle)
                                     vehMessage.AppendLine()
                                     vehMessage.AppendLine()
@@ -235,7 +235,7 @@ Partial Public Class frmMain
                                 LogMessage("Recall job number [{1}] assigned vehicle [{2}] has no vehilce details found, user prompted to continue ({0})", _
                                 MethodBase.GetCurrentMethod.Name.ToString, jobNumber, vehicle)
 
-                                Dim vehMessage As New Text.StringBuilder
+                                Dim vehMessage As New StringBuilder
                                 vehMessage.AppendFormat("Job Number {0} is assigned to {1} {2} with no vehicle details setup, the job will not be recalled from a mobile device.", jobNumber, row.Cells.Item("jobVehicle").Column.Caption, vehicle)
                                 vehMessage.AppendLine()
                                 vehMessage.AppendLine()

@@ -37,7 +37,7 @@ Partial Public Class frmMain
                 ' Only JOB_CREATED opens the job form. Every other result is logged as critical
                 ' and its description shown to the user.
                 Select Case returnedData.Result
-                    Case DGJobResult.JOB_CREATED
+                    Case DGJobResult.Success
                         ' The RID and job number are read from the job record after CreateNewJob
                         ' returns.
                         LogMessage("New job created successfully RID [{1}] job number [{2}] about to display job record form ({0})", _
@@ -469,7 +469,7 @@ Partial Public Class frmMain
                             ' clears it again on every path.
                             Cursor.Current = Cursors.Default
                             Select Case returnedData.Result
-                                Case DGJobResult.JOB_CREATED
+                                Case DGJobResult.Success
                                     LogMessage("Copying job created new job number [{1}] ({0})", System.Reflection.MethodInfo.GetCurrentMethod.Name.ToString, job.jobJobNumber)
                                     Using frm As New frmJobRecord(job)
                                         Dim result = frm.ShowDialog

@@ -178,7 +178,7 @@ Public Class frmOptions
 
                 ' For SQL Server the group shows the instance name. Otherwise it shows the
                 ' database folder.
-                If SharedUserSettings.DatabaseType.Equals(DatabaseTypeOption.SQLServer) Then
+                If SharedUserSettings.DatabaseType.Equals(DispatchGateEnums.DatabaseType.SqlServer) Then
                     grpDatabaseLocation.Text = "SQL Server Instance"
                     grpDatabaseLocation.Image = My.Resources.database_server
 
@@ -323,7 +323,7 @@ Public Class frmOptions
                                 .optUseToDDL = chk.Checked
 
                             Case Else
-                                LogMessage(2, "Unknown [{1}] option not updated on Options form ({0})", MethodBase.GetCurrentMethod().Name.ToString, chk.Name)
+                                LogMessage(LogSeverity.Critical, "Unknown [{1}] option not updated on Options form ({0})", MethodBase.GetCurrentMethod().Name.ToString, chk.Name)
                         End Select
                     End If
                 End With
@@ -361,7 +361,7 @@ Public Class frmOptions
                             SharedUserSettings.UpdateSourceFilePath = txt.Text.Trim
 
                         Case Else
-                            LogMessage(2, "Unknown [{1}] option not updated on Options form ({0})", MethodBase.GetCurrentMethod().Name.ToString, txt.Name)
+                            LogMessage(LogSeverity.Critical, "Unknown [{1}] option not updated on Options form ({0})", MethodBase.GetCurrentMethod().Name.ToString, txt.Name)
                     End Select
                 End If
             Catch ex As Exception
@@ -410,7 +410,7 @@ Public Class frmOptions
                             Options.optClientEmailAddress = cbo.SelectedIndex
 
                         Case Else
-                            LogMessage(2, "Unknown [{1}] option not updated on Options form ({0})", MethodBase.GetCurrentMethod().Name.ToString, cbo.Name)
+                            LogMessage(LogSeverity.Critical, "Unknown [{1}] option not updated on Options form ({0})", MethodBase.GetCurrentMethod().Name.ToString, cbo.Name)
                     End Select
                 End If
             Catch ex As Exception
@@ -445,7 +445,7 @@ Public Class frmOptions
                             SharedUserSettings.UpdateLatestAppliedVersion = Convert.ToInt32(nud.Value)
 
                         Case Else
-                            LogMessage(2, "Unknown [{1}] option not updated on Options form ({0})", MethodBase.GetCurrentMethod().Name.ToString, nud.Name)
+                            LogMessage(LogSeverity.Critical, "Unknown [{1}] option not updated on Options form ({0})", MethodBase.GetCurrentMethod().Name.ToString, nud.Name)
 
                     End Select
                 End If

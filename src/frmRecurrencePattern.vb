@@ -138,13 +138,13 @@ Partial Class frmRecurrencePattern
 
             rdoWeekly.Checked = (.repPattern = DispatchGateEnums.RecurrencePattern.SelectedDays)
             nudWeeksOn.Value = .repWeeklyNumOfWeeks
-            chkFriday.Checked = (.repDaysOfWeek And DaysOfWeekEnums.Friday) <> 0
-            chkMonday.Checked = (.repDaysOfWeek And DaysOfWeekEnums.Monday) <> 0
-            chkSaturday.Checked = (.repDaysOfWeek And DaysOfWeekEnums.Saturday) <> 0
-            chkSunday.Checked = (.repDaysOfWeek And DaysOfWeekEnums.Sunday) <> 0
-            chkThursday.Checked = (.repDaysOfWeek And DaysOfWeekEnums.Thursday) <> 0
-            chkTuesday.Checked = (.repDaysOfWeek And DaysOfWeekEnums.Tuesday) <> 0
-            chkWednesday.Checked = (.repDaysOfWeek And DaysOfWeekEnums.Wednesday) <> 0
+            chkFriday.Checked = (.repDaysOfWeek And DispatchGateEnums.RecurrenceDays.Friday) <> 0
+            chkMonday.Checked = (.repDaysOfWeek And DispatchGateEnums.RecurrenceDays.Monday) <> 0
+            chkSaturday.Checked = (.repDaysOfWeek And DispatchGateEnums.RecurrenceDays.Saturday) <> 0
+            chkSunday.Checked = (.repDaysOfWeek And DispatchGateEnums.RecurrenceDays.Sunday) <> 0
+            chkThursday.Checked = (.repDaysOfWeek And DispatchGateEnums.RecurrenceDays.Thursday) <> 0
+            chkTuesday.Checked = (.repDaysOfWeek And DispatchGateEnums.RecurrenceDays.Tuesday) <> 0
+            chkWednesday.Checked = (.repDaysOfWeek And DispatchGateEnums.RecurrenceDays.Wednesday) <> 0
 
             rdoMonthly.Checked = (.repPattern = DispatchGateEnums.RecurrencePattern.MonthlyDay)
             rdoMonthlyDay.Checked = (.repMonthlyPattern = DispatchGateEnums.RecurrenceMonthlyDayPattern.DateOfMonth)
@@ -219,13 +219,13 @@ Partial Class frmRecurrencePattern
                         ' Without the reset, the new days would be added onto the previously
                         ' stored mask.
                         .repDaysOfWeek = 0
-                        If chkFriday.Checked Then .repDaysOfWeek += DaysOfWeekEnums.Friday
-                        If chkMonday.Checked Then .repDaysOfWeek += DaysOfWeekEnums.Monday
-                        If chkSaturday.Checked Then .repDaysOfWeek += DaysOfWeekEnums.Saturday
-                        If chkSunday.Checked Then .repDaysOfWeek += DaysOfWeekEnums.Sunday
-                        If chkThursday.Checked Then .repDaysOfWeek += DaysOfWeekEnums.Thursday
-                        If chkTuesday.Checked Then .repDaysOfWeek += DaysOfWeekEnums.Tuesday
-                        If chkWednesday.Checked Then .repDaysOfWeek += DaysOfWeekEnums.Wednesday
+                        If chkFriday.Checked Then .repDaysOfWeek += DispatchGateEnums.RecurrenceDays.Friday
+                        If chkMonday.Checked Then .repDaysOfWeek += DispatchGateEnums.RecurrenceDays.Monday
+                        If chkSaturday.Checked Then .repDaysOfWeek += DispatchGateEnums.RecurrenceDays.Saturday
+                        If chkSunday.Checked Then .repDaysOfWeek += DispatchGateEnums.RecurrenceDays.Sunday
+                        If chkThursday.Checked Then .repDaysOfWeek += DispatchGateEnums.RecurrenceDays.Thursday
+                        If chkTuesday.Checked Then .repDaysOfWeek += DispatchGateEnums.RecurrenceDays.Tuesday
+                        If chkWednesday.Checked Then .repDaysOfWeek += DispatchGateEnums.RecurrenceDays.Wednesday
 
                     Case rdoMonthly.Checked
                         .repPattern = DispatchGateEnums.RecurrencePattern.MonthlyDay

@@ -189,7 +189,7 @@ Public Class frmRunCustomSqlScript
             sb.AppendLine()
             sb.AppendLine()
 
-            For Each sql In Sqls
+            For Each sql As CustomSqlText In Sqls
                 sb.AppendFormat("Database [{0}] : SQL Text [{1}]", sql.Database, sql.SQLText)
                 sb.AppendLine()
             Next

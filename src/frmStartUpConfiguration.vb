@@ -21,7 +21,7 @@ Public Class frmStartUpConfiguration
         ' Any saved type other than Access, including an unset one, preselects SQL Server.
         ' Checking rdoAccess here raises its CheckedChanged handler, which writes the type back to
         ' the settings.
-        If SharedUserSettings.DatabaseType.Equals(DatabaseTypes.Access) Then
+        If SharedUserSettings.DatabaseType.Equals(DispatchGateEnums.DatabaseType.MSAccess) Then
             rdoAccess.Checked = True
         Else
             rdoSqlServer.Checked = True
@@ -40,9 +40,9 @@ Public Class frmStartUpConfiguration
     Private Sub rdoAccess_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdoAccess.CheckedChanged
         Dim rdo As RadioButton = TryCast(sender, RadioButton)
         If rdo IsNot Nothing AndAlso rdo.Checked Then
-            SharedUserSettings.DatabaseType = DatabaseTypes.Access
+            SharedUserSettings.DatabaseType = DispatchGateEnums.DatabaseType.MSAccess
         Else
-            SharedUserSettings.DatabaseType = DatabaseTypes.SqlServer
+            SharedUserSettings.DatabaseType = DispatchGateEnums.DatabaseType.SqlServer
         End If
     End Sub
 
@@ -60,7 +60,7 @@ Public Class frmStartUpConfiguration
     End Sub
 
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
-        If SharedUserSettings.DatabaseType.Equals(DatabaseTypes.Access) Then
+        If SharedUserSettings.DatabaseType.Equals(DispatchGateEnums.DatabaseType.MSAccess) Then
             Dim userSelectedFolderLocation As String = String.Empty
             Using dlgBrowseDatabaseLocation As New FolderBrowserDialogEx
                 With dlgBrowseDatabaseLocation

@@ -154,20 +154,20 @@ Public Class frmVehicleZones
             ' Rows with an empty jobVehicle are excluded. Only jobs in the twelve listed statuses
             ' are counted, so a vehicle with no such job has no row at all.
             sql.AppendFormat(" WHERE jobs.jobVehicle <> '' AND Jobs.jobSusRID IN ({0},{1},{2},{3},", _
-                             CInt(JobStatusValue.eAccepted), _
-                             CInt(JobStatusValue.eAtJobContact), _
-                             CInt(JobStatusValue.eEnRouteToJob), _
-                             CInt(JobStatusValue.ePaused))
+                             CInt(DispatchGateEnums.JobStatus.Accepted), _
+                             CInt(DispatchGateEnums.JobStatus.Dispatching), _
+                             CInt(DispatchGateEnums.JobStatus.Dispatch), _
+                             CInt(DispatchGateEnums.JobStatus.Received))
             sql.AppendFormat("{0},{1},{2},{3},", _
-                             CInt(JobStatusValue.eAtFloatRank), _
-                             CInt(JobStatusValue.eAtShift), _
-                             CInt(JobStatusValue.eEnRouteToFloatRank), _
-                             CInt(JobStatusValue.eEnRouteToShift))
+                             CInt(DispatchGateEnums.JobStatus.Stalled), _
+                             CInt(DispatchGateEnums.JobStatus.Started), _
+                             CInt(DispatchGateEnums.JobStatus.UserDefined1), _
+                             CInt(DispatchGateEnums.JobStatus.UserDefined2))
             sql.AppendFormat("{0},{1},{2},{3})", _
-                             CInt(JobStatusValue.eAllocated), _
-                             CInt(JobStatusValue.eInProgressLoad), _
-                             CInt(JobStatusValue.eInProgressUnload), _
-                             CInt(JobStatusValue.eManifested))
+                             CInt(DispatchGateEnums.JobStatus.UserDefined3), _
+                             CInt(DispatchGateEnums.JobStatus.UserDefined4), _
+                             CInt(DispatchGateEnums.JobStatus.UserDefined5), _
+                             CInt(DispatchGateEnums.JobStatus.WaitingOnDevice))
             sql.Append(" GROUP BY Jobs.jobVehicle")
 
             Using Conn As New OleDbConnection(modDatabaseLocation.DispatcherConn.ConnectionString)

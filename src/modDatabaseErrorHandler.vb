@@ -14,6 +14,10 @@ Module modDatabaseErrorHandler
     ''' greater-than, so a count of 6 is the first to give up.
     ''' </summary>
     private const MAX_RETRY_COUNT as integer = 5
+    ''' <summary>
+    ''' The same limit for callers that count their own failed attempts.
+    ''' </summary>
+    Friend Const ERROR_RETRY As Integer = MAX_RETRY_COUNT
 
     ''' <summary>
     ''' Accepts the exception thrown, the error count and the method name

@@ -84,7 +84,7 @@ Module modDatabaseLocation
                             ' 524,288 bytes as ".50", because "#.00" has no leading zero.
                             LogMessage("Dispatcher database fullpathname {1} Size {2}MB ({0})", System.Reflection.MethodInfo.GetCurrentMethod().Name.ToString, m_DispatcherDatabase, (fi.Length / 1048576).ToString("#.00"))
 
-                        Case "acardalib.accdb"
+                        Case "zenveralib.accdb"
                             m_ZenveraLibDatabase = fi.FullName
                             m_ZenveraLibConn.ConnectionString = String.Format(ACCESS_PROVIDER_STRING, m_ZenveraLibDatabase)
                             ZenveraLibConn.Open()
@@ -131,7 +131,7 @@ Module modDatabaseLocation
 
         ' The settings change only after both databases have been found and opened.
         SharedUserSettings.RunOnce = False
-        SharedUserSettings.DatabaseType = dataSource.Access
+        SharedUserSettings.DatabaseType = DispatchGateEnums.DatabaseType.MSAccess
 
         Return True
     End Function
@@ -161,7 +161,7 @@ Module modDatabaseLocation
             If ZenveraLibConn.State <> ConnectionState.Closed Then ZenveraLibConn.Close()
 
             SharedUserSettings.RunOnce = False
-            SharedUserSettings.DatabaseType = dataSource.SqlServer
+            SharedUserSettings.DatabaseType = DispatchGateEnums.DatabaseType.SqlServer
             SharedUserSettings.SqlServerName = serverName
 
             isSet = True

@@ -13,7 +13,7 @@ Module modDispatchGateDispatcher
     Friend WithEvents ICU As Utilities = New Utilities("<ACCESS_KEY>") ' AccessKey
     Friend WithEvents ICE As Encryption = New Encryption("<ENCRYPTION_KEY>") ' Encryption key
 
-    Friend IDJ As DispatchGateJob
+    Friend IDJ As Lorrinix.dispatchGateJob.DispatchGateJob
 
 #Region "Constants"
 
@@ -73,6 +73,12 @@ Module modDispatchGateDispatcher
     ''' 300 seconds, which is five minutes.
     ''' </summary>
     Friend Const LONG_COMMAND_TIMEOUT_SECONDS As Integer = 300
+
+    ''' <summary>
+    ''' How a dispatched job reaches a vehicle, in the dispatch warnings: "the job will not be
+    ''' sent to a mobile device".
+    ''' </summary>
+    Friend Const JobTypeText As String = "sent"
 
     Friend StatusDisplayNameHashtable As Hashtable = New Hashtable
     ''' <summary>
@@ -222,7 +228,7 @@ Module modDispatchGateDispatcher
     ''' </summary>
     Public ReadOnly Property SqlDateDelimiter As String
         Get
-            If (SharedUserSettings.DatabaseType.Equals(zenveraLibDatabaseType.Access)) Then
+            If (SharedUserSettings.DatabaseType.Equals(DispatchGateEnums.DatabaseType.MSAccess)) Then
                 Return "#"
             Else
                 Return "'"
@@ -235,7 +241,7 @@ Module modDispatchGateDispatcher
     ''' </summary>
     Public ReadOnly Property SqlBooleanDelimiter As String
         Get
-            If (SharedUserSettings.DatabaseType.Equals(zenveraLibDatabaseType.Access)) Then
+            If (SharedUserSettings.DatabaseType.Equals(DispatchGateEnums.DatabaseType.MSAccess)) Then
                 Return ""
             Else
                 Return "'"
@@ -249,7 +255,7 @@ Module modDispatchGateDispatcher
     ''' </summary>
     Public ReadOnly Property SqlDateDiffDelimiter As String
         Get
-            If (SharedUserSettings.DatabaseType.Equals(zenveraLibDatabaseType.Access)) Then
+            If (SharedUserSettings.DatabaseType.Equals(DispatchGateEnums.DatabaseType.MSAccess)) Then
                 Return "'"
             Else
                 Return ""

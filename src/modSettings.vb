@@ -57,6 +57,56 @@ Public Class DispatcherSettings
   Private m_GridRowHeight As Integer
   Private m_Timeline As TimelineSettings
 
+  ''' <summary>
+  ''' Used by Load and XmlSerializer. It holds the first-run defaults and sets m_IsPrivateCtor, so
+  ''' its setters never save (it has no file path of its own).
+  ''' </summary>
+  Public Sub New()
+    m_IsPrivateCtor = True
+    m_DatabaseFolder = My.Settings.DefaultDataFolder
+    m_LogsFolder = Path.Combine(My.Settings.ProgramDataFolder, "Logs")
+    m_LogFileDebugMsgs = True
+    m_LogFileMaxSize = 100
+    m_LogFileDaysToRetain = 31
+    ' The configuration screen opens on the first run.
+    m_RunOnce = True
+    m_DatabaseType = DispatchGateEnums.DatabaseType.MSAccess
+    m_SqlServerName = String.Empty
+    m_SqlUserID = String.Empty
+    m_SqlPassword = String.Empty
+    m_AutoRefreshToDispatch = True
+    m_AutoRefreshInterval = 60
+    m_ShowToDispatch = True
+    m_ShowDispatched = True
+    m_ShowMessages = True
+    m_AutoRefreshDispatched = True
+    m_EditJobRefresh = True
+    m_GridSplitRatio = 50
+    m_LongDateFormat = "dddd, d MMMM yyyy"
+    m_LongTimeFormat = "HH:mm:ss"
+    m_ShortDateFormat = "dd/MM/yyyy"
+    m_ShortTimeFormat = "HH:mm"
+    m_HeaderFontFamily = "Segoe UI"
+    m_HeaderFontSize = 9
+    m_RowFontFamily = "Segoe UI"
+    m_RowFontSize = 9
+    m_MainFormSize = New Size(1024, 768)
+    m_MainFormState = FormWindowState.Normal
+    m_UpdateSourceFilePath = String.Empty
+    m_GridRowHeight = 20
+    m_Timeline = New TimelineSettings
+  End Sub
+  ''' <summary>
+  ''' The program's settings, kept in settingsFileFullName; passkey encrypts the SQL Server
+  ''' credentials. Call Load to read the file.
+  ''' </summary>
+  Public Sub New(settingsFileFullName As String, passkey As String)
+    Me.New()
+    m_IsPrivateCtor = False
+    m_SettingsFileFullName = settingsFileFullName
+    m_Passkey = passkey
+  End Sub
+
   Public Sub Save(alternateFile As String)
     Try
       Dim thisFile As New FileInfo(alternateFile)

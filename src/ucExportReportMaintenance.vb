@@ -484,7 +484,7 @@ Public Class ucExportReportMaintenance
 
                             ' Rows are matched on the report object type and the report name, not
                             ' on a file path.
-                            result = dlgAdapter.DeleteByTypeIdName(Types.Report, ixr.Name)
+                            result = dlgAdapter.DeleteByTypeIdName(DispatchGateEnums.LorrinixObjectsType.ExportReport, ixr.Name)
                             ' The result is the affected row count, and any non-zero count
                             ' converts to True. So the main form's report list is reloaded only
                             ' when at least one row was deleted.

@@ -71,7 +71,7 @@ Partial Friend Class MyApplication
             Else
                 ' An Access database is found by its folder and any other type by its SQL Server
                 ' name. If either check fails, the configuration screen opens.
-                If modDispatchGateDispatcher.SharedUserSettings.DatabaseType.Equals(Lorrinix.dispatchGateJob.DispatchGateEnums.DatabaseType.Access) Then
+                If modDispatchGateDispatcher.SharedUserSettings.DatabaseType.Equals(DispatchGateEnums.DatabaseType.MSAccess) Then
 
                     If Not modDatabaseLocation.SetDatabaseLocation(modDispatchGateDispatcher.SharedUserSettings.DatabaseFolder) Then
                         ' rerun setup
@@ -125,7 +125,7 @@ Partial Friend Class MyApplication
             ' log the user in, if not login required
             ' do they have access to the system ?
             modDispatchGateDispatcher.LoggedInUser = New DispatchGateUser
-            If modDispatchGateDispatcher.LoggedInUser.LoginResult = Lorrinix.dispatchGateJob.DispatchGateEnums.LoginResult.Success Then
+            If modDispatchGateDispatcher.LoggedInUser.LoginResult = DispatchGateEnums.LoginResult.Success Then
                 ' This uses the connections prepared during the database checks above. It is only
                 ' created once login has succeeded.
                 modDispatchGateDispatcher.IDJ = New Lorrinix.dispatchGateJob.DispatchGateJob("JOB_LIBRARY_KEY_PLACEHOLDER", String.Format("{0} user", modDispatchGateDispatcher.LoggedInUser.Name), modDatabaseLocation.DispatcherConn.ConnectionString, modDatabaseLocation.ZenveraLibConn.ConnectionString)

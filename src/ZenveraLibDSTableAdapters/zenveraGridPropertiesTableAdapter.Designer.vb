@@ -185,8 +185,8 @@ Namespace ZenveraLibDSTableAdapters
                 Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM            ((zenveraFieldLabels INNER JOIN"& _ 
                 Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         zenveraFieldSource ON zenveraFiel"& _ 
                 "dLabels.flbFieldID = zenveraFieldSource.fsrFieldID) INNER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
-                "                         zenveraGridOptions ON zenveraFieldLabels.flbFieldID = ac"& _ 
-                "ardaGridOptions.grdFieldID AND zenveraFieldLabels.flbLayRID = zenveraGridOptions.g"& _ 
+                "                         zenveraGridOptions ON zenveraFieldLabels.flbFieldID = zenv"& _ 
+                "eraGridOptions.grdFieldID AND zenveraFieldLabels.flbLayRID = zenveraGridOptions.g"& _ 
                 "rdLayRID)"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(1) = New Global.System.Data.OleDb.OleDbCommand()
@@ -195,16 +195,16 @@ Namespace ZenveraLibDSTableAdapters
                 Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM            ((zenveraFieldLabels INNER JOIN"& _ 
                 Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         zenveraFieldSource ON zenveraFiel"& _ 
                 "dLabels.flbFieldID = zenveraFieldSource.fsrFieldID) INNER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
-                "                         zenveraGridOptions ON zenveraFieldLabels.flbFieldID = ac"& _ 
-                "ardaGridOptions.grdFieldID AND zenveraFieldLabels.flbLayRID = zenveraGridOptions.g"& _ 
+                "                         zenveraGridOptions ON zenveraFieldLabels.flbFieldID = zenv"& _ 
+                "eraGridOptions.grdFieldID AND zenveraFieldLabels.flbLayRID = zenveraGridOptions.g"& _ 
                 "rdLayRID)"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WHERE        (zenveraGridOptions.grdVisibleList <> 0) AND "& _ 
                 "(zenveraFieldLabels.flbLayRID = 1)"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"ORDER BY zenveraFieldSource.fsrTableNa"& _ 
                 "me DESC, zenveraFieldSource.fsrDisplayName, zenveraGridOptions.grdGridName"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(2) = New Global.System.Data.OleDb.OleDbCommand()
             Me._commandCollection(2).Connection = Me.Connection
-            Me._commandCollection(2).CommandText = "SELECT        zenveraGridOptions.grdRID, zenveraGridOptions.grdDisplayName, ac"& _ 
-                "ardaGridOptions.grdListOrder, zenveraGridOptions.grdColIndex, zenveraGridOptions.g"& _ 
+            Me._commandCollection(2).CommandText = "SELECT        zenveraGridOptions.grdRID, zenveraGridOptions.grdDisplayName, zenv"& _ 
+                "eraGridOptions.grdListOrder, zenveraGridOptions.grdColIndex, zenveraGridOptions.g"& _ 
                 "rdGridName, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         zenveraGridOptions.grdFormNa"& _ 
                 "me, zenveraGridOptions.grdColVisible, zenveraGridOptions.grdColWidth, zenveraGridOp"& _ 
                 "tions.grdVisibleList, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         zenveraGridOptions.grdCustomLa"& _ 
@@ -213,8 +213,8 @@ Namespace ZenveraLibDSTableAdapters
                 "ame, zenveraGridOptions.grdFieldTip, zenveraGridOptions.grdLayRID, zenveraGridOptio"& _ 
                 "ns.grdCalcList, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         zenveraGridOptions.grdCalcFormul"& _ 
                 "a, zenveraGridOptions.grdCalcDisplay, zenveraGridOptions.grdCalcErrorMsg, zenveraGri"& _ 
-                "dOptions.grdFieldID, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         zenveraFieldSource.fsrRID, ac"& _ 
-                "ardaFieldSource.fsrDisplayName, zenveraFieldSource.fsrTableName, zenveraFieldSourc"& _ 
+                "dOptions.grdFieldID, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         zenveraFieldSource.fsrRID, zenv"& _ 
+                "eraFieldSource.fsrDisplayName, zenveraFieldSource.fsrTableName, zenveraFieldSourc"& _ 
                 "e.fsrFieldName, zenveraFieldSource.fsrFieldType, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                        "& _ 
                 " zenveraFieldSource.fsrListOrder, zenveraFieldSource.fsrMMExclude, zenveraFieldSourc"& _ 
                 "e.fsrMainExclude, zenveraFieldSource.fsrValueList, zenveraFieldSource.fsrFieldID,"& _ 
@@ -235,8 +235,8 @@ Namespace ZenveraLibDSTableAdapters
             Me._commandCollection(2).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("grdLayRID", Global.System.Data.OleDb.OleDbType.[Integer], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "grdLayRID", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._commandCollection(3) = New Global.System.Data.OleDb.OleDbCommand()
             Me._commandCollection(3).Connection = Me.Connection
-            Me._commandCollection(3).CommandText = "SELECT        zenveraGridOptions.grdRID, zenveraGridOptions.grdDisplayName, ac"& _ 
-                "ardaGridOptions.grdListOrder, zenveraGridOptions.grdColIndex, zenveraGridOptions.g"& _ 
+            Me._commandCollection(3).CommandText = "SELECT        zenveraGridOptions.grdRID, zenveraGridOptions.grdDisplayName, zenv"& _ 
+                "eraGridOptions.grdListOrder, zenveraGridOptions.grdColIndex, zenveraGridOptions.g"& _ 
                 "rdGridName, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         zenveraGridOptions.grdFormNa"& _ 
                 "me, zenveraGridOptions.grdColVisible, zenveraGridOptions.grdColWidth, zenveraGridOp"& _ 
                 "tions.grdVisibleList, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         zenveraGridOptions.grdCustomLa"& _ 
@@ -245,8 +245,8 @@ Namespace ZenveraLibDSTableAdapters
                 "ame, zenveraGridOptions.grdFieldTip, zenveraGridOptions.grdLayRID, zenveraGridOptio"& _ 
                 "ns.grdCalcList, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         zenveraGridOptions.grdCalcError"& _ 
                 "Msg, zenveraGridOptions.grdCalcFormula, zenveraGridOptions.grdCalcDisplay, zenveraGr"& _ 
-                "idOptions.grdFieldID, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         zenveraFieldSource.fsrRID, ac"& _ 
-                "ardaFieldSource.fsrDisplayName, zenveraFieldSource.fsrTableName, zenveraFieldSourc"& _ 
+                "idOptions.grdFieldID, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         zenveraFieldSource.fsrRID, zenv"& _ 
+                "eraFieldSource.fsrDisplayName, zenveraFieldSource.fsrTableName, zenveraFieldSourc"& _ 
                 "e.fsrFieldName, zenveraFieldSource.fsrFieldType, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                        "& _ 
                 " zenveraFieldSource.fsrListOrder, zenveraFieldSource.fsrMMExclude, zenveraFieldSourc"& _ 
                 "e.fsrMainExclude, zenveraFieldSource.fsrValueList, zenveraFieldSource.fsrFieldID,"& _ 
@@ -260,8 +260,8 @@ Namespace ZenveraLibDSTableAdapters
                 "eldID = zenveraGridOptions.grdFieldID AND zenveraFieldLabels.flbLayRID = zenveraGri"& _ 
                 "dOptions.grdLayRID)"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WHERE        (zenveraGridOptions.grdGridName = ?) AND"& _ 
                 " (zenveraGridOptions.grdVisibleList <> 0) AND (zenveraFieldLabels.flbLayRID = 1)"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"ORD"& _ 
-                "ER BY zenveraFieldSource.fsrTableName DESC, zenveraFieldSource.fsrDisplayName, acar"& _ 
-                "daGridOptions.grdGridName"
+                "ER BY zenveraFieldSource.fsrTableName DESC, zenveraFieldSource.fsrDisplayName, zenver"& _ 
+                "aGridOptions.grdGridName"
             Me._commandCollection(3).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(3).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("grdGridName", Global.System.Data.OleDb.OleDbType.VarWChar, 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "grdGridName", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._commandCollection(4) = New Global.System.Data.OleDb.OleDbCommand()
@@ -270,8 +270,8 @@ Namespace ZenveraLibDSTableAdapters
                 Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM            ((zenveraFieldLabels INNER JOIN"& _ 
                 Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         zenveraFieldSource ON zenveraFiel"& _ 
                 "dLabels.flbFieldID = zenveraFieldSource.fsrFieldID) INNER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
-                "                         zenveraGridOptions ON zenveraFieldLabels.flbFieldID = ac"& _ 
-                "ardaGridOptions.grdFieldID AND zenveraFieldLabels.flbLayRID = zenveraGridOptions.g"& _ 
+                "                         zenveraGridOptions ON zenveraFieldLabels.flbFieldID = zenv"& _ 
+                "eraGridOptions.grdFieldID AND zenveraFieldLabels.flbLayRID = zenveraGridOptions.g"& _ 
                 "rdLayRID)"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WHERE        (zenveraGridOptions.grdGridName = ?)  AND"& _ 
                 " (zenveraFieldLabels.flbLayRID = 1)"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"ORDER BY zenveraFieldSource.fsrTable"& _ 
                 "Name DESC, zenveraFieldSource.fsrDisplayName, zenveraGridOptions.grdGridName"

@@ -1,0 +1,76 @@
+' Stand-in for Janus.Windows.Schedule.Calendar: a MonthCalendar with the Janus names the program uses
+' (CurrentDate, DatesRange, SelectionChanged, DatesChanged).
+Imports System.ComponentModel
+
+Namespace Global.Janus.Windows.Schedule
+
+    ''' <summary>First and last day a calendar shows.</summary>
+    Public Class DateRange
+        Private ReadOnly m_start As Date, m_end As Date
+        Public Sub New(start As Date, [end] As Date)
+            m_start = start : m_end = [end]
+        End Sub
+        Public ReadOnly Property Start As Date
+            Get
+                Return m_start
+            End Get
+        End Property
+        Public ReadOnly Property [End] As Date
+            Get
+                Return m_end
+            End Get
+        End Property
+    End Class
+
+    Public Class Calendar
+        Inherits MonthCalendar
+        Implements ISupportInitialize
+
+        ''' <summary>Raised when the selected day changes.</summary>
+        Public Event SelectionChanged As EventHandler
+        ''' <summary>Raised when the range of days shown changes (another month is shown).</summary>
+        Public Event DatesChanged As EventHandler
+
+        Private m_lastRange As DateRange
+
+        Public Sub New()
+            MaxSelectionCount = 1
+        End Sub
+
+        Public Property CurrentDate As Date
+            Get
+                Return SelectionStart.Date
+            End Get
+            Set(value As Date)
+                If value.Date <> SelectionStart.Date Then SetDate(value.Date)
+            End Set
+        End Property
+
+        ''' <summary>All days shown, including the leading and trailing days of the next months.</summary>
+        Public ReadOnly Property DatesRange As DateRange
+            Get
+                Dim r As SelectionRange = GetDisplayRange(False)
+                Return New DateRange(r.Start.Date, r.End.Date)
+            End Get
+        End Property
+
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+            m_lastRange = DatesRange
+        End Sub
+
+        Protected Overrides Sub OnDateChanged(drevent As DateRangeEventArgs)
+            MyBase.OnDateChanged(drevent)
+            Dim r As DateRange = DatesRange
+            If m_lastRange Is Nothing OrElse r.Start <> m_lastRange.Start OrElse r.End <> m_lastRange.End Then
+                m_lastRange = r
+                RaiseEvent DatesChanged(Me, EventArgs.Empty)
+            End If
+            RaiseEvent SelectionChanged(Me, EventArgs.Empty)
+        End Sub
+
+    End Class
+
+End Namespace
