@@ -5,41 +5,44 @@
 -- (<root>/<server>/dispatchGate.db); the only table both scripts make, LorrinixProperties, is made
 -- with IF NOT EXISTS and identically. Types as in db/Dispatcher.sql.
 
+-- Readers do not block the writer (the program keeps several connections open).
+PRAGMA journal_mode = WAL;
+
 CREATE TABLE zenveraGridOptions (
     grdRID INTEGER PRIMARY KEY AUTOINCREMENT,
-    grdDisplayName VARCHAR(50),
+    grdDisplayName VARCHAR(50) COLLATE NOCASE,
     grdListOrder INTEGER,
     grdColIndex INTEGER,
-    grdGridName VARCHAR(20),
-    grdFormName VARCHAR(50),
+    grdGridName VARCHAR(20) COLLATE NOCASE,
+    grdFormName VARCHAR(50) COLLATE NOCASE,
     grdColVisible BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0,
     grdColWidth INTEGER,
     grdVisibleList BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0,
-    grdCustomLabel VARCHAR(20),
+    grdCustomLabel VARCHAR(20) COLLATE NOCASE,
     grdColPosition INTEGER,
     grdAggFunction INTEGER,
     grdReadOnly BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0,
-    grdControlName VARCHAR(20),
-    grdFieldTip VARCHAR(255),
+    grdControlName VARCHAR(20) COLLATE NOCASE,
+    grdFieldTip VARCHAR(255) COLLATE NOCASE,
     grdLayRID INTEGER,
     grdCalcList BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0,
-    grdCalcFormula VARCHAR(255),
-    grdCalcDisplay TEXT,
-    grdCalcErrorMsg VARCHAR(255),
+    grdCalcFormula VARCHAR(255) COLLATE NOCASE,
+    grdCalcDisplay TEXT COLLATE NOCASE,
+    grdCalcErrorMsg VARCHAR(255) COLLATE NOCASE,
     grdFieldID INTEGER
 );
 
 CREATE TABLE zenveraImportExportDef (
     iedRID INTEGER PRIMARY KEY AUTOINCREMENT,
     iedIetRID INTEGER,
-    iedDBFldName VARCHAR(50),
-    iedDBDisplayName VARCHAR(50),
+    iedDBFldName VARCHAR(50) COLLATE NOCASE,
+    iedDBDisplayName VARCHAR(50) COLLATE NOCASE,
     iedFileIndex INTEGER,
     iedListOrder INTEGER,
     iedInclude BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0,
     iedCampaignNumber INTEGER,
-    iedFileHeaderName VARCHAR(50),
-    iedFieldLabel VARCHAR(50),
+    iedFileHeaderName VARCHAR(50) COLLATE NOCASE,
+    iedFieldLabel VARCHAR(50) COLLATE NOCASE,
     iedColIdx INTEGER,
     iedVisibleList BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0
 );
@@ -47,48 +50,48 @@ CREATE TABLE zenveraImportExportDef (
 CREATE TABLE zenveraFieldLabels (
     flbRID INTEGER PRIMARY KEY AUTOINCREMENT,
     flbFieldID INTEGER,
-    flbFieldLabel VARCHAR(50),
-    flbFieldTip VARCHAR(255),
+    flbFieldLabel VARCHAR(50) COLLATE NOCASE,
+    flbFieldTip VARCHAR(255) COLLATE NOCASE,
     flbFieldReadOnly BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0,
     flbLayRID INTEGER
 );
 
 CREATE TABLE zenveraFieldSource (
     fsrRID INTEGER PRIMARY KEY AUTOINCREMENT,
-    fsrDisplayName VARCHAR(50),
-    fsrTableName VARCHAR(50),
-    fsrFieldName VARCHAR(255),
-    fsrFieldType VARCHAR(50),
+    fsrDisplayName VARCHAR(50) COLLATE NOCASE,
+    fsrTableName VARCHAR(50) COLLATE NOCASE,
+    fsrFieldName VARCHAR(255) COLLATE NOCASE,
+    fsrFieldType VARCHAR(50) COLLATE NOCASE,
     fsrListOrder SMALLINT,
     fsrMMExclude BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0,
     fsrMainExclude BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0,
-    fsrValueList TEXT,
+    fsrValueList TEXT COLLATE NOCASE,
     fsrFieldID INTEGER,
     fsrNonDbField BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0
 );
 
 CREATE TABLE zenveraSupportTables (
     supSupportRID INTEGER PRIMARY KEY AUTOINCREMENT,
-    supSupportDisplayName VARCHAR(50),
+    supSupportDisplayName VARCHAR(50) COLLATE NOCASE,
     supListOrder INTEGER,
-    supTableName VARCHAR(50),
-    supOrderByName VARCHAR(50),
+    supTableName VARCHAR(50) COLLATE NOCASE,
+    supOrderByName VARCHAR(50) COLLATE NOCASE,
     supShow BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0,
     supHideFirstCol BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0,
     supRowHeight INTEGER,
     supAllowAddNew BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0,
-    supColWidths VARCHAR(255),
-    supColTitles VARCHAR(255),
-    supColValueLists TEXT,
+    supColWidths VARCHAR(255) COLLATE NOCASE,
+    supColTitles VARCHAR(255) COLLATE NOCASE,
+    supColValueLists TEXT COLLATE NOCASE,
     supAllowDelete BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0,
-    supColEditType VARCHAR(255)
+    supColEditType VARCHAR(255) COLLATE NOCASE
 );
 
 CREATE TABLE zenveraGridReports (
     grpUseReport BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0,
     grpReportID SMALLINT,
-    grpGridKeyName VARCHAR(50),
-    grpDisplayName VARCHAR(50),
+    grpGridKeyName VARCHAR(50) COLLATE NOCASE,
+    grpDisplayName VARCHAR(50) COLLATE NOCASE,
     grpAllowGrouping BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0,
     grpAllowSorting BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0,
     grpShowFilter BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0,
@@ -105,15 +108,15 @@ CREATE TABLE zenveraGridReports (
 
 CREATE TABLE IF NOT EXISTS LorrinixProperties (
     ipsRID INTEGER PRIMARY KEY AUTOINCREMENT,
-    ipsProperty VARCHAR(50),
-    ipsValue VARCHAR(255)
+    ipsProperty VARCHAR(50) COLLATE NOCASE,
+    ipsValue VARCHAR(255) COLLATE NOCASE
 );
 
 CREATE TABLE zenveraReports (
     rptReportRID INTEGER PRIMARY KEY AUTOINCREMENT,
-    rptReportDisplayName VARCHAR(50),
-    rptCategoryName VARCHAR(50),
-    rptTooltip VARCHAR(255),
+    rptReportDisplayName VARCHAR(50) COLLATE NOCASE,
+    rptCategoryName VARCHAR(50) COLLATE NOCASE,
+    rptTooltip VARCHAR(255) COLLATE NOCASE,
     rptListOrder INTEGER,
     rptReportNumber INTEGER,
     rptReport BLOB,
@@ -124,20 +127,20 @@ CREATE TABLE zenveraReports (
 CREATE TABLE zenveraReportSelection (
     rpsSelectionRID INTEGER PRIMARY KEY AUTOINCREMENT,
     rpsReportNumber INTEGER,
-    rpsSelectionDisplayName VARCHAR(50),
+    rpsSelectionDisplayName VARCHAR(50) COLLATE NOCASE,
     rpsListOrder INTEGER,
-    rpsFieldName VARCHAR(50),
-    rpsDataType VARCHAR(5),
-    rpsControlSQL VARCHAR(255),
-    rpsControlSQLDatabase VARCHAR(50),
-    rpsControlSQLOptions VARCHAR(255)
+    rpsFieldName VARCHAR(50) COLLATE NOCASE,
+    rpsDataType VARCHAR(5) COLLATE NOCASE,
+    rpsControlSQL VARCHAR(255) COLLATE NOCASE,
+    rpsControlSQLDatabase VARCHAR(50) COLLATE NOCASE,
+    rpsControlSQLOptions VARCHAR(255) COLLATE NOCASE
 );
 
 CREATE TABLE zenveraReportSortOrder (
     rpoSortRID INTEGER PRIMARY KEY AUTOINCREMENT,
     rpoReportNumber INTEGER,
     rpoFieldIndex INTEGER,
-    rpoFieldName VARCHAR(50),
+    rpoFieldName VARCHAR(50) COLLATE NOCASE,
     rpoSortOrder INTEGER,
     rpoListOrder INTEGER
 );

@@ -125,6 +125,7 @@ Friend NotInheritable Class LansatoLog
         With My.Application.Log.DefaultFileLogWriter
             .Append = True
             .BaseFileName = newLogFileName
+            .Location = Logging.LogFileLocation.Custom
             .CustomLocation = logDirectory.FullName
             ' When the disk is full, messages are dropped instead of raising an exception in
             ' the caller.

@@ -206,7 +206,8 @@ Namespace Global.CrystalDecisions.Windows.Forms
         Public Sub Zoom(zoomLevel As Integer)
             Dim pct As Single = If(zoomLevel <= 2, 100, Math.Max(25, Math.Min(400, zoomLevel)))
             If zoomLevel = 2 AndAlso m_grid.Rows.Count > 0 Then pct = Math.Max(25, Math.Min(100, 100.0F * m_grid.ClientSize.Height / ((m_grid.Rows.Count + 1) * (Font.Height + 6))))
-            m_grid.Font = New Font(Font.FontFamily, Font.Size * pct / 100)
+            Dim f As New Font(Font.FontFamily, Font.Size * pct / 100)
+            m_grid.Font = f : m_grid.DefaultCellStyle.Font = f : m_grid.ColumnHeadersDefaultCellStyle.Font = f
             m_grid.AutoSizeColumnsMode = If(zoomLevel <= 2, DataGridViewAutoSizeColumnsMode.Fill, DataGridViewAutoSizeColumnsMode.DisplayedCells)
             m_grid.AutoResizeRows()
         End Sub

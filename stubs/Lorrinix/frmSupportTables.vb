@@ -13,7 +13,7 @@ Namespace Global.Lorrinix.xBasic.UI
         Inherits Form
 
         Private ReadOnly lstTables As New ListBox With {.Dock = DockStyle.Left, .Width = 200, .IntegralHeight = False}
-        Private ReadOnly grdRows As New DataGridView With {.Dock = DockStyle.Fill, .AutoGenerateColumns = True}
+        Private grdRows As New DataGridView
         Private ReadOnly btnSave As New Button With {.Text = "&Save", .Width = 90}
         Private ReadOnly btnClose As New Button With {.Text = "&Close", .Width = 90, .DialogResult = DialogResult.Cancel}
         Private ReadOnly m_Definitions As New DataTable
@@ -38,7 +38,6 @@ Namespace Global.Lorrinix.xBasic.UI
             Controls.Add(buttons)
             AddHandler lstTables.SelectedIndexChanged, AddressOf OnTableSelected
             AddHandler btnSave.Click, Sub() SaveChanges()
-            AddHandler grdRows.DataError, Sub(s, e) MessageBox.Show(Me, e.Exception.Message, Text, MessageBoxButtons.OK, MessageBoxIcon.Warning)
         End Sub
 
         Private Shared ReadOnly Property DispatcherConn As OleDbConnection
@@ -103,15 +102,16 @@ Namespace Global.Lorrinix.xBasic.UI
                 Using da As New OleDbDataAdapter(sql, DispatcherConn)
                     da.Fill(m_Rows)
                 End Using
+                ReplaceGrid()
+                If Not TypeOf m_Definition("supRowHeight") Is DBNull AndAlso CInt(m_Definition("supRowHeight")) > 0 Then
+                    grdRows.RowTemplate.Height = CInt(m_Definition("supRowHeight"))
+                End If
                 grdRows.DataSource = m_Rows
                 grdRows.AllowUserToAddRows = Flag("supAllowAddNew")
                 grdRows.AllowUserToDeleteRows = Flag("supAllowDelete")
                 If grdRows.Columns.Count > 0 Then
                     grdRows.Columns(0).ReadOnly = True
                     grdRows.Columns(0).Visible = Not Flag("supHideFirstCol")
-                End If
-                If Not TypeOf m_Definition("supRowHeight") Is DBNull AndAlso CInt(m_Definition("supRowHeight")) > 0 Then
-                    grdRows.RowTemplate.Height = CInt(m_Definition("supRowHeight"))
                 End If
                 Dim titles As String() = SplitList(TextOf("supColTitles"))
                 Dim widths As String() = SplitList(TextOf("supColWidths"))
@@ -122,9 +122,21 @@ Namespace Global.Lorrinix.xBasic.UI
                 Next
             Catch ex As Exception
                 m_Rows = Nothing
-                grdRows.DataSource = Nothing
+                ReplaceGrid()
                 MessageBox.Show(Me, String.Format("The table {0} could not be read: {1}", TableName, ex.Message), Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
+        End Sub
+
+        ''' <summary>A fresh grid for each table (rebinding one grid to a table with other columns is
+        ''' not reliable on every Windows Forms implementation).</summary>
+        Private Sub ReplaceGrid()
+            Dim old As DataGridView = grdRows
+            grdRows = New DataGridView With {.Dock = DockStyle.Fill, .AutoGenerateColumns = True}
+            AddHandler grdRows.DataError, Sub(s, e) MessageBox.Show(Me, e.Exception.Message, Text, MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            Controls.Add(grdRows)
+            grdRows.BringToFront()
+            Controls.Remove(old)
+            old.Dispose()
         End Sub
 
         Private Shared Function SplitList(value As String) As String()
@@ -163,6 +175,10 @@ Namespace Global.Lorrinix.xBasic.UI
                 If wasClosed Then DispatcherConn.Open()
                 ' Each row is accepted as soon as it is saved, so a failure part way leaves only the unsaved rows pending.
                 For Each row As DataRow In m_Rows.Rows.Cast(Of DataRow)().Where(Function(r) r.RowState <> DataRowState.Unchanged).ToList()
+                    If row.RowState = DataRowState.Added AndAlso others.All(Function(c) TypeOf row(c) Is DBNull) Then
+                        m_Rows.Rows.Remove(row) ' a blank new row is dropped, not saved
+                        Continue For
+                    End If
                     Using cmd As New OleDbCommand With {.Connection = DispatcherConn}
                         Select Case row.RowState
                             Case DataRowState.Added

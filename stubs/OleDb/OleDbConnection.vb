@@ -267,7 +267,7 @@ Namespace Global.System.Data.OleDb
     End Class
 
     Public NotInheritable Class OleDbException
-        Inherits Global.System.Runtime.InteropServices.ExternalException
+        Inherits Global.System.Data.Common.DbException
 
         Private ReadOnly m_Errors As OleDbErrorCollection
 

@@ -240,6 +240,16 @@ Namespace Global.Janus.Windows.UI.Dock
             Invalidate()
         End Sub
 
+        ''' <summary>A width or height below 1 means no limit.</summary>
+        Public Overrides Property MaximumSize As Size
+            Get
+                Return MyBase.MaximumSize
+            End Get
+            Set(value As Size)
+                MyBase.MaximumSize = New Size(Math.Max(0, value.Width), Math.Max(0, value.Height))
+            End Set
+        End Property
+
         Public Overrides Property Text As String
             Get
                 Return MyBase.Text

@@ -39,6 +39,7 @@ Namespace Global.Janus.Windows.GridEX
         Private _dataMember As String = ""
         Private _list As IList
         Private _props As PropertyDescriptorCollection
+        Private ReadOnly _propCache As New Dictionary(Of String, PropertyDescriptor)(StringComparer.OrdinalIgnoreCase)
         Private _items As New List(Of Object)
         Private _pos As Integer = -1
         Private _newItem As Object
@@ -576,7 +577,10 @@ Namespace Global.Janus.Windows.GridEX
             If column Is Nothing OrElse column.BoundMode = ColumnBoundMode.Unbound Then Return Nothing
             Dim name As String = If(String.IsNullOrEmpty(column.DataMember), column.Key, column.DataMember)
             Dim p As PropertyDescriptor = Nothing
-            If _props IsNot Nothing Then p = _props.Find(name, True)
+            If _props IsNot Nothing AndAlso Not _propCache.TryGetValue(name, p) Then
+                p = _props.Find(name, True)
+                _propCache(name) = p
+            End If
             If p Is Nothing AndAlso item IsNot Nothing Then p = TypeDescriptor.GetProperties(item).Find(name, True)
             Return p
         End Function
@@ -734,6 +738,7 @@ Namespace Global.Janus.Windows.GridEX
             If bl IsNot Nothing Then RemoveHandler bl.ListChanged, AddressOf List_ListChanged
             _list = Nothing
             _props = Nothing
+            _propCache.Clear()
             _newItem = Nothing
             _pos = -1
             _extra.Clear() : _rowStyles.Clear() : _cellStyles.Clear() : _cellImages.Clear()
@@ -773,6 +778,11 @@ Namespace Global.Janus.Windows.GridEX
                 Return
             End If
             If e.ListChangedType = ListChangedType.ItemAdded AndAlso _newItem IsNot Nothing Then Return
+            RequestRefetch()
+        End Sub
+
+        ''' <summary>Marks the rows stale: they are reloaded once, when next read or shown.</summary>
+        Friend Sub RequestRefetch()
             _dirty = True
             If IsHandleCreated AndAlso Not _refetchQueued Then
                 _refetchQueued = True
@@ -850,6 +860,7 @@ Namespace Global.Janus.Windows.GridEX
         Private Sub BuildColumns()
             _layoutDirty = False
             If _initializing OrElse IsDisposed Then Return
+            EnsureFresh()
             _building = True
             Try
                 If _dgv.IsCurrentCellInEditMode Then _dgv.CancelEdit()
@@ -887,14 +898,24 @@ Namespace Global.Janus.Windows.GridEX
                         Dim dc As New DataGridViewColumn(MakeCell(c, True)) With {
                             .Tag = c, .HeaderText = c.Caption, .Visible = c.Visible, .Width = Math.Max(5, c.Width),
                             .ReadOnly = Not ColumnEditable(c), .SortMode = DataGridViewColumnSortMode.Programmatic}
-                        If _columnAutoResize Then dc.AutoSizeMode = DataGridViewAutoSizeColumnMode.Fill : dc.FillWeight = Math.Max(1, c.Width)
+                        If _columnAutoResize Then dc.AutoSizeMode = DataGridViewAutoSizeColumnMode.Fill : dc.FillWeight = Math.Max(1, c.Width) : dc.MinimumWidth = 60
                         If Not String.IsNullOrEmpty(c.FormatString) Then dc.DefaultCellStyle.Format = c.FormatString
                         If c.WordWrap Then dc.DefaultCellStyle.WrapMode = DataGridViewTriState.True
                         If c.HeaderToolTip IsNot Nothing Then dc.ToolTipText = c.HeaderToolTip
                         c.CellStyle.ApplyTo(dc.DefaultCellStyle, Font)
                         _dgv.Columns.Add(dc)
-                        Dim fc As New DataGridViewTextBoxColumn With {.Tag = c, .Visible = c.Visible, .Width = dc.Width, .SortMode = DataGridViewColumnSortMode.NotSortable}
-                        If _columnAutoResize Then fc.AutoSizeMode = DataGridViewAutoSizeColumnMode.Fill : fc.FillWeight = dc.FillWeight
+                        Dim fcell As DataGridViewCell = New DataGridViewTextBoxCell()
+                        Dim fvl = c.EffectiveValueList
+                        If fvl IsNot Nothing AndAlso fvl.Count > 0 AndAlso (c.FilterEditType = FilterEditType.Combo OrElse c.FilterEditType = FilterEditType.DropDownList) Then
+                            Dim fcb As New DataGridViewComboBoxCell With {.FlatStyle = FlatStyle.Flat}
+                            fcb.Items.Add("")
+                            For Each it In fvl
+                                If Not fcb.Items.Contains(it.Text) Then fcb.Items.Add(it.Text)
+                            Next
+                            fcell = fcb
+                        End If
+                        Dim fc As New DataGridViewColumn(fcell) With {.Tag = c, .Visible = c.Visible, .Width = dc.Width, .SortMode = DataGridViewColumnSortMode.NotSortable}
+                        If _columnAutoResize Then fc.AutoSizeMode = DataGridViewAutoSizeColumnMode.Fill : fc.FillWeight = dc.FillWeight : fc.MinimumWidth = 60
                         _filterDgv.Columns.Add(fc)
                     Next
                     _filterDgv.RowHeadersVisible = _dgv.RowHeadersVisible
@@ -1072,6 +1093,9 @@ Namespace Global.Janus.Windows.GridEX
 
         ''' <summary>A value entered by the user: UpdatingCell (may change or cancel), write, CellUpdated, CellEdited.</summary>
         Private Sub UserUpdate(item As Object, col As GridEXColumn, newValue As Object)
+            If IsDBNullOrNothing(newValue) OrElse (TypeOf newValue Is String AndAlso CStr(newValue) = "" AndAlso col.DataTypeCode <> TypeCode.String) Then
+                newValue = If(TypeOf item Is DataRowView, CObj(DBNull.Value), Nothing)
+            End If
             Dim initial = ReadCell(item, col, False)
             If Object.Equals(initial, newValue) OrElse (IsDBNullOrNothing(initial) AndAlso IsDBNullOrNothing(newValue)) Then Return
             Dim args As New UpdatingCellEventArgs(col, initial, newValue)
@@ -1294,7 +1318,7 @@ Namespace Global.Janus.Windows.GridEX
         Private Sub Dgv_SelectionChanged(sender As Object, e As EventArgs)
             If _building OrElse _view = View.CardView Then Return
             Dim p = If(_dgv.CurrentCell Is Nothing, -1, _dgv.CurrentCell.RowIndex)
-            If p >= _items.Count AndAlso _newItem Is Nothing Then p = _items.Count
+            If p >= _items.Count AndAlso _newItem Is Nothing Then p = -1
             Dim old = _pos
             _pos = If(p > _items.Count, -1, p)
             If old <> _pos AndAlso old >= 0 Then

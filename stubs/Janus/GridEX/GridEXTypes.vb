@@ -122,10 +122,41 @@ Namespace Global.Janus.Windows.GridEX
         Public Property DataMember As String
         Public Property BoundMode As ColumnBoundMode = ColumnBoundMode.Bound
         Public Property DataTypeCode As TypeCode = TypeCode.Object
-        Public Property EditType As EditType = EditType.TextBox
-        Public Property FilterEditType As FilterEditType = FilterEditType.TextBox
-        Public Property FormatString As String
+        Private _editType As EditType = EditType.TextBox
+        Private _filterEditType As FilterEditType = FilterEditType.TextBox
+        Private _hasValueList As Boolean
+
+        Public Property EditType As EditType
+            Get
+                Return _editType
+            End Get
+            Set(value As EditType)
+                _editType = value
+                Changed()
+            End Set
+        End Property
+
+        Public Property FilterEditType As FilterEditType
+            Get
+                Return _filterEditType
+            End Get
+            Set(value As FilterEditType)
+                _filterEditType = value
+                Changed()
+            End Set
+        End Property
+
         Public Property HasValueList As Boolean
+            Get
+                Return _hasValueList
+            End Get
+            Set(value As Boolean)
+                _hasValueList = value
+                Changed()
+            End Set
+        End Property
+
+        Public Property FormatString As String
         Public Property ValueList As New GridEXValueListItemCollection
         Public Property EditValueList As GridEXValueListItemCollection
         Public Property DropDown As GridEXDropDown
@@ -333,7 +364,7 @@ Namespace Global.Janus.Windows.GridEX
             End Get
             Set(value As GridEXFilterCondition)
                 _filter = value
-                If Grid IsNot Nothing Then Grid.Refetch()
+                If Grid IsNot Nothing Then Grid.RequestRefetch()
             End Set
         End Property
     End Class
@@ -377,13 +408,13 @@ Namespace Global.Janus.Windows.GridEX
         Public Overloads Function Add(column As GridEXColumn, Optional order As SortOrder = SortOrder.Ascending) As GridEXSortKey
             Dim k As New GridEXSortKey With {.Owner = Me, .Column = column, .SortOrder = order}
             MyBase.Add(k)
-            If _table.Grid IsNot Nothing Then _table.Grid.Refetch()
+            If _table.Grid IsNot Nothing Then _table.Grid.RequestRefetch()
             Return k
         End Function
 
         Public Overloads Sub Clear()
             MyBase.Clear()
-            If _table.Grid IsNot Nothing Then _table.Grid.Refetch()
+            If _table.Grid IsNot Nothing Then _table.Grid.RequestRefetch()
         End Sub
     End Class
 
@@ -432,7 +463,7 @@ Namespace Global.Janus.Windows.GridEX
         Public Overloads Function Add(group As GridEXGroup) As GridEXGroup
             group.Owner = Me
             MyBase.Add(group)
-            If _table.Grid IsNot Nothing Then _table.Grid.Refetch()
+            If _table.Grid IsNot Nothing Then _table.Grid.RequestRefetch()
             Return group
         End Function
 
@@ -446,7 +477,7 @@ Namespace Global.Janus.Windows.GridEX
 
         Public Overloads Sub Clear()
             MyBase.Clear()
-            If _table.Grid IsNot Nothing Then _table.Grid.Refetch()
+            If _table.Grid IsNot Nothing Then _table.Grid.RequestRefetch()
         End Sub
     End Class
 

@@ -26,15 +26,23 @@ Namespace Global.Janus.Windows.Schedule
         Inherits MonthCalendar
         Implements ISupportInitialize
 
-        ''' <summary>Raised when the selected day changes.</summary>
+        ''' <summary>Raised when the user selects another day (not when CurrentDate is set).</summary>
         Public Event SelectionChanged As EventHandler
         ''' <summary>Raised when the range of days shown changes (another month is shown).</summary>
         Public Event DatesChanged As EventHandler
 
         Private m_lastRange As DateRange
+        Private m_settingDate As Boolean
 
         Public Sub New()
             MaxSelectionCount = 1
+            Font = New Font(Font.FontFamily, 8)
+        End Sub
+
+        ''' <summary>Keeps an 8 pt font: with larger (or fractional) sizes Mono's MonthCalendar draws no day numbers.</summary>
+        Protected Overrides Sub OnFontChanged(e As EventArgs)
+            If Font.Size <> 8 Then Font = New Font(Font.FontFamily, 8, Font.Style) : Return
+            MyBase.OnFontChanged(e)
         End Sub
 
         Public Property CurrentDate As Date
@@ -42,7 +50,13 @@ Namespace Global.Janus.Windows.Schedule
                 Return SelectionStart.Date
             End Get
             Set(value As Date)
-                If value.Date <> SelectionStart.Date Then SetDate(value.Date)
+                If value.Date = SelectionStart.Date Then Return
+                m_settingDate = True
+                Try
+                    SetDate(value.Date)
+                Finally
+                    m_settingDate = False
+                End Try
             End Set
         End Property
 
@@ -68,7 +82,7 @@ Namespace Global.Janus.Windows.Schedule
                 m_lastRange = r
                 RaiseEvent DatesChanged(Me, EventArgs.Empty)
             End If
-            RaiseEvent SelectionChanged(Me, EventArgs.Empty)
+            If Not m_settingDate Then RaiseEvent SelectionChanged(Me, EventArgs.Empty)
         End Sub
 
     End Class

@@ -349,7 +349,7 @@ Namespace Global.Janus.Windows.TimeLine
 
         ''' <summary>Start of the tier cell that holds t (cells counted from midnight).</summary>
         Private Shared Function CellStart(t As Date, span As TimeSpan) As Date
-            Return t.Date.AddTicks((t - t.Date).Ticks \ span.Ticks * span.Ticks)
+            Return t.Date.AddTicks(((t - t.Date).Ticks \ span.Ticks) * span.Ticks)
         End Function
 
         Private Sub HScroll_Scroll(sender As Object, e As ScrollEventArgs)
@@ -490,6 +490,7 @@ Namespace Global.Janus.Windows.TimeLine
 
         Protected Overrides Sub OnMouseDown(e As MouseEventArgs)
             Focus()
+            m_hoverItem = Nothing
             If e.Button = MouseButtons.Left Then
                 If e.Y < TierHeight AndAlso TimeArea.Contains(e.Location) Then
                     ShowDropDownCalendar()
@@ -503,7 +504,7 @@ Namespace Global.Janus.Windows.TimeLine
                         Dim r As Rectangle = m_itemRects(item)
                         m_pressItem = item : m_pressPoint = e.Location : m_dragging = False
                         m_resizing = e.X >= r.Right - 5
-                        m_pressOffset = TimeAt(e.X) - item.StartTime
+                        m_pressOffset = TimeSpan.FromMinutes(Math.Floor((TimeAt(e.X) - item.StartTime).TotalMinutes))
                     Else
                         Dim heading As TimeLineGroupRow = GroupHeadingAt(e.Location)
                         If heading IsNot Nothing AndAlso HitTest(e.Location) = TimeLineArea.GroupRow Then
@@ -753,8 +754,9 @@ Namespace Global.Janus.Windows.TimeLine
             If ItemLayoutMode = Global.Janus.Windows.TimeLine.ItemLayoutMode.TwoColumns Then
                 text &= vbCrLf & item.StartTime.ToShortTimeString() & " - " & item.EndTime.ToShortTimeString()
             End If
+            ' text is drawn opaque whatever the colour's alpha (as GDI text drawing does)
             Using f As New Font(Font, If(bold, FontStyle.Bold, FontStyle.Regular))
-                TextRenderer.DrawText(g, text, f, New Rectangle(r.Left + 7, r.Top, Math.Max(0, r.Width - 8), r.Height), fore, TextFormatFlags.Left Or TextFormatFlags.VerticalCenter Or TextFormatFlags.EndEllipsis)
+                TextRenderer.DrawText(g, text, f, New Rectangle(r.Left + 7, r.Top, Math.Max(0, r.Width - 8), r.Height), Color.FromArgb(255, fore), TextFormatFlags.Left Or TextFormatFlags.VerticalCenter Or TextFormatFlags.EndEllipsis)
             End Using
         End Sub
 
