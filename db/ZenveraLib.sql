@@ -322,15 +322,16 @@ INSERT INTO zenveraFieldSource (fsrDisplayName, fsrTableName, fsrFieldName, fsrF
 INSERT INTO zenveraFieldLabels (flbFieldID, flbFieldLabel, flbFieldTip, flbFieldReadOnly, flbLayRID)
 SELECT fsrFieldID, NULL, '', 0, 1 FROM zenveraFieldSource ORDER BY fsrFieldID;
 
--- Grid layouts (DoGridOptions loads grdGridName = grid name, grdFormName = '', grdLayRID = 1): every
+-- Grid layouts for the grids of DispatchGateEnums.GridName (DoGridOptions loads grdGridName = grid
+-- name, grdFormName = '', grdLayRID = 1; the grid reports use gexReport1-3): every
 -- field of the grid's table is listed (and offered in the field chooser); the columns named in
 -- seedVisible are shown, in that order and width, the rest are hidden.
 CREATE TEMP TABLE seedGrid (kind TEXT, gridName TEXT, tableName TEXT);
 INSERT INTO seedGrid VALUES
     ('board', 'gexToDispatch', 'Jobs'), ('board', 'gexDispatched', 'Jobs'), ('board', 'gexSearch', 'Jobs'),
     ('board', 'gexClosed', 'Jobs'), ('board', 'gexArchived', 'Jobs'), ('board', 'gexRecurring', 'Jobs'),
-    ('board', 'gexColumnPosition', 'Jobs'), ('board', 'gexReport1', 'Jobs'), ('board', 'gexReport2', 'Jobs'),
-    ('board', 'gexReport3', 'Jobs'), ('card', 'gexJobRecord', 'Jobs'), ('clients', 'gexClients', 'Clients');
+    ('board', 'gexReport1', 'Jobs'), ('board', 'gexReport2', 'Jobs'), ('board', 'gexReport3', 'Jobs'),
+    ('card', 'gexJobRecord', 'Jobs'), ('clients', 'gexClients', 'Clients');
 CREATE TEMP TABLE seedVisible (kind TEXT, fieldName TEXT, pos INTEGER, width INTEGER);
 INSERT INTO seedVisible VALUES
     ('board', 'jobJobNumber', 0, 70), ('board', 'jobSusRID', 1, 100), ('board', 'jobDTRequired', 2, 120),

@@ -230,7 +230,7 @@ UPDATE_DATA:
         If e.Control Then
             ' KeyPreview is on, so the form sees these Ctrl key codes before the grid does. The
             ' first one hides every column and the second one shows every column.
-            Select Case e.KeyValue
+            Select Case CInt(e.KeyCode)
                 Case 120
                     'hide all columns
                     For Each row As Janus.Windows.GridEX.GridEXRow In gexColumnVisibility.GetRows

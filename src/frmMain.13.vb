@@ -250,14 +250,19 @@ Partial Public Class frmMain
                     If isNewRecord OrElse SharedUserSettings.EditJobRefresh Then
                         RefreshMainGrids(Not splDispatching.Panel1Collapsed, Not splDispatching.Panel2Collapsed)
                     End If
-                Case gexClosed.Name
-                    If initialClosedDataLoaded AndAlso (isNewRecord OrElse SharedUserSettings.EditJobRefresh) Then LoadClosedData()
-                Case gexSearch.Name
-                    If Not String.IsNullOrEmpty(currentSearchWhere) AndAlso (isNewRecord OrElse SharedUserSettings.EditJobRefresh) Then
-                        taSearch.FillByWhere(dtSearch, currentSearchWhere, System.Reflection.MethodBase.GetCurrentMethod().Name.ToString)
+                Case gexClosed.Name, gexSearch.Name, gexArchived.Name
+                    If isNewRecord Then
+                        ' A job copied from these grids is a new job, which shows on the dispatch
+                        ' grids.
+                        RefreshMainGrids(Not splDispatching.Panel1Collapsed, Not splDispatching.Panel2Collapsed)
+                    ElseIf gridName.Equals(gexArchived.Name) Then
+                        If initialArchivedDataLoaded Then LoadArchivedData()
+                    ElseIf SharedUserSettings.EditJobRefresh Then
+                        If gridName.Equals(gexClosed.Name) AndAlso initialClosedDataLoaded Then LoadClosedData()
+                        If gridName.Equals(gexSearch.Name) AndAlso Not String.IsNullOrEmpty(currentSearchWhere) Then
+                            taSearch.FillByWhere(dtSearch, currentSearchWhere, System.Reflection.MethodBase.GetCurrentMethod().Name.ToString)
+                        End If
                     End If
-                Case gexArchived.Name
-                    If initialArchivedDataLoaded Then LoadArchivedData()
                 Case gexRecurring.Name
                     If initialRecurringDataLoaded Then LoadRecurringData(True)
                 Case gexClients.Name

@@ -51,11 +51,11 @@ Partial Public Class frmMain
 
     Private Sub frmMain_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
 
-        ' These shortcuts work only with Ctrl held. KeyValue 121, 122 and 123 are the key codes of
+        ' These shortcuts work only with Ctrl held. 121, 122 and 123 are the key codes of
         ' F10, F11 and F12.
         If e.Control Then
 
-            Select Case e.KeyValue
+            Select Case CInt(e.KeyCode)
 
                 Case 121
 

@@ -264,7 +264,7 @@ Public Class frmMessages
         End Try
     End Sub
 
-    Private Sub chk_CheckStateChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkBroadcastGroup.CheckStateChanged, chkVehicles.CheckStateChanged
+    Private Sub chk_CheckStateChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkBroadcastGroup.CheckedChanged, chkVehicles.CheckedChanged
         Try
             Dim chk As CheckBox = TryCast(sender, CheckBox)
             If chk IsNot Nothing Then

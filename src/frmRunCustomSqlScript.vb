@@ -76,7 +76,7 @@ Public Class frmRunCustomSqlScript
                         Try
                             ' Hide the decrypted SQL user id and password before the connection
                             ' string reaches the log.
-                            LogMessage("Running custom sql script on database [{1}] ({0})", System.Reflection.MethodBase.GetCurrentMethod.Name.ToString, sqlForDb.Replace(SharedUserSettings.SqlUserIDDecrypted, "*********").Replace(SharedUserSettings.SqlPasswordDecrypted, "*********"))
+                            LogMessage("Running custom sql script on database [{1}] ({0})", System.Reflection.MethodBase.GetCurrentMethod.Name.ToString, Strings.Replace(Strings.Replace(sqlForDb, SharedUserSettings.SqlUserIDDecrypted, "*********"), SharedUserSettings.SqlPasswordDecrypted, "*********"))
                             LogMessage("Running custom sql script [{1}] ({0})", System.Reflection.MethodBase.GetCurrentMethod.Name.ToString, customSql.SQLText)
 
                             conn.Open()

@@ -63,7 +63,8 @@ Public Class DispatcherSettings
   ''' </summary>
   Public Sub New()
     m_IsPrivateCtor = True
-    m_DatabaseFolder = My.Settings.DefaultDataFolder
+    ' A relative default is taken from the folder the program starts in (a folder dialog needs it whole).
+    m_DatabaseFolder = Path.GetFullPath(My.Settings.DefaultDataFolder)
     m_LogsFolder = Path.Combine(My.Settings.ProgramDataFolder, "Logs")
     m_LogFileDebugMsgs = True
     m_LogFileMaxSize = 100

@@ -586,9 +586,8 @@ RetryCommand:
 
         Try
 
-            ' Items at index 0 are skipped unless ignoreIndex is True, which ItemRead always
-            ' passes.
-            If ignoreIndex = True Or item.Index > 0 Then
+            ' Item indexes start at 0, so the first item is included too.
+            If ignoreIndex = True Or item.Index >= 0 Then
 
                 Dim dr As DispatcherDS.JobsStatusLinkedRow = TryCast(item.DataRow.row, DispatcherDS.JobsStatusLinkedRow)
 
@@ -772,7 +771,7 @@ RetryCommand:
 
         If allItemsChanging = False Then
 
-            If e.Item.Index > 0 Then
+            If e.Item.Index >= 0 Then
 
                 Try
                     e.Item.StartTime = CDate(e.Item.StartTime.Date & " " & e.Item.StartTime.Hour & ":" & e.Item.StartTime.Minute & ":00")

@@ -11,9 +11,14 @@ Friend Module Dialogs
 
     ''' <summary>Runs the action on the first shown form of type T (once).</summary>
     Friend Sub Answer(Of T As Form)(action As Action(Of T))
+        Answer(Function(x) TypeOf x Is T, Sub(x) action(CType(x, T)))
+    End Sub
+
+    ''' <summary>Runs the action on the first shown form that matches (once), e.g. a framework dialog by its type name.</summary>
+    Friend Sub Answer(match As Func(Of Form, Boolean), action As Action(Of Form))
         Dim tmr As New Timer With {.Interval = 50}
         AddHandler tmr.Tick, Sub()
-                                 Dim f = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(x) x.Visible)
+                                 Dim f = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Visible AndAlso match(x))
                                  If f Is Nothing Then Return
                                  tmr.Stop()
                                  tmr.Dispose()

@@ -1,7 +1,8 @@
 ' Stand-in for Janus.Windows.UI.Dock (Janus docking panels): UIPanelManager lays the panels the designer
 ' registers (AddDockPanelInfo) out on its container with plain WinForms docking; UIPanel / UIPanelGroup are
 ' Panels with a caption strip, a group stacks its panels top to bottom. Closed hides a panel.
-' Floating and drag-docking are not offered: panels always stay docked.
+' Floating, drag-docking and auto-hide tabs are not offered: panels always stay docked (AutoHide is kept
+' as a setting only).
 Imports System.ComponentModel
 
 Namespace Global.Janus.Windows.UI.Dock

@@ -51,6 +51,7 @@ Namespace Global.Janus.Windows.GridEX
         Private _inLoadingRow As Boolean
         Private _inRecordUpdated As Boolean
         Private _suppressList As Boolean
+        Private _inPush As Boolean
         Private _refetchQueued As Boolean
         Private _cardCols As New List(Of GridEXColumn)
         Private ReadOnly _extra As New Dictionary(Of Object, Dictionary(Of String, Object))
@@ -69,6 +70,7 @@ Namespace Global.Janus.Windows.GridEX
         Private _columnAutoResize As Boolean
         Private _allowColumnDrag As Boolean = True
         Private _movedColumn As GridEXColumn
+        Private _cm As CurrencyManager
 
         Public Sub New()
             RootTable = New GridEXTable(Me)
@@ -110,6 +112,13 @@ Namespace Global.Janus.Windows.GridEX
             AddHandler _dgv.RowValidated, AddressOf Dgv_RowValidated
             AddHandler _dgv.CancelRowEdit, Sub(s, e) If _newItem IsNot Nothing Then BeginInvokeSafe(AddressOf CancelNew)
             AddHandler _dgv.KeyDown, AddressOf Dgv_KeyDown
+            AddHandler _dgv.CellEnter, Sub(s, e)
+                                           If _view = View.CardView AndAlso e.ColumnIndex = 0 AndAlso Not _building Then
+                                               BeginInvokeSafe(Sub()
+                                                                   If e.RowIndex < _dgv.RowCount AndAlso _dgv.ColumnCount > 1 Then _dgv.CurrentCell = _dgv.Rows(e.RowIndex).Cells(1)
+                                                               End Sub)
+                                           End If
+                                       End Sub
             AddHandler _dgv.CurrentCellDirtyStateChanged, Sub(s, e) If _dgv.IsCurrentCellDirty AndAlso TypeOf _dgv.CurrentCell Is DataGridViewCheckBoxCell Then _dgv.CommitEdit(DataGridViewDataErrorContexts.Commit)
             AddHandler _dgv.ColumnHeaderMouseClick, AddressOf Dgv_ColumnHeaderMouseClick
             AddHandler _dgv.ColumnDisplayIndexChanged, AddressOf Dgv_ColumnDisplayIndexChanged
@@ -377,7 +386,7 @@ Namespace Global.Janus.Windows.GridEX
         Public Sub EndInit() Implements ISupportInitialize.EndInit
             _initializing = False
             LayoutChanged()
-            If _dirty Then Refetch()
+            If _dataSource IsNot Nothing Then Bind() Else If _dirty Then Refetch()
         End Sub
 
         Public Function GetRow() As GridEXRow
@@ -438,8 +447,11 @@ Namespace Global.Janus.Windows.GridEX
                 Invoke(New Action(AddressOf Refetch))
                 Return
             End If
+            If _initializing OrElse _inPush Then
+                RequestRefetch()
+                Return
+            End If
             _dirty = False
-            If _initializing Then _dirty = True : Return
             Dim current As Object = If(_pos >= 0 AndAlso _pos < _items.Count, _items(_pos), Nothing)
             Dim items As New List(Of Object)
             If _list IsNot Nothing Then
@@ -468,6 +480,15 @@ Namespace Global.Janus.Windows.GridEX
                 items = idx.Select(Function(kv) kv.Key).ToList()
             End If
             _items = items
+            ' Styles and the values LoadingRow gives bound cells are made again as the rows load.
+            _rowStyles.Clear() : _cellStyles.Clear() : _cellImages.Clear()
+            If _props IsNot Nothing Then
+                For Each d In _extra.Values
+                    For Each k In d.Keys.Where(Function(n) _props.Find(n, True) IsNot Nothing).ToList()
+                        d.Remove(k)
+                    Next
+                Next
+            End If
             _inLoadingRow = True
             Try
                 For i As Integer = 0 To _items.Count - 1
@@ -623,7 +644,12 @@ Namespace Global.Janus.Windows.GridEX
                 ElseIf Not t.IsInstanceOfType(value) AndAlso t IsNot GetType(Object) Then
                     value = If(t.IsEnum, [Enum].ToObject(t, value), Convert.ChangeType(value, t))
                 End If
-                p.SetValue(item, value)
+                Dim drv = TryCast(item, DataRowView)
+                If drv IsNot Nothing AndAlso Not drv.IsNew AndAlso drv.Row.Table.Columns.Contains(p.Name) Then
+                    drv.Row(p.Name) = value   ' straight into the row (Mono's DataRowView setter would leave it in a pending edit)
+                Else
+                    p.SetValue(item, value)
+                End If
             End If
             If Not _inLoadingRow Then _dgv.Invalidate()
         End Sub
@@ -750,6 +776,36 @@ Namespace Global.Janus.Windows.GridEX
             End If
             AddDataColumns()
             Refetch()
+            HookCurrency()
+        End Sub
+
+        ''' <summary>Follows the form's CurrencyManager for the data source, so grids bound to the same data share the current record.</summary>
+        Private Sub HookCurrency()
+            If _cm IsNot Nothing Then RemoveHandler _cm.PositionChanged, AddressOf Cm_PositionChanged
+            _cm = Nothing
+            If _dataSource Is Nothing OrElse BindingContext Is Nothing Then Return
+            Try
+                _cm = TryCast(BindingContext(_dataSource, _dataMember), CurrencyManager)
+            Catch
+            End Try
+            If _cm IsNot Nothing Then AddHandler _cm.PositionChanged, AddressOf Cm_PositionChanged
+        End Sub
+
+        Private Sub Cm_PositionChanged(sender As Object, e As EventArgs)
+            If _cm.Position < 0 OrElse _cm.Position >= _cm.Count Then Return
+            Dim idx = _items.IndexOf(_cm.List(_cm.Position))
+            If idx >= 0 AndAlso idx <> _pos Then MoveTo(idx)
+        End Sub
+
+        Private Sub SyncCurrency()
+            If _cm Is Nothing OrElse _pos < 0 OrElse _pos >= _items.Count Then Return
+            Dim idx = _cm.List.IndexOf(_items(_pos))
+            If idx >= 0 AndAlso _cm.Position <> idx Then _cm.Position = idx
+        End Sub
+
+        Protected Overrides Sub OnBindingContextChanged(e As EventArgs)
+            MyBase.OnBindingContextChanged(e)
+            HookCurrency()
         End Sub
 
         Private Sub AddDataColumns()
@@ -778,13 +834,18 @@ Namespace Global.Janus.Windows.GridEX
                 Return
             End If
             If e.ListChangedType = ListChangedType.ItemAdded AndAlso _newItem IsNot Nothing Then Return
+            If e.ListChangedType = ListChangedType.Reset OrElse e.ListChangedType = ListChangedType.PropertyDescriptorChanged OrElse e.ListChangedType = ListChangedType.PropertyDescriptorAdded Then
+                _props = ItemProperties(_list)
+                _propCache.Clear()
+                AddDataColumns()
+            End If
             RequestRefetch()
         End Sub
 
         ''' <summary>Marks the rows stale: they are reloaded once, when next read or shown.</summary>
         Friend Sub RequestRefetch()
             _dirty = True
-            If IsHandleCreated AndAlso Not _refetchQueued Then
+            If IsHandleCreated AndAlso Not _refetchQueued AndAlso Not _initializing Then
                 _refetchQueued = True
                 BeginInvokeSafe(Sub()
                                     _refetchQueued = False
@@ -834,7 +895,7 @@ Namespace Global.Janus.Windows.GridEX
 
         Protected Overrides Sub OnHandleCreated(e As EventArgs)
             MyBase.OnHandleCreated(e)
-            If _layoutDirty Then BeginInvokeSafe(AddressOf BuildColumns)
+            If _layoutDirty AndAlso Not _initializing Then BuildColumns()
         End Sub
 
         Private Function ColumnEditable(col As GridEXColumn) As Boolean
@@ -902,7 +963,7 @@ Namespace Global.Janus.Windows.GridEX
                         If Not String.IsNullOrEmpty(c.FormatString) Then dc.DefaultCellStyle.Format = c.FormatString
                         If c.WordWrap Then dc.DefaultCellStyle.WrapMode = DataGridViewTriState.True
                         If c.HeaderToolTip IsNot Nothing Then dc.ToolTipText = c.HeaderToolTip
-                        c.CellStyle.ApplyTo(dc.DefaultCellStyle, Font)
+                        c.HeaderStyle.ApplyTo(dc.HeaderCell.Style, Font)
                         _dgv.Columns.Add(dc)
                         Dim fcell As DataGridViewCell = New DataGridViewTextBoxCell()
                         Dim fvl = c.EffectiveValueList
@@ -920,8 +981,9 @@ Namespace Global.Janus.Windows.GridEX
                     Next
                     _filterDgv.RowHeadersVisible = _dgv.RowHeadersVisible
                     _filterDgv.RowHeadersWidth = _dgv.RowHeadersWidth
-                    _filterDgv.Visible = _filterMode <> FilterMode.None AndAlso _filterDgv.Columns.Count > 0
-                    If _filterDgv.Visible Then
+                    Dim showFilter As Boolean = _filterMode <> FilterMode.None AndAlso _filterDgv.Columns.Count > 0
+                    _filterDgv.Visible = showFilter
+                    If showFilter Then
                         _filterDgv.RowCount = 1
                         _filterDgv.Height = _filterDgv.Rows(0).Height + 2
                     End If
@@ -956,6 +1018,7 @@ Namespace Global.Janus.Windows.GridEX
                         r.Cells(1).ReadOnly = Not (canEdit AndAlso ColumnEditable(_cardCols(i)))
                         If Not String.IsNullOrEmpty(_cardCols(i).FormatString) Then r.Cells(1).Style.Format = _cardCols(i).FormatString
                     Next
+                    If _cardCols.Count > 0 AndAlso (_dgv.CurrentCell Is Nothing OrElse _dgv.CurrentCell.ColumnIndex = 0) Then _dgv.CurrentCell = _dgv.Rows(If(_dgv.CurrentCell Is Nothing, 0, _dgv.CurrentCell.RowIndex)).Cells(1)
                 Else
                     Dim n As Integer = _items.Count + If(_newItem IsNot Nothing, 1, 0)
                     If _dgv.AllowUserToAddRows Then n += 1
@@ -970,15 +1033,12 @@ Namespace Global.Janus.Windows.GridEX
         End Sub
 
         Private Sub MoveTo(position As Integer, Optional quiet As Boolean = False)
+            ' Moving off a changed record commits it first (RecordUpdated / RecordAdded see it as the current row).
+            If Not quiet AndAlso position <> _pos AndAlso _pos >= 0 AndAlso (_rowDirty OrElse _newItem IsNot Nothing) Then FlushRow()
             Dim old = _pos
             _pos = position
             If _pos >= 0 AndAlso _pos < _items.Count Then
-                Try
-                    Dim cm = BindingContext(_dataSource, _dataMember)
-                    Dim idx = _list.IndexOf(_items(_pos))
-                    If idx >= 0 AndAlso cm.Position <> idx Then cm.Position = idx
-                Catch
-                End Try
+                SyncCurrency()
             End If
             If _view = View.TableView AndAlso Not _layoutDirty AndAlso _dgv.Columns.Count > 0 Then
                 _building = True
@@ -1021,6 +1081,12 @@ Namespace Global.Janus.Windows.GridEX
             Return TryCast(_dgv.Columns(columnIndex).Tag, GridEXColumn)
         End Function
 
+        ''' <summary>The cell kind at a position (the column's template in table view, so rows stay shared).</summary>
+        Private Function CellAt(rowIndex As Integer, columnIndex As Integer) As DataGridViewCell
+            If _view = View.CardView Then Return _dgv.Rows(rowIndex).Cells(columnIndex)
+            Return _dgv.Columns(columnIndex).CellTemplate
+        End Function
+
         Private Sub Dgv_CellValueNeeded(sender As Object, e As DataGridViewCellValueEventArgs)
             If _view = View.CardView AndAlso e.ColumnIndex = 0 Then
                 If e.RowIndex < _cardCols.Count Then e.Value = _cardCols(e.RowIndex).Caption
@@ -1029,7 +1095,7 @@ Namespace Global.Janus.Windows.GridEX
             Dim col = ColumnAt(e.RowIndex, e.ColumnIndex)
             Dim item = ItemAt(e.RowIndex)
             If col Is Nothing OrElse item Is Nothing Then Return
-            Dim cell = _dgv.Rows(e.RowIndex).Cells(e.ColumnIndex)
+            Dim cell = CellAt(e.RowIndex, e.ColumnIndex)
             Dim v = ReadCell(item, col, TypeOf cell Is DataGridViewComboBoxCell)
             If TypeOf cell Is DataGridViewCheckBoxCell AndAlso Not TypeOf v Is Boolean Then v = False
             e.Value = v
@@ -1048,14 +1114,14 @@ Namespace Global.Janus.Windows.GridEX
                     _inLoadingRow = False
                 End Try
             End If
+            Dim col = ColumnAt(e.RowIndex, e.ColumnIndex)
+            If col IsNot Nothing Then col.CellStyle.ApplyTo(e.CellStyle, Font)
             Dim rs As GridEXFormatStyle = Nothing
             If _rowStyles.TryGetValue(RowKey(item), rs) AndAlso rs IsNot Nothing Then rs.ApplyTo(e.CellStyle, Font)
-            Dim col = ColumnAt(e.RowIndex, e.ColumnIndex)
             If col Is Nothing Then Return
-            If _view = View.CardView Then col.CellStyle.ApplyTo(e.CellStyle, Font)
             Dim cs = GetCellStyle(item, col)
             If cs IsNot Nothing Then cs.ApplyTo(e.CellStyle, Font)
-            If TypeOf _dgv.Rows(e.RowIndex).Cells(e.ColumnIndex) Is DataGridViewTextBoxCell Then
+            If TypeOf CellAt(e.RowIndex, e.ColumnIndex) Is DataGridViewTextBoxCell Then
                 Dim vl = col.EffectiveValueList
                 If vl IsNot Nothing AndAlso e.Value IsNot Nothing AndAlso Not TypeOf e.Value Is DBNull Then
                     e.Value = Convert.ToString(vl.TextOf(e.Value))
@@ -1083,12 +1149,17 @@ Namespace Global.Janus.Windows.GridEX
             Dim item = ItemAt(e.RowIndex)
             If col Is Nothing OrElse item Is Nothing Then Return
             Dim newValue = e.Value
-            If TypeOf _dgv.Rows(e.RowIndex).Cells(e.ColumnIndex) Is DataGridViewComboBoxCell AndAlso TypeOf newValue Is String Then
+            If TypeOf CellAt(e.RowIndex, e.ColumnIndex) Is DataGridViewComboBoxCell AndAlso TypeOf newValue Is String Then
                 Dim it = If(col.EditValueList, col.EffectiveValueList)?(CStr(newValue))
                 If it Is Nothing AndAlso col.EffectiveValueList IsNot Nothing Then it = col.EffectiveValueList(CStr(newValue))
                 If it IsNot Nothing Then newValue = it.Value
             End If
-            UserUpdate(item, col, newValue)
+            _inPush = True
+            Try
+                UserUpdate(item, col, newValue)
+            Finally
+                _inPush = False
+            End Try
         End Sub
 
         ''' <summary>A value entered by the user: UpdatingCell (may change or cancel), write, CellUpdated, CellEdited.</summary>
@@ -1329,12 +1400,7 @@ Namespace Global.Janus.Windows.GridEX
                 End If
             End If
             If _pos >= 0 AndAlso _pos < _items.Count Then
-                Try
-                    Dim cm = BindingContext(_dataSource, _dataMember)
-                    Dim idx = _list.IndexOf(_items(_pos))
-                    If idx >= 0 AndAlso cm.Position <> idx Then cm.Position = idx
-                Catch
-                End Try
+                SyncCurrency()
             End If
             RaiseEvent SelectionChanged(Me, EventArgs.Empty)
         End Sub
@@ -1343,7 +1409,7 @@ Namespace Global.Janus.Windows.GridEX
             If e.RowIndex < 0 Then Return
             Dim r = CurrentRow
             If _view = View.TableView Then r = GetRow(e.RowIndex)
-            If r IsNot Nothing Then RaiseEvent RowDoubleClick(Me, New RowActionEventArgs(r))
+            If r IsNot Nothing Then BeginInvokeSafe(Sub() RaiseEvent RowDoubleClick(Me, New RowActionEventArgs(r)))
         End Sub
 
         Private Function ButtonRect(col As GridEXColumn, cellBounds As Rectangle) As Rectangle
@@ -1379,7 +1445,7 @@ Namespace Global.Janus.Windows.GridEX
             Dim col = ColumnAt(e.RowIndex, e.ColumnIndex)
             Dim bounds = _dgv.GetCellDisplayRectangle(e.ColumnIndex, e.RowIndex, False)
             Dim br = ButtonRect(col, New Rectangle(0, 0, bounds.Width, bounds.Height))
-            If Not br.IsEmpty AndAlso br.Contains(e.Location) Then RaiseEvent ColumnButtonClick(Me, New ColumnActionEventArgs(col))
+            If Not br.IsEmpty AndAlso br.Contains(e.Location) Then BeginInvokeSafe(Sub() RaiseEvent ColumnButtonClick(Me, New ColumnActionEventArgs(col)))
         End Sub
 
         Private Sub Dgv_ColumnHeaderMouseClick(sender As Object, e As DataGridViewCellMouseEventArgs)

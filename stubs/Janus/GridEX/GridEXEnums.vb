@@ -18,35 +18,24 @@ Namespace Global.Janus.Windows.GridEX
     Public Enum AlphaMode
         [Default] = 0
         None
-        Transparent
         Translucent
-        Opaque
         UseAlpha
         [Overlay]
     End Enum
 
     Public Enum BackgroundGradientMode
-        Horizontal = 0
-        Vertical
+        Vertical = 0
         ForwardDiagonal
-        BackwardDiagonal
         UpwardDiagonal
-        DownwardDiagonal
         Central
     End Enum
 
     Public Enum BackgroundImageDrawMode
-        Tile = 0
-        Centered
-        Stretch
+        Centered = 0
     End Enum
 
     Public Enum BorderStyle
-        [Default] = 0
-        None
-        Flat
-        RaisedLight3D
-        Sunken3D
+        None = 0
     End Enum
 
     Public Enum ButtonStyle
@@ -66,16 +55,11 @@ Namespace Global.Janus.Windows.GridEX
     End Enum
 
     Public Enum CellButtonDisplayMode
-        Always = 0
-        MouseOver
-        CurrentCell
+        MouseOver = 0
     End Enum
 
     Public Enum ColumnAutoSizeMode
-        AllCells = 0
-        DisplayedCells
-        DisplayedCellsAndHeader
-        ColumnHeader
+        DisplayedCellsAndHeader = 0
     End Enum
 
     Public Enum ColumnBoundMode
@@ -91,36 +75,21 @@ Namespace Global.Janus.Windows.GridEX
     Public Enum ColumnType
         Text = 0
         CheckBox
-        Image
     End Enum
 
     Public Enum ConditionOperator
         Equal = 0
-        NotEqual
-        GreaterThan
-        LessThan
-        GreaterThanOrEqualTo
-        LessThanOrEqualTo
         Contains
         BeginsWith
-        EndsWith
     End Enum
 
     Public Enum FilterConditionOperator
         Equal = 0
-        NotEqual
-        GreaterThan
-        LessThan
-        GreaterThanOrEqualTo
-        LessThanOrEqualTo
         Contains
-        BeginsWith
-        EndsWith
     End Enum
 
     Public Enum CustomGroupType
-        ConditionalRows = 0
-        CompositeColumns
+        CompositeColumns = 0
     End Enum
 
     Public Enum EditMode
@@ -130,8 +99,7 @@ Namespace Global.Janus.Windows.GridEX
     End Enum
 
     Public Enum EditTarget
-        [Default] = 0
-        TextBox
+        TextBox = 0
     End Enum
 
     Public Enum EditType
@@ -159,9 +127,7 @@ Namespace Global.Janus.Windows.GridEX
     End Enum
 
     Public Enum EnterKeyBehavior
-        None = 0
-        NextCell
-        MoveToNextCell
+        MoveToNextCell = 0
         TabToNextColumn
         ControlEnterCurrentCell
     End Enum
@@ -175,12 +141,10 @@ Namespace Global.Janus.Windows.GridEX
 
     Public Enum FilterRowUpdateMode
         WhenValueChanges = 0
-        WhenRowLeaves
     End Enum
 
     Public Enum FitColumnsMode
-        NoFit = 0
-        SizingColumns
+        SizingColumns = 0
         SizingColumnHeaders
         Zooming
         FitPageWidth
@@ -191,14 +155,11 @@ Namespace Global.Janus.Windows.GridEX
         Cell
         ColumnHeader
         RowHeader
-        NewRow
-        FilterRow
     End Enum
 
     Public Enum GridLines
         None = 0
         Horizontal
-        Vertical
         Both
     End Enum
 
@@ -210,30 +171,24 @@ Namespace Global.Janus.Windows.GridEX
     Public Enum RowType
         Record = 0
         GroupHeader
-        GroupFooter
         ColumnHeader
         FilterRow
         NewRecord
-        TotalRow
     End Enum
 
     Public Enum SelectionMode
         SingleSelection = 0
         MultipleSelection
-        MultipleSelectionSameTable
     End Enum
 
     Public Enum SortOrder
-        None = 0
-        Ascending
-        Descending
+        Ascending = 1
+        Descending = 2
     End Enum
 
     Public Enum TextAlignment
         Empty = 0
         Near
-        Center
-        Far
     End Enum
 
     Public Enum UpdateMode
@@ -247,7 +202,6 @@ Namespace Global.Janus.Windows.GridEX
         TableView = 0
         Table = 0
         CardView = 1
-        SingleCard = 2
     End Enum
 
 End Namespace

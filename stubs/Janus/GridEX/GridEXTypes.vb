@@ -42,8 +42,15 @@ Namespace Global.Janus.Windows.GridEX
             If FontItalic = TriState.True Then st = st Or FontStyle.Italic
             If FontItalic = TriState.False Then st = st And Not FontStyle.Italic
             Dim size As Single = If(FontSize > 0, FontSize, f.Size)
-            If Font IsNot Nothing OrElse st <> f.Style OrElse size <> f.Size Then cs.Font = New Font(f.FontFamily, size, st)
+            If Font Is Nothing AndAlso st = f.Style AndAlso size = f.Size Then Return
+            Dim key As String = f.Name & "|" & size & "|" & CInt(st)
+            SyncLock _fonts
+                If Not _fonts.ContainsKey(key) Then _fonts(key) = New Font(f.FontFamily, size, st)
+                cs.Font = _fonts(key)
+            End SyncLock
         End Sub
+
+        Private Shared ReadOnly _fonts As New Dictionary(Of String, Font)
     End Class
 
     Public Class GridEXFormatStyleCollection
@@ -531,25 +538,10 @@ Namespace Global.Janus.Windows.GridEX
                     Return s.IndexOf(t, StringComparison.CurrentCultureIgnoreCase) >= 0
                 Case ConditionOperator.BeginsWith
                     Return s.StartsWith(t, StringComparison.CurrentCultureIgnoreCase)
-                Case ConditionOperator.EndsWith
-                    Return s.EndsWith(t, StringComparison.CurrentCultureIgnoreCase)
             End Select
-            Dim c As Integer
-            If TypeOf target Is Date AndAlso TypeOf value Is Date Then
-                c = CDate(value).Date.CompareTo(CDate(target).Date)
-            ElseIf IsNumeric(s) AndAlso IsNumeric(t) Then
-                c = CDec(s).CompareTo(CDec(t))
-            Else
-                c = String.Compare(s, t, StringComparison.CurrentCultureIgnoreCase)
-            End If
-            Select Case op
-                Case ConditionOperator.Equal : Return c = 0
-                Case ConditionOperator.NotEqual : Return c <> 0
-                Case ConditionOperator.GreaterThan : Return c > 0
-                Case ConditionOperator.LessThan : Return c < 0
-                Case ConditionOperator.GreaterThanOrEqualTo : Return c >= 0
-                Case Else : Return c <= 0
-            End Select
+            If TypeOf target Is Date AndAlso TypeOf value Is Date Then Return CDate(value).Date = CDate(target).Date
+            If IsNumeric(s) AndAlso IsNumeric(t) Then Return CDec(s) = CDec(t)
+            Return String.Equals(s, t, StringComparison.CurrentCultureIgnoreCase)
         End Function
     End Class
 
@@ -720,23 +712,48 @@ Namespace Global.Janus.Windows.GridEX
     ''' <summary>A drop-down list attached to a column; with ReplaceValues the cell shows DisplayMember for the stored ValueMember.</summary>
     Public Class GridEXDropDown
         Private _source As Object
+        Private _valueMember As String
+        Private _displayMember As String
+        Private _items As GridEXValueListItemCollection
         Public Property Key As String
-        Public Property ValueMember As String
-        Public Property DisplayMember As String
         Public Property GridLines As GridLines
         Public Property ColumnHeaders As InheritableBoolean
         Public Property ReplaceValues As Boolean
         Public ReadOnly Property Columns As New GridEXColumnCollection(New GridEXTable(Nothing))
 
+        Public Property ValueMember As String
+            Get
+                Return _valueMember
+            End Get
+            Set(value As String)
+                _valueMember = value
+                _items = Nothing
+            End Set
+        End Property
+
+        Public Property DisplayMember As String
+            Get
+                Return _displayMember
+            End Get
+            Set(value As String)
+                _displayMember = value
+                _items = Nothing
+            End Set
+        End Property
+
         Public Sub SetDataBinding(dataSource As Object, dataMember As String)
             _source = GridEX.ResolveList(dataSource, dataMember)
+            _items = Nothing
         End Sub
 
+        ''' <summary>Value-to-text pairs (ValueMember to DisplayMember) of the bound list, read once.</summary>
         Friend ReadOnly Property Items As GridEXValueListItemCollection
             Get
-                Dim vl As New GridEXValueListItemCollection
-                If TypeOf _source Is IEnumerable AndAlso ValueMember IsNot Nothing Then vl.PopulateValueList(_source, ValueMember, If(DisplayMember, ValueMember))
-                Return vl
+                If _items Is Nothing Then
+                    _items = New GridEXValueListItemCollection
+                    If TypeOf _source Is IEnumerable AndAlso _valueMember IsNot Nothing Then _items.PopulateValueList(_source, _valueMember, If(_displayMember, _valueMember))
+                End If
+                Return _items
             End Get
         End Property
     End Class

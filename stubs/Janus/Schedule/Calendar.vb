@@ -26,13 +26,14 @@ Namespace Global.Janus.Windows.Schedule
         Inherits MonthCalendar
         Implements ISupportInitialize
 
-        ''' <summary>Raised when the user selects another day (not when CurrentDate is set).</summary>
+        ''' <summary>Raised when another day is selected or CurrentDate is set to another value.</summary>
         Public Event SelectionChanged As EventHandler
         ''' <summary>Raised when the range of days shown changes (another month is shown).</summary>
         Public Event DatesChanged As EventHandler
 
         Private m_lastRange As DateRange
         Private m_settingDate As Boolean
+        Private m_current As Date = Date.MinValue
 
         Public Sub New()
             MaxSelectionCount = 1
@@ -45,18 +46,24 @@ Namespace Global.Janus.Windows.Schedule
             MyBase.OnFontChanged(e)
         End Sub
 
+        ''' <summary>The selected day; a value set here keeps its time of day while that day stays selected.
+        ''' Setting another value raises SelectionChanged.</summary>
         Public Property CurrentDate As Date
             Get
-                Return SelectionStart.Date
+                Return If(m_current.Date = SelectionStart.Date, m_current, SelectionStart.Date)
             End Get
             Set(value As Date)
-                If value.Date = SelectionStart.Date Then Return
-                m_settingDate = True
-                Try
-                    SetDate(value.Date)
-                Finally
-                    m_settingDate = False
-                End Try
+                If value = m_current AndAlso value.Date = SelectionStart.Date Then Return
+                m_current = value
+                If value.Date <> SelectionStart.Date Then
+                    m_settingDate = True
+                    Try
+                        SetDate(value.Date)
+                    Finally
+                        m_settingDate = False
+                    End Try
+                End If
+                RaiseEvent SelectionChanged(Me, EventArgs.Empty)
             End Set
         End Property
 
@@ -82,7 +89,10 @@ Namespace Global.Janus.Windows.Schedule
                 m_lastRange = r
                 RaiseEvent DatesChanged(Me, EventArgs.Empty)
             End If
-            If Not m_settingDate Then RaiseEvent SelectionChanged(Me, EventArgs.Empty)
+            If Not m_settingDate Then
+                m_current = SelectionStart.Date
+                RaiseEvent SelectionChanged(Me, EventArgs.Empty)
+            End If
         End Sub
 
     End Class

@@ -37,7 +37,6 @@ Namespace Global.Janus.Windows.TimeLine
         Private m_scrollY As Integer
         Private ReadOnly m_vScroll As New VScrollBar
         Private ReadOnly m_hScroll As New System.Windows.Forms.HScrollBar
-        Private m_lastH As Integer = 50
 
         ' layout of the last pass (content coordinates: y from the top of the rows, before scrolling)
         Private ReadOnly m_itemRects As New Dictionary(Of TimeLineItem, Rectangle)
@@ -64,7 +63,7 @@ Namespace Global.Janus.Windows.TimeLine
             BottomTier.Owner = Me : MiddleTier.Owner = Me
             m_vScroll.Dock = DockStyle.Right
             m_hScroll.Dock = DockStyle.Bottom
-            m_hScroll.Minimum = 0 : m_hScroll.Maximum = 109 : m_hScroll.LargeChange = 10 : m_hScroll.Value = m_lastH
+            m_hScroll.Minimum = 0 : m_hScroll.Maximum = 109 : m_hScroll.LargeChange = 10 : m_hScroll.Value = 50
             Controls.Add(m_vScroll)
             Controls.Add(m_hScroll)
             AddHandler m_vScroll.ValueChanged, Sub()
@@ -110,13 +109,7 @@ Namespace Global.Janus.Windows.TimeLine
             Set(value As Object)
                 If m_view IsNot Nothing Then RemoveHandler m_view.ListChanged, AddressOf View_ListChanged
                 m_dataSource = value
-                If TypeOf value Is DataTable Then
-                    m_view = CType(value, DataTable).DefaultView
-                ElseIf TypeOf value Is IListSource Then
-                    m_view = TryCast(CType(value, IListSource).GetList(), DataView)
-                Else
-                    m_view = TryCast(value, DataView)
-                End If
+                m_view = If(TypeOf value Is DataTable, CType(value, DataTable).DefaultView, TryCast(value, DataView))
                 If m_view IsNot Nothing Then AddHandler m_view.ListChanged, AddressOf View_ListChanged
                 m_items.Clear() : m_itemByRow.Clear() : SelectedItems.Clear()
                 RebuildItems(False)
@@ -352,21 +345,13 @@ Namespace Global.Janus.Windows.TimeLine
             Return t.Date.AddTicks(((t - t.Date).Ticks \ span.Ticks) * span.Ticks)
         End Function
 
+        ''' <summary>The horizontal bar moves FirstDate by cells (a page for a large step) and is put back in
+        ''' its middle after each step, so time can be scrolled without end either way.</summary>
         Private Sub HScroll_Scroll(sender As Object, e As ScrollEventArgs)
-            Dim cells As Integer
-            Select Case e.Type
-                Case ScrollEventType.SmallIncrement : cells = 1
-                Case ScrollEventType.SmallDecrement : cells = -1
-                Case ScrollEventType.LargeIncrement : cells = CInt(TimeArea.Width / CellWidth())
-                Case ScrollEventType.LargeDecrement : cells = -CInt(TimeArea.Width / CellWidth())
-                Case ScrollEventType.ThumbTrack, ScrollEventType.ThumbPosition : cells = e.NewValue - m_lastH
-            End Select
+            Dim cells As Integer = e.NewValue - e.OldValue
+            If e.Type = ScrollEventType.LargeIncrement OrElse e.Type = ScrollEventType.LargeDecrement Then cells = Math.Sign(cells) * Math.Max(1, CInt(TimeArea.Width / CellWidth()) - 1)
             If cells <> 0 Then FirstDate = CellStart(m_firstDate, BottomTier.Span).AddTicks(cells * BottomTier.Span.Ticks)
-            If e.Type = ScrollEventType.ThumbTrack Then
-                m_lastH = e.NewValue
-            Else
-                e.NewValue = 50 : m_lastH = 50
-            End If
+            If e.Type <> ScrollEventType.ThumbTrack AndAlso IsHandleCreated Then BeginInvoke(New MethodInvoker(Sub() m_hScroll.Value = 50))
         End Sub
 
         Protected Overrides Sub OnMouseWheel(e As MouseEventArgs)
@@ -591,7 +576,7 @@ Namespace Global.Janus.Windows.TimeLine
         End Sub
 
         Private Sub ShowDropDownCalendar()
-            Dim cal As New MonthCalendar With {.MaxSelectionCount = 1, .BoldedDates = DropDownCalendar.BoldedDates}
+            Dim cal As New MonthCalendar With {.MaxSelectionCount = 1, .BoldedDates = DropDownCalendar.BoldedDates, .Font = New Font(Font.FontFamily, 8)}
             cal.SetDate(m_firstDate.Date)
             Dim host As New ToolStripControlHost(cal) With {.Margin = Padding.Empty, .Padding = Padding.Empty}
             Dim dd As New ToolStripDropDown With {.Padding = Padding.Empty}
