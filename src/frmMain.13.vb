@@ -11,11 +11,6 @@ Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' The wording the dispatch prompts insert for a job that goes to a mobile device.
-    ''' </summary>
-    Private Const JobTypeText As String = "sent"
-
-    ''' <summary>
     ''' The tab pages in their designer order, taken before any is hidden, so a page brought back
     ''' takes its old place.
     ''' </summary>

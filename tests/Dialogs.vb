@@ -14,9 +14,21 @@ Friend Module Dialogs
         Answer(Function(x) TypeOf x Is T, Sub(x) action(CType(x, T)))
     End Sub
 
+    ''' <summary>The answers and watchers still waiting; a test's leftovers must not answer the next test's forms.</summary>
+    Private ReadOnly Waiting As New List(Of Timer)
+
+    ''' <summary>Stops every answer and watcher still waiting.</summary>
+    Friend Sub Reset()
+        For Each tmr In Waiting.ToList()
+            tmr.Dispose()
+        Next
+        Waiting.Clear()
+    End Sub
+
     ''' <summary>Runs the action on the first shown form that matches (once), e.g. a framework dialog by its type name.</summary>
     Friend Sub Answer(match As Func(Of Form, Boolean), action As Action(Of Form))
         Dim tmr As New Timer With {.Interval = 50}
+        Waiting.Add(tmr)
         AddHandler tmr.Tick, Sub()
                                  Dim f = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Visible AndAlso match(x))
                                  If f Is Nothing Then Return
@@ -31,6 +43,7 @@ Friend Module Dialogs
     Friend Function WatchMessageBoxes(Optional answer As DialogResult = DialogResult.OK) As IDisposable
         Messages.Clear()
         Dim tmr As New Timer With {.Interval = 50}
+        Waiting.Add(tmr)
         AddHandler tmr.Tick, Sub()
                                  For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
                                      If f.Visible AndAlso f.GetType().Name = "MessageBoxForm" AndAlso Not f.Tag Is "seen" Then
@@ -55,4 +68,48 @@ Friend Module Dialogs
     Friend Function Control(Of T As Windows.Forms.Control)(f As Windows.Forms.Control, name As String) As T
         Return CType(f.Controls.Find(name, True).Single(), T)
     End Function
+
+    ''' <summary>Types a value into a cell of the grid's current record as the user does (a text box, or the
+    ''' item of that text in a list cell), then leaves the record (the grid hosts a DataGridView).</summary>
+    Friend Sub TypeIn(grid As Janus.Windows.GridEX.GridEX, key As String, value As String)
+        Dim dgv = grid.Controls.OfType(Of DataGridView)().First()
+        If grid.View = Janus.Windows.GridEX.View.CardView Then
+            For i = 0 To dgv.RowCount - 1
+                dgv.CurrentCell = dgv.Rows(i).Cells(1)
+                If grid.CurrentColumn.Key = key Then Exit For
+            Next
+        Else
+            dgv.CurrentCell = dgv.Rows(grid.Row).Cells(dgv.Columns.Cast(Of DataGridViewColumn)().First(Function(c) CType(c.Tag, Janus.Windows.GridEX.GridEXColumn).Key = key).Index)
+        End If
+        dgv.BeginEdit(True)
+        If TypeOf dgv.EditingControl Is ComboBox Then
+            Dim list = CType(dgv.EditingControl, ComboBox)
+            list.SelectedIndex = list.FindStringExact(value)
+            dgv.NotifyCurrentCellDirty(True)
+        Else
+            dgv.EditingControl.Text = value
+        End If
+        dgv.EndEdit()
+        grid.UpdateData()
+    End Sub
+
+    ''' <summary>Raises a protected On... method of a control as the user's action does (a key, a double-click),
+    ''' then lets the messages it posted run.</summary>
+    Friend Sub Raise(c As Windows.Forms.Control, method As String, e As EventArgs)
+        c.GetType().GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic, Nothing, {e.GetType()}, Nothing).Invoke(c, {e})
+        Application.DoEvents()
+    End Sub
 End Module
+
+''' <summary>Before each test: nothing left over from the test before (answers still waiting, open forms).</summary>
+<AttributeUsage(AttributeTargets.Assembly)>
+Friend Class FreshStartAttribute
+    Inherits Xunit.Sdk.BeforeAfterTestAttribute
+
+    Public Overrides Sub Before(methodUnderTest As MethodInfo)
+        Dialogs.Reset()
+        For Each old In Application.OpenForms.Cast(Of Form)().ToList()
+            old.Dispose()
+        Next
+    End Sub
+End Class

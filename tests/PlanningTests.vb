@@ -5,15 +5,9 @@ Imports Lorrinix.dispatchGate.modDispatchGateDispatcher
 ' menu item or button that starts it, the dialog it opens answered as a user would.
 Public Class PlanningTests
 
-    ''' <summary>frmMain opened as the program opens it, with the Reports and Export folders in the test's data folder.</summary>
+    ''' <summary>frmMain opened as the program opens it.</summary>
     Friend Shared Function OpenMain() As frmMain
-        For Each old In Application.OpenForms.Cast(Of Form)().ToList()
-            old.Dispose()
-        Next
-        Return ProgramUnderTest.OpenMain(Sub()
-                                             ReportsDir = New DirectoryInfo(Path.Combine(DataFolder, "Reports"))
-                                             ExportDir = New DirectoryInfo(Path.Combine(DataFolder, "Export"))
-                                         End Sub)
+        Return ProgramUnderTest.OpenMain()
     End Function
 
     ''' <summary>Pumps the UI until the condition holds (background loads finish on the UI thread).</summary>

@@ -3,6 +3,7 @@ Imports Lorrinix.dispatchGate.modDispatchGateDispatcher
 
 ' Tests run one at a time: the program keeps its state in modules.
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+<Assembly: FreshStart>
 
 ''' <summary>
 ''' Starts the program behind its registration check, as Startup does: a fresh data folder with the
@@ -96,9 +97,12 @@ Friend Module ProgramUnderTest
     ''' check (that check ends the process when unregistered, so Load's own handler is taken off).
     ''' beforeOpen runs on the started program before the form opens (e.g. to add jobs).</summary>
     Friend Function OpenMain(Optional beforeOpen As Action = Nothing) As frmMain
+        ' The previous test's forms are gone (FreshStart); so is the default instance.
+        Global.Lorrinix.dispatchGate.My.MyProject.Forms.frmMain = Nothing
         Start()
         If beforeOpen IsNot Nothing Then beforeOpen()
-        Dim f As New frmMain
+        ' The program's main form is the default instance, which other forms call (frmMain.LoadReportsFromDatabase).
+        Dim f = Global.Lorrinix.dispatchGate.My.MyProject.Forms.frmMain
         Dim flags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Static Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public
         Dim currentStep As String = Nothing
         Dim run = Sub(name As String, args As Object())

@@ -431,7 +431,7 @@ Namespace Global.Janus.Windows.GridEX
         ''' <summary>Commits the edit in progress and reports a changed or new record.</summary>
         Public Function UpdateData() As Boolean
             Try
-                If _dgv.IsCurrentCellInEditMode Then _dgv.EndEdit()
+                If _dgv.IsCurrentCellInEditMode AndAlso Not _inPush Then _dgv.EndEdit()
                 If _filterDgv.IsCurrentCellInEditMode Then _filterDgv.EndEdit()
             Catch ex As Exception
                 RaiseError(ex)
@@ -609,6 +609,8 @@ Namespace Global.Janus.Windows.GridEX
         ''' <summary>The value of a cell; display=True gives the value-list text.</summary>
         Friend Function ReadCell(item As Object, column As GridEXColumn, display As Boolean) As Object
             If item Is Nothing OrElse column Is Nothing Then Return Nothing
+            ' A row removed by a refill can still be painted before the grid refetches.
+            If TypeOf item Is DataRowView AndAlso DirectCast(item, DataRowView).Row.RowState = DataRowState.Detached AndAlso Not DirectCast(item, DataRowView).IsNew Then Return Nothing
             Dim v As Object = Nothing
             Dim d As Dictionary(Of String, Object) = Nothing
             If _extra.TryGetValue(RowKey(item), d) AndAlso d.ContainsKey(column.Key) Then

@@ -1,0 +1,376 @@
+Imports System.Reflection
+Imports Janus.Windows.GridEX
+Imports Lorrinix.dispatchGate.modDispatchGateDispatcher
+Imports Lorrinix.dispatchGateJob
+
+' Dispatching (jobs 1, 6-18, 21-25): frmMain opened as the program opens it, each job started from
+' the menu item, toolbar button or grid event the user starts it with.
+Public Class DispatchTests
+
+    ''' <summary>A job created through the job engine, as the program creates one; returns its job number.</summary>
+    Private Shared Function NewJob(Optional status As DispatchGateEnums.JobStatus = DispatchGateEnums.JobStatus.NewJob) As Integer
+        Dim job As New DispatchGateJobRecord With {.jobPaymentBy = "Acme", .jobSusRID = status, .jobDTRequired = Date.Now}
+        Assert.Equal(DGJobResult.Success, IDJ.CreateNewJob(job).Result)
+        Return job.jobJobNumber
+    End Function
+
+    ''' <summary>The job numbers a board shows.</summary>
+    Private Shared Function Board(grid As GridEX) As List(Of Integer)
+        Return grid.GetRows().Where(Function(r) r.RowType = RowType.Record).Select(Function(r) CInt(r.Cells("jobJobNumber").Value)).ToList()
+    End Function
+
+    ''' <summary>Lets the form's message loop run until the condition holds (at most 10 s).</summary>
+    Private Shared Sub WaitFor(condition As Func(Of Boolean))
+        Dim sw = Stopwatch.StartNew()
+        Do Until condition() OrElse sw.ElapsedMilliseconds > 10000
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Loop
+    End Sub
+
+    ''' <summary>The grid's own table (a GridEX stand-in hosts a DataGridView).</summary>
+    Private Shared Function Table(grid As GridEX) As DataGridView
+        Return grid.Controls.OfType(Of DataGridView)().First()
+    End Function
+
+    ''' <summary>Makes the row of the job current, as a click on it does.</summary>
+    Private Shared Sub SelectJob(grid As GridEX, jobNumber As Integer)
+        grid.Row = Board(grid).IndexOf(jobNumber)
+    End Sub
+
+    ''' <summary>Right-clicks the grid and clicks the item of its context menu (Mono's right-click sets the
+    ''' menu's SourceControl through SetSourceControl, then shows it).</summary>
+    Private Shared Sub ContextMenuClick(grid As GridEX, item As ToolStripMenuItem)
+        GetType(ContextMenuStrip).GetMethod("SetSourceControl", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(grid.ContextMenuStrip, {grid})
+        grid.ContextMenuStrip.Show(grid, Drawing.Point.Empty)
+        item.PerformClick()
+        grid.ContextMenuStrip.Close()
+    End Sub
+
+    Private Shared Function JobValue(jobNumber As Integer, column As String) As Object
+        Return Scalar("SELECT " & column & " FROM Jobs WHERE jobJobNumber = " & jobNumber)
+    End Function
+
+    ''' <summary>The statuses of the job's history rows, oldest first.</summary>
+    Private Shared Function History(jobNumber As Integer) As String
+        Return CStr(Scalar("SELECT group_concat(sthSusRID) FROM (SELECT sthSusRID FROM StatusHistory h JOIN Jobs j ON j.jobJobRID = h.sthJobRID WHERE jobJobNumber = " & jobNumber & " ORDER BY sthRID)"))
+    End Function
+
+    <Fact>
+    Public Sub MainOpensWithTheJobsOnTheBoards()
+        Dim newJob, dispatched As Integer
+        Dim f = ProgramUnderTest.OpenMain(Sub()
+                                              newJob = DispatchTests.NewJob()
+                                              dispatched = DispatchTests.NewJob(DispatchGateEnums.JobStatus.Dispatch)
+                                          End Sub)
+        Assert.Equal({newJob}, Board(f.gexToDispatch))
+        Assert.Equal({dispatched}, Board(f.gexDispatched))
+    End Sub
+
+    <Fact>
+    Public Sub RefreshTimerReloadsTheBoards()
+        Dim f = ProgramUnderTest.OpenMain()
+        Assert.Empty(Board(f.gexToDispatch))
+        Dim job = NewJob()
+        ' The timer as the View menu's interval box sets it, only shorter (it allows 30 s at least).
+        CType(GetType(frmMain).GetProperty("tmrMainGridRefresh", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f), Timer).Interval = 50
+        WaitFor(Function() Board(f.gexToDispatch).Count > 0)
+        Assert.Equal({job}, Board(f.gexToDispatch))
+    End Sub
+
+    <Fact>
+    Public Sub ShowMenuItemBringsItsTabBack()
+        Dim f = ProgramUnderTest.OpenMain()
+        Assert.DoesNotContain(f.tabRecurring, f.tcMain.TabPages.Cast(Of TabPage)())
+        f.mnuShowRecurringJobs.PerformClick()
+        Assert.Same(f.tabRecurring, f.tcMain.SelectedTab)
+        f.tsbRecurringClose.PerformClick()
+        Assert.DoesNotContain(f.tabRecurring, f.tcMain.TabPages.Cast(Of TabPage)())
+    End Sub
+
+    <Fact>
+    Public Sub NewJobFilterHidesJobsRequiredLater()
+        Dim today, later As Integer
+        Dim f = ProgramUnderTest.OpenMain(Sub()
+                                              today = NewJob()
+                                              later = NewJob()
+                                              Execute("UPDATE Jobs SET jobDTRequired = '" & Date.Today.AddDays(3).ToString("yyyy-MM-dd") & " 10:00:00' WHERE jobJobNumber = " & later)
+                                          End Sub)
+        f.mnuRequired1Day.PerformClick()
+        Assert.Equal({today}, Board(f.gexToDispatch))
+        f.mnuRequired5Days.PerformClick()
+        Assert.Equal({today, later}, Board(f.gexToDispatch).OrderBy(Function(n) n))
+    End Sub
+
+    <Fact>
+    Public Sub NewJobIsSavedAndShownOnToDispatch()
+        Dim f = ProgramUnderTest.OpenMain()
+        Dialogs.Answer(Of frmJobRecord)(Sub(j)
+                                            Dialogs.TypeIn(j.gexJobRecord, "jobPaymentBy", "Acme")
+                                            Dialogs.TypeIn(j.gexJobRecord, "jobNotes", "two boxes")
+                                            j.tsbSaveClose.PerformClick()
+                                        End Sub)
+        f.mnuNewJob.PerformClick()
+        Assert.Equal("two boxes", JobValue(1, "jobNotes"))
+        Assert.Equal({1}, Board(f.gexToDispatch))
+    End Sub
+
+    <Fact>
+    Public Sub CancelledNewJobIsRemoved()
+        Dim f = ProgramUnderTest.OpenMain()
+        Dialogs.Answer(Of frmJobRecord)(Sub(j) j.tsbCancel.PerformClick())
+        f.mnuNewJob.PerformClick()
+        Assert.Equal(0L, CLng(Scalar("SELECT COUNT(*) FROM Jobs WHERE jobSusRID <> " & CInt(DispatchGateEnums.JobStatus.Deleted))))
+        Assert.Empty(Board(f.gexToDispatch))
+    End Sub
+
+    <Fact>
+    Public Sub DoubleClickEditsTheJob()
+        Dim job As Integer
+        Dim f = ProgramUnderTest.OpenMain(Sub() job = NewJob())
+        Dialogs.Answer(Of frmJobRecord)(Sub(j)
+                                            Dialogs.TypeIn(j.gexJobRecord, "jobNotes", "fragile")
+                                            j.tsbSaveClose.PerformClick()
+                                        End Sub)
+        Dialogs.Raise(Table(f.gexToDispatch), "OnCellDoubleClick", New DataGridViewCellEventArgs(1, 0))
+        Assert.Equal("fragile", JobValue(job, "jobNotes"))
+    End Sub
+
+    <Fact>
+    Public Sub CopyJobMakesANewJob()
+        Dim job As Integer
+        Dim f = ProgramUnderTest.OpenMain(Sub()
+                                              job = NewJob()
+                                              Execute("UPDATE Jobs SET jobNotes = 'fragile' WHERE jobJobNumber = " & job)
+                                          End Sub)
+        SelectJob(f.gexToDispatch, job)
+        Dialogs.Answer(Of frmJobRecord)(Sub(j) j.tsbSaveClose.PerformClick())
+        ContextMenuClick(f.gexToDispatch, f.tsmCopyJob)
+        Assert.Equal("fragile", JobValue(job + 1, "jobNotes"))
+        Assert.Equal(CInt(DispatchGateEnums.JobStatus.NewJob), CInt(JobValue(job + 1, "jobSusRID")))
+        Assert.Equal({job, job + 1}, Board(f.gexToDispatch).OrderBy(Function(n) n))
+    End Sub
+
+    <Fact>
+    Public Sub DispatchRecallCloseFromTheBoards()
+        Dim job As Integer
+        Dim f = ProgramUnderTest.OpenMain(Sub() job = NewJob())
+        Using Dialogs.WatchMessageBoxes(DialogResult.Yes)
+            SelectJob(f.gexToDispatch, job)
+            ContextMenuClick(f.gexToDispatch, f.tsmDispatchJob)
+            Assert.IsNotType(Of DBNull)(JobValue(job, "jobDTPendingDispatch"))
+            f.mnuRefresh.PerformClick()
+            Assert.Equal({job}, Board(f.gexDispatched))
+            Assert.Empty(Board(f.gexToDispatch))
+            SelectJob(f.gexDispatched, job)
+            ContextMenuClick(f.gexDispatched, f.tsmRecallJob)
+            Assert.Equal(CInt(DispatchGateEnums.JobStatus.Recall), CInt(JobValue(job, "jobSusRID")))
+            SelectJob(f.gexDispatched, job)
+            ContextMenuClick(f.gexDispatched, f.tsmCloseJob)
+        End Using
+        ' Dispatch and Recall each ask about the job having no vehicle; Close asks nothing.
+        Assert.Equal(2, Dialogs.Messages.Count)
+        Assert.IsNotType(Of DBNull)(JobValue(job, "jobDTJobClosed"))
+        Assert.Empty(Board(f.gexDispatched))
+        Assert.Equal("1,2,9,8", History(job))
+    End Sub
+
+    <Fact>
+    Public Sub DeleteKeyMarksTheJobDeleted()
+        Dim a, b As Integer
+        Dim f = ProgramUnderTest.OpenMain(Sub()
+                                              a = NewJob()
+                                              b = NewJob()
+                                          End Sub)
+        SelectJob(f.gexToDispatch, a)
+        Dialogs.Raise(Table(f.gexToDispatch), "OnKeyDown", New KeyEventArgs(Keys.Delete))
+        Assert.Equal({b}, Board(f.gexToDispatch))
+        Assert.Equal(CInt(DispatchGateEnums.JobStatus.Deleted), CInt(JobValue(a, "jobSusRID")))
+        Assert.Equal("1,25", History(a))
+    End Sub
+
+    <Fact>
+    Public Sub GroupAndFilterABoard()
+        Dim f = ProgramUnderTest.OpenMain(Sub() NewJob())
+        ContextMenuClick(f.gexToDispatch, f.tsmGroupByStatus)
+        Assert.Equal("susStatusOrder", f.gexToDispatch.RootTable.Groups(0).Column.Key)
+        ContextMenuClick(f.gexToDispatch, f.tsmListByStatus)
+        Assert.Equal(0, f.gexToDispatch.RootTable.Groups.Count)
+        f.tsbToDispatchFilter.PerformClick()
+        Assert.Equal(FilterMode.Automatic, f.gexToDispatch.FilterMode)
+    End Sub
+
+    <Fact>
+    Public Sub CardViewShowsTheJobAndItsHistory()
+        Dim job As Integer
+        Dim f = ProgramUnderTest.OpenMain(Sub() job = NewJob())
+        SelectJob(f.gexToDispatch, job)
+        Dim history As String = Nothing
+        Dialogs.Answer(Of frmJobCard)(Sub(c)
+                                          history = String.Join(",", c.gexStatusHistory.GetRows().Select(Function(r) CStr(r.Cells("sthSusRID").Value))) & " " & CStr(c.gexJobRecord.GetValue("jobJobNumber"))
+                                          c.Close()
+                                      End Sub)
+        f.tsbToDispatchCardView.PerformClick()
+        Assert.Equal("1 " & job, history)
+    End Sub
+
+    <Fact>
+    Public Sub MakeRecurringJobFromAJob()
+        Dim job As Integer
+        Dim f = ProgramUnderTest.OpenMain(Sub()
+                                              job = NewJob()
+                                              Execute("UPDATE Jobs SET jobNotes = 'weekly' WHERE jobJobNumber = " & job)
+                                          End Sub)
+        SelectJob(f.gexToDispatch, job)
+        Using Dialogs.WatchMessageBoxes(DialogResult.Yes)
+            ContextMenuClick(f.gexToDispatch, f.tsmMakeRecurringJob)
+        End Using
+        Assert.Equal("weekly", Scalar("SELECT jobNotes FROM RecurringJobs"))
+    End Sub
+
+    <Fact>
+    Public Sub ReDispatchFailedJobs()
+        Dim failed As Integer
+        Dim f = ProgramUnderTest.OpenMain(Sub() failed = NewJob(DispatchGateEnums.JobStatus.Failed))
+        Using Dialogs.WatchMessageBoxes(DialogResult.Yes)
+            f.mnuReDispatchFailed.PerformClick()
+        End Using
+        Assert.Equal({"You are about to re-dispatch 1 Failed job records." & vbCrLf & "Do you want to continue?"}, Dialogs.Messages)
+        Assert.Equal({failed}, Board(f.gexDispatched))
+        Assert.Equal("20,2", History(failed))
+    End Sub
+
+    <Fact>
+    Public Sub CloseJobsClosesCompletedJobsUpToTheDate()
+        Dim old, recent As Integer
+        Dim f = ProgramUnderTest.OpenMain(Sub()
+                                              old = NewJob(DispatchGateEnums.JobStatus.Complete)
+                                              recent = NewJob(DispatchGateEnums.JobStatus.Complete)
+                                              Execute("UPDATE Jobs SET jobDTLatestStatus = '" & Date.Today.AddDays(-3).ToString("yyyy-MM-dd") & " 10:00:00' WHERE jobJobNumber = " & old)
+                                          End Sub)
+        Dialogs.Answer(Of frmCloseJobs)(Sub(c)
+                                            c.dtpCloseDate.Value = Date.Today.AddDays(-1)
+                                            c.btnUpdate.PerformClick()
+                                        End Sub)
+        Using Dialogs.WatchMessageBoxes()
+            f.mnuCloseJobs.PerformClick()
+        End Using
+        Assert.Equal({"Close Jobs updated 1 job record."}, Dialogs.Messages)
+        Assert.Equal(CInt(DispatchGateEnums.JobStatus.Closed), CInt(JobValue(old, "jobSusRID")))
+        Assert.Equal(CInt(DispatchGateEnums.JobStatus.Complete), CInt(JobValue(recent, "jobSusRID")))
+    End Sub
+
+    <Fact>
+    Public Sub SearchFindsJobsByTheFilterRow()
+        Dim b As Integer
+        Dim f = ProgramUnderTest.OpenMain(Sub()
+                                              NewJob()
+                                              b = NewJob(DispatchGateEnums.JobStatus.Closed)
+                                              Execute("UPDATE Jobs SET jobNotes = 'red' WHERE jobJobNumber = " & b)
+                                          End Sub)
+        f.tsbSearch.PerformClick()
+        Assert.Same(f.tabSearch, f.tcMain.SelectedTab)
+        Dim filterRow = f.gexSearch.Controls.OfType(Of DataGridView)().Last()
+        filterRow.CurrentCell = filterRow.Rows(0).Cells(filterRow.Columns.Cast(Of DataGridViewColumn)().First(Function(c) CType(c.Tag, GridEXColumn).Key = "jobNotes").Index)
+        filterRow.BeginEdit(True)
+        filterRow.EditingControl.Text = "red"
+        filterRow.EndEdit()
+        WaitFor(Function() Board(f.gexSearch).Count > 0)
+        Assert.Equal({b}, Board(f.gexSearch))
+    End Sub
+
+    <Fact>
+    Public Sub ClosedTabLoadsClosedJobs()
+        Dim closed As Integer
+        Dim f = ProgramUnderTest.OpenMain(Sub()
+                                              NewJob()
+                                              closed = NewJob(DispatchGateEnums.JobStatus.Closed)
+                                          End Sub)
+        f.tcMain.SelectedTab = f.tabClosed
+        WaitFor(Function() Board(f.gexClosed).Count > 0)
+        Assert.Equal({closed}, Board(f.gexClosed))
+    End Sub
+
+    <Fact>
+    Public Sub ArchivedJobsShowOnTheArchivedTabWithTheirCard()
+        Dim f = ProgramUnderTest.OpenMain(Sub()
+                                              Execute("INSERT INTO ArchivedJobs (jobJobRID, jobJobNumber, jobPaymentBy, jobSusRID) VALUES (50, 50, 'Acme', 8)")
+                                              Execute("INSERT INTO ArchivedStatusHistory (sthJobRID, sthSusRID) VALUES (50, 1), (50, 8)")
+                                          End Sub)
+        f.mnuShowArchivedJobs.PerformClick()
+        Assert.Same(f.tabArchived, f.tcMain.SelectedTab)
+        WaitFor(Function() Board(f.gexArchived).Count > 0)
+        Assert.Equal({50}, Board(f.gexArchived))
+        Dim card As String = Nothing
+        Dialogs.Answer(Of frmJobCard)(Sub(c)
+                                          card = String.Join(",", c.gexStatusHistory.GetRows().Select(Function(r) CStr(r.Cells("sthSusRID").Value))) & " " & CStr(c.gexJobRecord.GetValue("jobJobNumber"))
+                                          c.Close()
+                                      End Sub)
+        SelectJob(f.gexArchived, 50)
+        Dialogs.Raise(Table(f.gexArchived), "OnCellDoubleClick", New DataGridViewCellEventArgs(1, 0))
+        Assert.Equal("1,8 50", card)
+    End Sub
+
+    ' Rules the boards rest on.
+
+    <Fact>
+    Public Sub StatusTypedOnABoardIsStampedAndKeptInTheHistory()
+        Dim a, b As Integer
+        Dim f = ProgramUnderTest.OpenMain(Sub()
+                                              a = NewJob()
+                                              b = NewJob()
+                                          End Sub)
+        SelectJob(f.gexToDispatch, a)
+        Dialogs.TypeIn(f.gexToDispatch, "jobSusRID", StatusDisplayNameHashtable(DispatchGateEnums.JobStatus.Started))
+        Assert.Equal(CInt(DispatchGateEnums.JobStatus.Started), CInt(JobValue(a, "jobSusRID")))
+        Assert.IsNotType(Of DBNull)(JobValue(a, "jobDTJobStarted"))
+        Assert.Equal("1,6", History(a))
+        ' Dispatching a job without a vehicle asks first; No keeps the status and writes no history.
+        SelectJob(f.gexToDispatch, b)
+        Using Dialogs.WatchMessageBoxes(DialogResult.No)
+            Dialogs.TypeIn(f.gexToDispatch, "jobSusRID", StatusDisplayNameHashtable(DispatchGateEnums.JobStatus.Dispatch))
+        End Using
+        Assert.Single(Dialogs.Messages)
+        Assert.Equal(CInt(DispatchGateEnums.JobStatus.NewJob), CInt(JobValue(b, "jobSusRID")))
+        Assert.Equal("1", History(b))
+    End Sub
+
+    <Fact>
+    Public Sub BoardsShowOnlyTheUsersDispatchCentre()
+        Dim mine, other As Integer
+        Dim f = ProgramUnderTest.OpenMain(Sub()
+                                              Execute("UPDATE Options SET optUseDispatchCentre = 1")
+                                              LoggedInUser.ViewAllDispatchCentres = False
+                                              mine = NewJob()
+                                              other = NewJob()
+                                              Execute("UPDATE Jobs SET jobDispatchCentreRID = 1 WHERE jobJobNumber = " & mine)
+                                              Execute("UPDATE Jobs SET jobDispatchCentreRID = 2 WHERE jobJobNumber = " & other)
+                                          End Sub)
+        Assert.Equal({mine}, Board(f.gexToDispatch))
+    End Sub
+
+    <Fact>
+    Public Sub JobsNearTheirRequiredTimeAreColouredByWarning()
+        Dim soon, later, far As Integer
+        Dim f = ProgramUnderTest.OpenMain(Sub()
+                                              Execute("UPDATE Options SET optRequiredTimeEscaln = 1, optDispatchTimeEscaln = 0, optResponseStatus = 2, optThirdWarning = 30, optFinalWarning = 10")
+                                              soon = NewJob()
+                                              later = NewJob()
+                                              far = NewJob()
+                                              For Each j In {New With {.n = soon, .m = 5}, New With {.n = later, .m = 20}, New With {.n = far, .m = 600}}
+                                                  Execute("UPDATE Jobs SET jobDTRequired = '" & Date.Now.AddMinutes(j.m).ToString("yyyy-MM-dd HH:mm:ss") & "' WHERE jobJobNumber = " & j.n)
+                                              Next
+                                          End Sub)
+        Dim colours As New Dictionary(Of Integer, Drawing.Color)
+        Dim dgv = Table(f.gexToDispatch)
+        Dim watch As DataGridViewCellFormattingEventHandler = Sub(s, e)
+                                                                  If e.RowIndex >= 0 Then colours(CInt(f.gexToDispatch.GetRow(e.RowIndex).Cells("jobJobNumber").Value)) = e.CellStyle.BackColor
+                                                              End Sub
+        AddHandler dgv.CellFormatting, watch
+        dgv.Refresh()
+        RemoveHandler dgv.CellFormatting, watch
+        Assert.Equal(f.gexToDispatch.FormatStyles("Warning1").BackColor, colours(soon))
+        Assert.Equal(f.gexToDispatch.FormatStyles("Warning3").BackColor, colours(later))
+        Assert.Equal(f.gexToDispatch.FormatStyles("NewJob").BackColor, colours(far))
+    End Sub
+End Class
