@@ -39,6 +39,7 @@ Public Class PlanningTests
                 Dim grid = Dialogs.Control(Of Janus.Windows.GridEX.GridEX)(m, "gexReceivedGrid")
                 WaitFor(Function() grid.RowCount > 0)
                 grid.Row = 0
+                WaitFor(Function() CLng(Scalar("SELECT mmoStatusID FROM Memos WHERE mmoNote = 'On my way'")) = 3)
                 m.Close()
             End Sub)
         f.tsbReceivedMessage.PerformClick()
