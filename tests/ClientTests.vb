@@ -78,6 +78,10 @@ Public Class ClientTests
         f.tsbClientsCardView.PerformClick()
         WaitForClients(f)
         Assert.Equal(12.5, CDbl(Scalar("SELECT prcAmount FROM Price p JOIN Clients c ON c.cliClientRID = p.prcClientRID JOIN Types t ON t.typTypeRID = p.prcTypeRID WHERE cliCompany = 'Zeta' AND typTypeName = 'Courier'")))
+        ' The same on the Clients tab, typed as soon as Pricing is shown (the grid is bound then): the type is kept.
+        f.tsbClientsPricing.PerformClick()
+        TypeIn(f.gexJobPrice, "prcTypeRID", "Courier", True)
+        Assert.Equal(2L, Scalar("SELECT COUNT(*) FROM Price WHERE prcTypeRID IS NOT NULL"))
     End Sub
 
     <Fact>

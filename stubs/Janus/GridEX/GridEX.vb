@@ -1218,6 +1218,8 @@ Namespace Global.Janus.Windows.GridEX
 
         Private Sub Dgv_CellBeginEdit(sender As Object, e As DataGridViewCellCancelEventArgs)
             If _building Then Return
+            ' Editing the new-record row starts its pending record (the row may predate the data source).
+            If _view = View.TableView AndAlso e.RowIndex = _items.Count Then Dgv_NewRowNeeded(sender, Nothing)
             Dim col = ColumnAt(e.RowIndex, e.ColumnIndex)
             Dim item = ItemAt(e.RowIndex)
             If col Is Nothing Then e.Cancel = True : Return
