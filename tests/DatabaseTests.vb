@@ -4,12 +4,6 @@ Imports Lorrinix.dispatchGate.DispatchGateEnums
 ' Choosing the database at start-up (job 2) and changing it later (job 50).
 Public Class DatabaseTests
 
-    Private Shared Function SavedSettings() As DispatcherSettings
-        Dim s As New DispatcherSettings(Path.Combine(DataFolder, "dispatcher.settings"), "test passkey")
-        s.Load()
-        Return s
-    End Function
-
     ''' <summary>A stand-in SQL Server named DGSQL whose dispatchGate catalog holds both databases.</summary>
     Private Shared Sub MakeSqlServer()
         Dim root = Path.Combine(DataFolder, "SqlServers")

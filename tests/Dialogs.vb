@@ -69,28 +69,36 @@ Friend Module Dialogs
         Return CType(f.Controls.Find(name, True).Single(), T)
     End Function
 
-    ''' <summary>Types a value into a cell of the grid's current record as the user does (a text box, or the
-    ''' item of that text in a list cell), then leaves the record (the grid hosts a DataGridView).</summary>
-    Friend Sub TypeIn(grid As Janus.Windows.GridEX.GridEX, key As String, value As String)
-        Dim dgv = grid.Controls.OfType(Of DataGridView)().First()
+    ''' <summary>The grid's own table (the grid hosts a DataGridView).</summary>
+    Friend Function Table(grid As Janus.Windows.GridEX.GridEX) As DataGridView
+        Return grid.Controls.OfType(Of DataGridView)().First()
+    End Function
+
+    ''' <summary>Types a value into a cell of the grid's current record (or of the given row) as the user does
+    ''' (a text box, the item of that text in a list cell, a tick in a check box cell); commit leaves the record.</summary>
+    Friend Sub TypeIn(grid As Janus.Windows.GridEX.GridEX, key As String, value As Object, Optional row As Integer = -1, Optional commit As Boolean = True)
+        Dim dgv = Table(grid)
         If grid.View = Janus.Windows.GridEX.View.CardView Then
             For i = 0 To dgv.RowCount - 1
                 dgv.CurrentCell = dgv.Rows(i).Cells(1)
                 If grid.CurrentColumn.Key = key Then Exit For
             Next
         Else
-            dgv.CurrentCell = dgv.Rows(grid.Row).Cells(dgv.Columns.Cast(Of DataGridViewColumn)().First(Function(c) CType(c.Tag, Janus.Windows.GridEX.GridEXColumn).Key = key).Index)
+            dgv.CurrentCell = dgv.Rows(If(row < 0, grid.Row, row)).Cells(dgv.Columns.Cast(Of DataGridViewColumn)().First(Function(c) CType(c.Tag, Janus.Windows.GridEX.GridEXColumn).Key = key).Index)
         End If
         dgv.BeginEdit(True)
-        If TypeOf dgv.EditingControl Is ComboBox Then
+        If TypeOf dgv.CurrentCell Is DataGridViewCheckBoxCell Then
+            CType(dgv.CurrentCell, IDataGridViewEditingCell).EditingCellFormattedValue = value
+            dgv.NotifyCurrentCellDirty(True)
+        ElseIf TypeOf dgv.EditingControl Is ComboBox Then
             Dim list = CType(dgv.EditingControl, ComboBox)
-            list.SelectedIndex = list.FindStringExact(value)
+            list.SelectedIndex = list.FindStringExact(CStr(value))
             dgv.NotifyCurrentCellDirty(True)
         Else
-            dgv.EditingControl.Text = value
+            dgv.EditingControl.Text = CStr(value)
         End If
         dgv.EndEdit()
-        grid.UpdateData()
+        If commit Then grid.UpdateData() Else Application.DoEvents()
     End Sub
 
     ''' <summary>Raises a protected On... method of a control as the user's action does (a key, a double-click),
@@ -98,6 +106,26 @@ Friend Module Dialogs
     Friend Sub Raise(c As Windows.Forms.Control, method As String, e As EventArgs)
         c.GetType().GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic, Nothing, {e.GetType()}, Nothing).Invoke(c, {e})
         Application.DoEvents()
+    End Sub
+
+    ''' <summary>Answers the next file dialog (Mono's own dialog form) by typing the path and pressing Open or Save.</summary>
+    Friend Sub AnswerFileDialog(path As String)
+        Answer(Function(x) x.GetType().Name = "DialogForm",
+               Sub(f)
+                   Dim fd = f.GetType().GetField("owner", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
+                   Dim field = Function(n As String) GetType(FileDialog).GetField(n, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(fd)
+                   CType(field("fileNameComboBox"), ComboBox).Text = path
+                   CType(field("openSaveButton"), Button).PerformClick()
+               End Sub)
+    End Sub
+
+    ''' <summary>Pumps the UI until the condition holds, at most 10 s (background loads finish on the UI thread).</summary>
+    Friend Sub WaitFor(condition As Func(Of Boolean))
+        Dim sw = Stopwatch.StartNew()
+        Do Until condition() OrElse sw.ElapsedMilliseconds > 10000
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Loop
     End Sub
 End Module
 

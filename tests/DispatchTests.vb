@@ -19,20 +19,6 @@ Public Class DispatchTests
         Return grid.GetRows().Where(Function(r) r.RowType = RowType.Record).Select(Function(r) CInt(r.Cells("jobJobNumber").Value)).ToList()
     End Function
 
-    ''' <summary>Lets the form's message loop run until the condition holds (at most 10 s).</summary>
-    Private Shared Sub WaitFor(condition As Func(Of Boolean))
-        Dim sw = Stopwatch.StartNew()
-        Do Until condition() OrElse sw.ElapsedMilliseconds > 10000
-            Application.DoEvents()
-            Threading.Thread.Sleep(20)
-        Loop
-    End Sub
-
-    ''' <summary>The grid's own table (a GridEX stand-in hosts a DataGridView).</summary>
-    Private Shared Function Table(grid As GridEX) As DataGridView
-        Return grid.Controls.OfType(Of DataGridView)().First()
-    End Function
-
     ''' <summary>Makes the row of the job current, as a click on it does.</summary>
     Private Shared Sub SelectJob(grid As GridEX, jobNumber As Integer)
         grid.Row = Board(grid).IndexOf(jobNumber)
@@ -132,7 +118,7 @@ Public Class DispatchTests
                                             Dialogs.TypeIn(j.gexJobRecord, "jobNotes", "fragile")
                                             j.tsbSaveClose.PerformClick()
                                         End Sub)
-        Dialogs.Raise(Table(f.gexToDispatch), "OnCellDoubleClick", New DataGridViewCellEventArgs(1, 0))
+        Dialogs.Raise(Dialogs.Table(f.gexToDispatch), "OnCellDoubleClick", New DataGridViewCellEventArgs(1, 0))
         Assert.Equal("fragile", JobValue(job, "jobNotes"))
     End Sub
 
@@ -183,7 +169,7 @@ Public Class DispatchTests
                                               b = NewJob()
                                           End Sub)
         SelectJob(f.gexToDispatch, a)
-        Dialogs.Raise(Table(f.gexToDispatch), "OnKeyDown", New KeyEventArgs(Keys.Delete))
+        Dialogs.Raise(Dialogs.Table(f.gexToDispatch), "OnKeyDown", New KeyEventArgs(Keys.Delete))
         Assert.Equal({b}, Board(f.gexToDispatch))
         Assert.Equal(CInt(DispatchGateEnums.JobStatus.Deleted), CInt(JobValue(a, "jobSusRID")))
         Assert.Equal("1,25", History(a))
@@ -307,7 +293,7 @@ Public Class DispatchTests
                                           c.Close()
                                       End Sub)
         SelectJob(f.gexArchived, 50)
-        Dialogs.Raise(Table(f.gexArchived), "OnCellDoubleClick", New DataGridViewCellEventArgs(1, 0))
+        Dialogs.Raise(Dialogs.Table(f.gexArchived), "OnCellDoubleClick", New DataGridViewCellEventArgs(1, 0))
         Assert.Equal("1,8 50", card)
     End Sub
 
@@ -362,7 +348,7 @@ Public Class DispatchTests
                                               Next
                                           End Sub)
         Dim colours As New Dictionary(Of Integer, Drawing.Color)
-        Dim dgv = Table(f.gexToDispatch)
+        Dim dgv = Dialogs.Table(f.gexToDispatch)
         Dim watch As DataGridViewCellFormattingEventHandler = Sub(s, e)
                                                                   If e.RowIndex >= 0 Then colours(CInt(f.gexToDispatch.GetRow(e.RowIndex).Cells("jobJobNumber").Value)) = e.CellStyle.BackColor
                                                               End Sub

@@ -1,21 +1,9 @@
-Imports System.Reflection
 Imports Janus.Windows.GridEX
 Imports Lorrinix.dispatchGateJob
 
 ' File>Import and Tools>Export (jobs 30, 31, 33, 34): clients and jobs to and from CSV files, each started from
 ' its frmMain menu item and driven in the form it opens.
 Public Class ImportExportTests
-
-    ''' <summary>Answers the next file dialog (Mono's dialog form) by typing the path and pressing Open or Save.</summary>
-    Private Shared Sub AnswerFileDialog(path As String)
-        Dialogs.Answer(Function(x) x.GetType().Name = "DialogForm",
-                       Sub(f)
-                           Dim fd = f.GetType().GetField("owner", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
-                           Dim field = Function(n As String) GetType(FileDialog).GetField(n, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(fd)
-                           CType(field("fileNameComboBox"), ComboBox).Text = path
-                           CType(field("openSaveButton"), Button).PerformClick()
-                       End Sub)
-    End Sub
 
     ''' <summary>Types 1-based file column positions into the field-position grid, as a user does.</summary>
     Private Shared Sub SetPositions(grid As GridEX, ParamArray fields() As String)
@@ -53,7 +41,7 @@ Public Class ImportExportTests
     ''' <summary>Import Clients with the file chosen (header skipped) and the fields mapped in order.</summary>
     Private Shared Sub LoadClientFile(f As frmImportClients, csv As String, ParamArray fields() As String)
         f.chkIgnoreHeaderRow.Checked = True
-        AnswerFileDialog(csv)
+        Dialogs.AnswerFileDialog(csv)
         f.btnFileSelect.PerformClick()
         SetPositions(f.gexClientFieldPositions, fields)
     End Sub
@@ -84,7 +72,7 @@ Public Class ImportExportTests
         Dim csv = Path.Combine(DataFolder, "out.csv")
         Dim summary = RunMenu(Of frmExportClients)(main.mnuExportClients, Sub(f)
                                                                              SetPositions(f.gexClientFieldPositions, "cliCompany", "cliContact")
-                                                                             AnswerFileDialog(csv)
+                                                                             Dialogs.AnswerFileDialog(csv)
                                                                              f.btnExport.PerformClick()
                                                                          End Sub)
         Assert.StartsWith("2 records exported to " & csv, summary)
@@ -98,7 +86,7 @@ Public Class ImportExportTests
         File.WriteAllLines(csv, {"From,Required,Cost", "Acme Ltd,2026-12-15 09:30,12.50", "Beta Co,not a date,3"})
         Dim summary = RunMenu(Of frmImportJobs)(main.mnuImportJobs, Sub(f)
                                                                        f.chkIgnoreHeaderRow.Checked = True
-                                                                       AnswerFileDialog(csv)
+                                                                       Dialogs.AnswerFileDialog(csv)
                                                                        f.btnFileSelect.PerformClick()
                                                                        SetPositions(f.gexJobFieldPositions, "jobFromClient", "jobDTRequired", "jobCost")
                                                                        f.btnImport.PerformClick()
@@ -120,7 +108,7 @@ Public Class ImportExportTests
                                                                        f.cboUpdateStatus.SelectedValue = CInt(DispatchGateEnums.JobStatus.Closed)
                                                                        f.chkUpdateAsExported.Checked = True
                                                                        SetPositions(f.gexJobsFieldPositions, "jobJobNumber", "jobFromClient")
-                                                                       AnswerFileDialog(csv)
+                                                                       Dialogs.AnswerFileDialog(csv)
                                                                        f.btnExport.PerformClick()
                                                                    End Sub)
         Assert.StartsWith("2 records exported to [" & csv & "]", summary)
@@ -185,7 +173,7 @@ Public Class ImportExportTests
                                                                                               f.cboExportStatus.SelectedValue = CInt(DispatchGateEnums.JobStatus.NewJob)
                                                                                               f.chkUpdateAsExported.Checked = True
                                                                                               SetPositions(f.gexJobsFieldPositions, "jobFromClient", "jobZonRID")
-                                                                                              AnswerFileDialog(csv)
+                                                                                              Dialogs.AnswerFileDialog(csv)
                                                                                               f.btnExport.PerformClick()
                                                                                           End Sub)
         Dim first = Path.Combine(DataFolder, "first.csv")

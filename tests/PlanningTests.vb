@@ -1,29 +1,15 @@
-Imports System.Reflection
 Imports Lorrinix.dispatchGate.modDispatchGateDispatcher
 
 ' Planning jobs (19 messages, 20 zones, 26 timeline, 35-36 recurring jobs): each through the frmMain
 ' menu item or button that starts it, the dialog it opens answered as a user would.
 Public Class PlanningTests
 
-    ''' <summary>frmMain opened as the program opens it.</summary>
-    Friend Shared Function OpenMain() As frmMain
-        Return ProgramUnderTest.OpenMain()
-    End Function
-
-    ''' <summary>Pumps the UI until the condition holds (background loads finish on the UI thread).</summary>
-    Friend Shared Sub WaitFor(condition As Func(Of Boolean))
-        Dim sw = Stopwatch.StartNew()
-        Do Until condition() OrElse sw.ElapsedMilliseconds > 10000
-            Application.DoEvents()
-            Threading.Thread.Sleep(20)
-        Loop
-    End Sub
-
     <Fact>
     Public Sub SendAMessageToAVehicleAndReadAReply()
-        Dim f = OpenMain()
+        Dim f = ProgramUnderTest.OpenMain()
+        Dim note As String = Nothing
         Execute("INSERT INTO Vehicles (vehDisplayName, vehEngineType) VALUES ('Car 7', 9)")
-        Execute("INSERT INTO Memos (mmoStatusID, mmoDateTime, mmoNote, mmoDisplayName, mmoBroadcastGrp) VALUES (2, '2026-12-14 09:00:00', 'On my way', 'Car 7', 0)")
+        Execute("INSERT INTO Memos (mmoStatusID, mmoDateTime, mmoNote, mmoDisplayName, mmoBroadcastGrp) VALUES (2, '2026-12-14 09:00:00', 'On my way', 'Car 7', 0), (2, '2026-12-14 08:00:00', 'Arrived', 'Car 7', 0)")
         f.mnuRefreshOptions.PerformClick()
         Dialogs.Answer(Of frmMessages)(
             Sub(m)
@@ -37,18 +23,20 @@ Public Class PlanningTests
         Dialogs.Answer(Of frmMessages)(
             Sub(m)
                 Dim grid = Dialogs.Control(Of Janus.Windows.GridEX.GridEX)(m, "gexReceivedGrid")
-                WaitFor(Function() grid.RowCount > 0)
-                grid.Row = 0
-                WaitFor(Function() CLng(Scalar("SELECT mmoStatusID FROM Memos WHERE mmoNote = 'On my way'")) = 3)
+                WaitFor(Function() grid.RowCount > 1)
+                ' The user moves to the second message (the first may be current already).
+                grid.Row = 1
+                note = CStr(grid.GetValue("mmoNote"))
+                WaitFor(Function() CLng(Scalar("SELECT mmoStatusID FROM Memos WHERE mmoNote = '" & note & "'")) = 3)
                 m.Close()
             End Sub)
         f.tsbReceivedMessage.PerformClick()
-        Assert.Equal(3L, CLng(Scalar("SELECT mmoStatusID FROM Memos WHERE mmoNote = 'On my way'")))
+        Assert.Equal(3L, CLng(Scalar("SELECT mmoStatusID FROM Memos WHERE mmoNote = '" & note & "'")))
     End Sub
 
     <Fact>
     Public Sub ZoneWindowsCountActiveJobsByZoneAndVehicle()
-        Dim f = OpenMain()
+        Dim f = ProgramUnderTest.OpenMain()
         Execute("INSERT INTO Zones (zonRID, zonDisplayName) VALUES (4, 'North')")
         Execute("INSERT INTO Vehicles (vehDisplayName, vehEngineType, vehZonRID) VALUES ('Car 7', 9, 4)")
         Execute("INSERT INTO Jobs (jobZonRID, jobSusRID, jobVehicle) VALUES (4, 2, 'Car 7'), (4, 2, 'Car 7'), (4, 7, 'Car 7')")
@@ -64,7 +52,7 @@ Public Class PlanningTests
 
     <Fact>
     Public Sub AddARecurringJobWithADailyPattern()
-        Dim f = OpenMain()
+        Dim f = ProgramUnderTest.OpenMain()
         f.mnuShowRecurringJobs.PerformClick()
         Dialogs.Answer(Of frmRecurringJobCard)(
             Sub(c)
@@ -88,7 +76,7 @@ Public Class PlanningTests
 
     <Fact>
     Public Sub CreateAJobNowFromARecurringJob()
-        Dim f = OpenMain()
+        Dim f = ProgramUnderTest.OpenMain()
         Execute("INSERT INTO RecurringJobs (jobPaymentBy, jobSusRID) VALUES ('Acme Freight', 1)")
         f.mnuShowRecurringJobs.PerformClick()
         WaitFor(Function() f.gexRecurring.RowCount > 0)
@@ -103,12 +91,12 @@ Public Class PlanningTests
 
     ''' <summary>Calls a protected mouse handler of the control as the pointer does.</summary>
     Private Shared Sub Mouse(c As Control, name As String, p As Drawing.Point)
-        c.GetType().GetMethod("On" & name, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {New MouseEventArgs(MouseButtons.Left, 1, p.X, p.Y, 0)})
+        Dialogs.Raise(c, "On" & name, New MouseEventArgs(MouseButtons.Left, 1, p.X, p.Y, 0))
     End Sub
 
     <Fact>
     Public Sub TimelineDragMovesAJobToAnotherVehicleAndTime()
-        Dim f = OpenMain()
+        Dim f = ProgramUnderTest.OpenMain()
         Dim day = Date.Today.ToString("yyyy-MM-dd")
         Execute("INSERT INTO Jobs (jobJobNumber, jobSusRID, jobVehicle, jobPaymentBy, jobDTRequired, jobDTEndTime) VALUES " &
                 "(1, 1, 'Car 1', 'Acme', '" & day & " 01:00:00', '" & day & " 02:00:00'), (2, 1, 'Car 2', 'Bolt', '" & day & " 01:00:00', '" & day & " 02:00:00')")
@@ -128,7 +116,7 @@ Public Class PlanningTests
 
     <Fact>
     Public Sub TimelineDoubleClickCreatesAJobAtThatTime()
-        Dim f = OpenMain()
+        Dim f = ProgramUnderTest.OpenMain()
         f.mnuShowTimeline.PerformClick()
         Dim tl = f.tabTimeline.Controls.OfType(Of ucTimeline)().Single().tmlTimeline
         Application.DoEvents()
@@ -136,14 +124,14 @@ Public Class PlanningTests
         Cursor.Position = tl.PointToScreen(New Drawing.Point(tl.Width - 40, tl.Height \ 2))
         Dim at = tl.GetDateTimeAt()
         Dialogs.Answer(Of frmJobRecord)(Sub(j) j.Close())
-        tl.GetType().GetMethod("OnDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(tl, {EventArgs.Empty})
+        Dialogs.Raise(tl, "OnDoubleClick", EventArgs.Empty)
         Dim required = CDate(Scalar("SELECT jobDTRequired FROM Jobs"))
         Assert.Equal(at.Value.Date.AddHours(at.Value.Hour).AddMinutes(at.Value.Minute - at.Value.Minute Mod 10), required.AddSeconds(-required.Second))
     End Sub
 
     <Fact>
     Public Sub NextOccurrenceIsTheCreationTimeAndNeverInThePast()
-        Dim f = OpenMain()
+        Dim f = ProgramUnderTest.OpenMain()
         Execute("INSERT INTO RecurringJobs (jobPaymentBy, jobSusRID) VALUES ('Acme Freight', 1)")
         f.mnuShowRecurringJobs.PerformClick()
         WaitFor(Function() f.gexRecurring.RowCount > 0)
@@ -161,7 +149,7 @@ Public Class PlanningTests
 
     <Fact>
     Public Sub TimelineGroupByAndOptionsRegroupAndHideJobs()
-        Dim f = OpenMain()
+        Dim f = ProgramUnderTest.OpenMain()
         Dim day = Date.Today.ToString("yyyy-MM-dd")
         Execute("INSERT INTO Jobs (jobJobNumber, jobSusRID, jobPaymentBy, jobDTRequired, jobDTEndTime) VALUES (1, 12, 'Acme', '" & day & " 01:00:00', '" & day & " 02:00:00')")
         f.mnuShowTimeline.PerformClick()

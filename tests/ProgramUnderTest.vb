@@ -69,6 +69,13 @@ Friend Module ProgramUnderTest
         SetupLogFile(SharedUserSettings.LogsFolder, ProductTitle, ProductLogFileName, 1, 10, True)
     End Sub
 
+    ''' <summary>The settings as the program saved them in the data folder, read anew.</summary>
+    Friend Function SavedSettings() As DispatcherSettings
+        Dim s As New DispatcherSettings(Path.Combine(DataFolder, "dispatcher.settings"), "test passkey")
+        s.Load()
+        Return s
+    End Function
+
     ''' <summary>The whole start behind the registration check: databases, login as the seeded admin, job engine.</summary>
     Friend Sub Start()
         ' The program starts without support data; the previous test's must not carry over.
@@ -93,6 +100,19 @@ Friend Module ProgramUnderTest
     Friend Sub Execute(sql As String)
         Scalar(sql)
     End Sub
+
+    ''' <summary>Runs a query on the library database through the program's connection and returns the first value.</summary>
+    Friend Function ZenveraScalar(sql As String) As Object
+        Using cmd = modDatabaseLocation.ZenveraLibConn.CreateCommand()
+            cmd.CommandText = sql
+            cmd.Connection.Open()
+            Try
+                Return cmd.ExecuteScalar()
+            Finally
+                cmd.Connection.Close()
+            End Try
+        End Using
+    End Function
     ''' <summary>frmMain shown as the program opens it: Show runs what frmMain_Load does after the registration
     ''' check (that check ends the process when unregistered, so Load's own handler is taken off).
     ''' beforeOpen runs on the started program before the form opens (e.g. to add jobs).</summary>

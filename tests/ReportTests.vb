@@ -5,23 +5,11 @@ Imports Lorrinix.dispatchGate.modDispatchGateDispatcher
 ' the prompts it opens answered as a user would.
 Public Class ReportTests
 
-    Private Shared Sub ZenveraExecute(sql As String)
-        Using cmd = modDatabaseLocation.ZenveraLibConn.CreateCommand()
-            cmd.CommandText = sql
-            cmd.Connection.Open()
-            Try
-                cmd.ExecuteNonQuery()
-            Finally
-                cmd.Connection.Close()
-            End Try
-        End Using
-    End Sub
-
     ''' <summary>Stores a report (plain-text layout) with a "contains" prompt on the client in the library database.</summary>
     Private Shared Sub AddCrystalReport(number As Integer, layout As String)
         Dim hex = BitConverter.ToString(Text.Encoding.UTF8.GetBytes(layout)).Replace("-", "")
-        ZenveraExecute("INSERT INTO zenveraReports (rptReportDisplayName, rptCategoryName, rptTooltip, rptListOrder, rptReportNumber, rptReport) VALUES ('Jobs by client', 'Jobs', 'tip', 1, " & number & ", X'" & hex & "')")
-        ZenveraExecute("INSERT INTO zenveraReportSelection (rpsReportNumber, rpsSelectionDisplayName, rpsListOrder, rpsFieldName, rpsDataType, rpsControlSQL, rpsControlSQLDatabase, rpsControlSQLOptions) VALUES (" & number & ", 'Client', 1, 'jobPaymentBy', 't', '', 'Dispatcher', 'contains')")
+        ZenveraScalar("INSERT INTO zenveraReports (rptReportDisplayName, rptCategoryName, rptTooltip, rptListOrder, rptReportNumber, rptReport) VALUES ('Jobs by client', 'Jobs', 'tip', 1, " & number & ", X'" & hex & "')")
+        ZenveraScalar("INSERT INTO zenveraReportSelection (rpsReportNumber, rpsSelectionDisplayName, rpsListOrder, rpsFieldName, rpsDataType, rpsControlSQL, rpsControlSQLDatabase, rpsControlSQLOptions) VALUES (" & number & ", 'Client', 1, 'jobPaymentBy', 't', '', 'Dispatcher', 'contains')")
     End Sub
 
     Private Shared Function Grid(c As Control) As DataGridView
@@ -39,24 +27,24 @@ Public Class ReportTests
 
     <Fact>
     Public Sub GridReportShowsCompletedJobsOfAClient()
-        Dim f = PlanningTests.OpenMain()
+        Dim f = ProgramUnderTest.OpenMain()
         Execute("INSERT INTO Jobs (jobSusRID, jobPaymentBy) VALUES (7, 'Acme'), (2, 'Acme'), (7, 'Bolt'), (11, 'Acme')")
         f.mnuShowReports.PerformClick()
         f.tsbReport1.PerformClick()
         Dim uc = f.tcReports.SelectedTab.Controls.OfType(Of ucGridReport)().Single()
         uc.tstClientLike.Text = "acm"
         uc.tsbReportsRefresh.PerformClick()
-        PlanningTests.WaitFor(Function() uc.gexGridReport.RowCount > 0)
+        Dialogs.WaitFor(Function() uc.gexGridReport.RowCount > 0)
         Assert.Equal(1, uc.gexGridReport.RowCount)
         uc.tsbAllJobs.Checked = True
         uc.tsbReportsRefresh.PerformClick()
-        PlanningTests.WaitFor(Function() uc.gexGridReport.RowCount > 1)
+        Dialogs.WaitFor(Function() uc.gexGridReport.RowCount > 1)
         Assert.Equal(2, uc.gexGridReport.RowCount)
     End Sub
 
     <Fact>
     Public Sub CrystalReportAsksForTheClientAndShowsItsJobs()
-        Dim f = PlanningTests.OpenMain()
+        Dim f = ProgramUnderTest.OpenMain()
         Execute("INSERT INTO Jobs (jobJobNumber, jobSusRID, jobPaymentBy) VALUES (1, 7, 'Acme'), (2, 7, 'Bolt'), (3, 25, 'Acme')")
         AddCrystalReport(7, "Title=Jobs by client" & vbLf & "txoDatabaseName=Dispatcher" & vbLf & "txoSelectQuery=SELECT jobJobNumber, jobPaymentBy FROM Jobs" & vbLf &
                             "txoWhereClause=WHERE jobSusRID <> 25" & vbLf & "txoOrderBy=ORDER BY jobJobNumber" & vbLf)
@@ -70,34 +58,19 @@ Public Class ReportTests
                 Dialogs.Control(Of Button)(r, "btnApply").PerformClick()
             End Sub)
         uc.tsbRefresh.PerformClick()
-        PlanningTests.WaitFor(Function() uc.crViewer.ReportSource IsNot Nothing)
+        Dialogs.WaitFor(Function() uc.crViewer.ReportSource IsNot Nothing)
         Dim rows = Grid(uc.crViewer).Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).ToList()
         Assert.Equal({"1"}, rows.Select(Function(r) CStr(r.Cells(0).FormattedValue)))
         Dim file = Path.Combine(DataFolder, "jobs.xls")
-        AnswerFileDialog(file)
+        Dialogs.AnswerFileDialog(file)
         Dialogs.Answer(Of frmInfoBox)(Sub(i) i.btnOne.PerformClick())
         uc.tsbExportToExcel.PerformClick()
         Assert.Contains("Acme", IO.File.ReadAllText(file))
     End Sub
 
-    ''' <summary>Answers the next file dialog (Mono's own dialog form) by typing the path and pressing Open/Save.</summary>
-    Friend Shared Sub AnswerFileDialog(path As String)
-        Dim tmr As New Timer With {.Interval = 50}
-        AddHandler tmr.Tick, Sub()
-                                 Dim f = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Visible AndAlso x.GetType().Name = "DialogForm")
-                                 If f Is Nothing Then Return
-                                 tmr.Dispose()
-                                 Dim fd = f.GetType().GetField("owner", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
-                                 Dim field = Function(n As String) fd.GetType().BaseType.GetField(n, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(fd)
-                                 CType(field("fileNameComboBox"), ComboBox).Text = path
-                                 CType(field("openSaveButton"), Button).PerformClick()
-                             End Sub
-        tmr.Start()
-    End Sub
-
     <Fact>
     Public Sub ExportReportWritesTheClientsJobsToExcel()
-        Dim f = PlanningTests.OpenMain()
+        Dim f = ProgramUnderTest.OpenMain()
         Execute("INSERT INTO Jobs (jobJobNumber, jobPaymentBy, jobNumericLong1) VALUES (1, 'Acme', 1500), (2, 'Bolt', 20)")
         Dim rpt As New LansatoExportReport With {.Name = "Durations", .SQLSelect = "SELECT jobJobNumber, jobNumericLong1 FROM Jobs", .SQLOrderBy = "ORDER BY jobJobNumber"}
         rpt.ReportColumns.Add(New LansatoExportReportColumn("jobJobNumber", "Job", GetType(Integer)))
@@ -110,7 +83,7 @@ Public Class ReportTests
         Dialogs.Answer(Of frmReportFilter)(
             Sub(r)
                 r.Controls.Find("txtTextNumeric", True).Single().Text = "Acme"
-                AnswerFileDialog(file)
+                Dialogs.AnswerFileDialog(file)
                 Dialogs.Control(Of Button)(r, "btnApply").PerformClick()
             End Sub)
         Dim info As String = Nothing
@@ -119,7 +92,7 @@ Public Class ReportTests
                                           i.btnOne.PerformClick()
                                       End Sub)
         CType(f.mnuExport.DropDownItems("Durations"), ToolStripMenuItem).PerformClick()
-        PlanningTests.WaitFor(Function() info IsNot Nothing)
+        Dialogs.WaitFor(Function() info IsNot Nothing)
         Assert.StartsWith("1 record exported to", info)
         Using book As New ClosedXML.Excel.XLWorkbook(file)
             Dim sheet = book.Worksheet(1)
@@ -128,38 +101,29 @@ Public Class ReportTests
         End Using
     End Sub
 
-    Private Shared Sub PressKey(f As Form, keys As Keys)
-        f.GetType().GetMethod("OnKeyDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, {New KeyEventArgs(keys)})
-    End Sub
-
     <Fact>
     Public Sub ReportMaintenanceAddsAReportFromAFile()
-        Dim f = PlanningTests.OpenMain()
+        Dim f = ProgramUnderTest.OpenMain()
         Dim layout = Path.Combine(DataFolder, "zones.rpt")
         File.WriteAllText(layout, "Title=Zones" & vbLf & "txoDatabaseName=Dispatcher" & vbLf & "txoSelectQuery=SELECT zonDisplayName FROM Zones" & vbLf)
-        PressKey(f, Keys.Control Or Keys.F10)
+        Dialogs.Raise(f, "OnKeyDown", New KeyEventArgs(Keys.Control Or Keys.F10))
         Dim uc = f.tcReports.TabPages("Report Maintenance").Controls.OfType(Of ucCrystalMaintenance)().Single()
         uc.tsbAddReport.PerformClick()
         Dim grid = uc.gexCrystalMaintenance
         grid.Row = 0
         grid.SetValue("rptReportDisplayName", "Zones")
         grid.SetValue("rptReportNumber", 9)
-        AnswerFileDialog(layout)
+        Dialogs.AnswerFileDialog(layout)
         Dim buttonClick = CType(GetType(Janus.Windows.GridEX.GridEX).GetField("ColumnButtonClickEvent", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(grid), [Delegate])
         buttonClick.DynamicInvoke(grid, New Janus.Windows.GridEX.ColumnActionEventArgs(grid.RootTable.Columns("rptReport")))
         uc.tsbClose.PerformClick()
-        Using cmd = modDatabaseLocation.ZenveraLibConn.CreateCommand()
-            cmd.CommandText = "SELECT rptReportDisplayName || ':' || CAST(rptReport AS TEXT) FROM zenveraReports WHERE rptReportNumber = 9"
-            cmd.Connection.Open()
-            Assert.Equal("Zones:" & File.ReadAllText(layout), CStr(cmd.ExecuteScalar()))
-            cmd.Connection.Close()
-        End Using
+        Assert.Equal("Zones:" & File.ReadAllText(layout), CStr(ZenveraScalar("SELECT rptReportDisplayName || ':' || CAST(rptReport AS TEXT) FROM zenveraReports WHERE rptReportNumber = 9")))
     End Sub
 
     <Fact>
     Public Sub ExportReportMaintenanceSavesANewReportToTheDatabase()
-        Dim f = PlanningTests.OpenMain()
-        PressKey(f, Keys.Control Or Keys.F11)
+        Dim f = ProgramUnderTest.OpenMain()
+        Dialogs.Raise(f, "OnKeyDown", New KeyEventArgs(Keys.Control Or Keys.F11))
         Dim uc = f.tcReports.TabPages("Export Report Maintenance").Controls.OfType(Of ucExportReportMaintenance)().Single()
         uc.tsbNew.PerformClick()
         uc.txtReportName.Text = "Zones list"
@@ -175,14 +139,14 @@ Public Class ReportTests
 
     <Fact>
     Public Sub ReportPromptsAndSortOrderMakeTheQuery()
-        Dim f = PlanningTests.OpenMain()
+        Dim f = ProgramUnderTest.OpenMain()
         Execute("INSERT INTO Jobs (jobJobNumber, jobPaymentBy, jobDTRequired) VALUES (1, 'O''Brien', '2026-12-10 09:00:00'), (2, 'O''Brien', '2026-12-10 23:30:00'), " &
                 "(3, 'O''Brien', '2026-12-11 00:00:01'), (4, 'O''Brien', '2026-12-09 00:00:00'), (5, 'Bolt', '2026-12-10 10:00:00')")
         AddCrystalReport(8, "Title=Jobs" & vbLf & "txoDatabaseName=Dispatcher" & vbLf & "txoSelectQuery=SELECT jobJobNumber FROM Jobs" & vbLf & "txoOrderBy=ORDER BY jobJobNumber" & vbLf)
-        ZenveraExecute("UPDATE zenveraReportSelection SET rpsControlSQLOptions = '=' WHERE rpsReportNumber = 8")
-        ZenveraExecute("INSERT INTO zenveraReportSelection (rpsReportNumber, rpsSelectionDisplayName, rpsListOrder, rpsFieldName, rpsDataType, rpsControlSQL, rpsControlSQLDatabase, rpsControlSQLOptions) VALUES " &
+        ZenveraScalar("UPDATE zenveraReportSelection SET rpsControlSQLOptions = '=' WHERE rpsReportNumber = 8")
+        ZenveraScalar("INSERT INTO zenveraReportSelection (rpsReportNumber, rpsSelectionDisplayName, rpsListOrder, rpsFieldName, rpsDataType, rpsControlSQL, rpsControlSQLDatabase, rpsControlSQLOptions) VALUES " &
                        "(8, 'Required', 2, 'jobDTRequired', 'dr', '', 'Dispatcher', ''), (8, 'Job', 3, 'jobJobNumber', 'n', '', 'Dispatcher', '>=')")
-        ZenveraExecute("INSERT INTO zenveraReportSortOrder (rpoReportNumber, rpoFieldIndex, rpoFieldName, rpoSortOrder, rpoListOrder) VALUES (8, 0, 'jobJobNumber', 1, 1)")
+        ZenveraScalar("INSERT INTO zenveraReportSortOrder (rpoReportNumber, rpoFieldIndex, rpoFieldName, rpoSortOrder, rpoListOrder) VALUES (8, 0, 'jobJobNumber', 1, 1)")
         f.LoadReportsFromDatabase()
         f.mnuShowReports.PerformClick()
         CType(f.tsReports.Items("8"), ToolStripButton).PerformClick()
@@ -199,7 +163,7 @@ Public Class ReportTests
                 Dialogs.Control(Of Button)(r, "btnApply").PerformClick()
             End Sub)
         uc.tsbRefresh.PerformClick()
-        PlanningTests.WaitFor(Function() uc.crViewer.ReportSource IsNot Nothing)
+        Dialogs.WaitFor(Function() uc.crViewer.ReportSource IsNot Nothing)
         Dim rows = Grid(uc.crViewer).Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow)
         Assert.Equal({"4", "2"}, rows.Select(Function(r) CStr(r.Cells(0).FormattedValue)))
     End Sub

@@ -15,55 +15,11 @@ Public Class SetupTests
         f.mnuAdminLogin.PerformClick()
     End Sub
 
-    ''' <summary>Types a value into a cell of the grid (ticks a check box cell) as the user does;
-    ''' commit leaves the row (GridEX UpdateData).</summary>
-    Private Shared Sub EditCell(grid As GridEX, row As Integer, columnKey As String, value As Object, Optional commit As Boolean = True)
-        Dim dgv = grid.Controls.OfType(Of DataGridView)().First()
-        dgv.CurrentCell = dgv.Rows(row).Cells(dgv.Columns.Cast(Of DataGridViewColumn)().First(Function(c) CType(c.Tag, GridEXColumn).Key = columnKey).Index)
-        dgv.BeginEdit(True)
-        If TypeOf dgv.CurrentCell Is DataGridViewCheckBoxCell Then
-            CType(dgv.CurrentCell, IDataGridViewEditingCell).EditingCellFormattedValue = value
-            dgv.NotifyCurrentCellDirty(True)
-        Else
-            dgv.EditingControl.Text = CStr(value)
-        End If
-        dgv.EndEdit()
-        If commit Then grid.UpdateData()
-    End Sub
-
-    ''' <summary>A key pressed on a form or control (KeyDown as Windows Forms raises it).</summary>
-    Private Shared Sub PressKey(c As Control, key As Keys)
-        GetType(Control).GetMethod("OnKeyDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {New KeyEventArgs(key)})
-    End Sub
-
     ''' <summary>A user's drag of a column: the grid moves it and raises ColumnMoved.</summary>
     Private Shared Sub DragColumn(grid As GridEX, col As GridEXColumn, position As Integer)
         col.Position = position
         Dim d = CType(GetType(GridEX).GetField("ColumnMovedEvent", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(grid), [Delegate])
         d.DynamicInvoke(grid, New ColumnActionEventArgs(col))
-    End Sub
-
-    Private Shared Function ZenveraScalar(sql As String) As Object
-        Using cmd = modDatabaseLocation.ZenveraLibConn.CreateCommand()
-            cmd.CommandText = sql
-            cmd.Connection.Open()
-            Try
-                Return cmd.ExecuteScalar()
-            Finally
-                cmd.Connection.Close()
-            End Try
-        End Using
-    End Function
-
-    ''' <summary>Answers the next file dialog (Mono's own dialog form) with the given file.</summary>
-    Private Shared Sub ChooseFile(file As String)
-        Dialogs.Answer(Function(x) x.GetType().Name = "DialogForm",
-                       Sub(d)
-                           Dim fd = d.GetType().GetField("owner", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(d)
-                           Dim field = Function(n As String) GetType(FileDialog).GetField(n, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(fd)
-                           CType(field("fileNameComboBox"), ComboBox).Text = file
-                           CType(field("openSaveButton"), Button).PerformClick()
-                       End Sub)
     End Sub
 
     <Fact>
@@ -122,9 +78,9 @@ Public Class SetupTests
         Dialogs.Answer(Of frmUsers)(
             Sub(u)
                 Dim grid = u.ucUserSetup.gexUsers
-                Dim newRow = grid.Controls.OfType(Of DataGridView)().First().Rows.Count - 1
-                EditCell(grid, newRow, "usrName", "anne", False)
-                EditCell(grid, newRow, "usrPassword", "secret")
+                Dim newRow = Dialogs.Table(grid).Rows.Count - 1
+                Dialogs.TypeIn(grid, "usrName", "anne", newRow, False)
+                Dialogs.TypeIn(grid, "usrPassword", "secret", newRow)
                 u.btnClose.PerformClick()
             End Sub)
         f.mnuUsers.PerformClick()
@@ -137,7 +93,7 @@ Public Class SetupTests
         AdminLogin(f)
         Dialogs.Answer(Of frmGridCustomLabels)(
             Sub(c)
-                EditCell(c.gexCustomLabels, 0, "flbFieldLabel", "Docket")
+                Dialogs.TypeIn(c.gexCustomLabels, "flbFieldLabel", "Docket", 0)
                 c.btnClose.PerformClick()
             End Sub)
         f.mnuJobsLabels.PerformClick()
@@ -153,7 +109,7 @@ Public Class SetupTests
             Sub(v)
                 Dim row = v.gexColumnVisibility.GetRows().First(Function(r) Not CBool(r.Cells("grdColVisible").Value))
                 key = CStr(row.Cells("fsrFieldName").Value)
-                EditCell(v.gexColumnVisibility, row.Position, "grdColVisible", True)
+                Dialogs.TypeIn(v.gexColumnVisibility, "grdColVisible", True, row.Position)
                 v.btnClose.PerformClick()
             End Sub)
         f.mnuToDispatchVisibilty.PerformClick()
@@ -208,14 +164,14 @@ Public Class SetupTests
         Dialogs.Answer(Of frmRunCustomSqlScript)(
             Sub(r)
                 For i = 1 To 2
-                    ChooseFile(file)
+                    Dialogs.AnswerFileDialog(file)
                     r.btnSelect.PerformClick()
                     r.btnRun.PerformClick()
                 Next
                 r.Close()
             End Sub)
         Using Dialogs.WatchMessageBoxes()
-            PressKey(f, Keys.Control Or Keys.F12)
+            Dialogs.Raise(f, "OnKeyDown", New KeyEventArgs(Keys.Control Or Keys.F12))
         End Using
         Assert.Equal(1L, CLng(Scalar("SELECT COUNT(*) FROM Zones WHERE zonDisplayName = 'West'")))
         Assert.Equal({"The script has alreay been run, contact Software Support for assistance."}, Dialogs.Messages)
@@ -263,9 +219,9 @@ Public Class SetupTests
         AdminLogin(f)
         Dialogs.Answer(Of frmUsers)(
             Sub(u)
-                Dim dgv = u.ucUserSetup.gexUsers.Controls.OfType(Of DataGridView)().First()
+                Dim dgv = Dialogs.Table(u.ucUserSetup.gexUsers)
                 dgv.CurrentCell = dgv.Rows(0).Cells(dgv.FirstDisplayedScrollingColumnIndex)
-                PressKey(dgv, Keys.Delete)
+                Dialogs.Raise(dgv, "OnKeyDown", New KeyEventArgs(Keys.Delete))
                 u.ucUserSetup.chkEnableUserLogins.Checked = False
                 u.btnClose.PerformClick()
             End Sub)
@@ -283,7 +239,7 @@ Public Class SetupTests
         AdminLogin(f)
         Dialogs.Answer(Of frmGridColumnVisibility)(
             Sub(v)
-                PressKey(v, Keys.Control Or Keys.F10)
+                Dialogs.Raise(v, "OnKeyDown", New KeyEventArgs(Keys.Control Or Keys.F10))
                 v.btnClose.PerformClick()
             End Sub)
         f.mnuDispatchedVisibilty.PerformClick()

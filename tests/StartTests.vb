@@ -35,8 +35,7 @@ Public Class StartTests
         Dim h = f.Handle
         f.Size = New Drawing.Size(900, 700)
         f.mnuExit.PerformClick()
-        Dim saved As New DispatcherSettings(Path.Combine(DataFolder, "dispatcher.settings"), "test passkey")
-        saved.Load()
+        Dim saved = SavedSettings()
         Assert.True(f.IsDisposed)
         Assert.Equal(New Drawing.Size(900, 700), saved.MainFormSize)
         Assert.Equal(FormWindowState.Normal, saved.MainFormState)

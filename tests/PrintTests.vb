@@ -1,0 +1,32 @@
+Imports Janus.Windows.GridEX
+Imports Lorrinix.dispatchGate.modDispatchGateDispatcher
+Imports Lorrinix.dispatchGateJob
+
+' Print preview of a board (job 16), from frmMain's To Dispatch toolbar. Mono's preview control draws the pages
+' only with a printer: the test run needs CUPS running with a printer (cups-pdf's PDF queue).
+Public Class PrintTests
+
+    <Fact>
+    Public Sub PrintPreviewShowsTheBoardsPages()
+        Dim f = ProgramUnderTest.OpenMain(Sub()
+                                              For i = 1 To 30
+                                                  IDJ.CreateNewJob(New DispatchGateJobRecord With {.jobPaymentBy = "Acme", .jobSusRID = DispatchGateEnums.JobStatus.NewJob, .jobDTRequired = Date.Now})
+                                              Next
+                                          End Sub)
+        Dim doc As GridEXPrintDocument = Nothing
+        Using Dialogs.WatchMessageBoxes()
+            Dialogs.Answer(Of frmPrintPreview)(Sub(p)
+                                                   p.ppPrintPreview.Refresh()
+                                                   doc = CType(p.ppPrintPreview.Document, GridEXPrintDocument)
+                                                   p.tsbClose.PerformClick()
+                                               End Sub)
+            f.tsbToDispatchPrint.PerformClick()
+        End Using
+        Assert.Empty(Dialogs.Messages)
+        Assert.Same(f.gexToDispatch, doc.GridEX)
+        Assert.True(doc.DefaultPageSettings.Landscape)
+        ' The program numbers each page as the preview draws it: 31 lines in landscape make two pages.
+        Assert.Equal("Page 2 of 2", doc.PageFooterRight)
+    End Sub
+
+End Class
