@@ -35,7 +35,6 @@ Namespace Global.CrystalDecisions.CrystalReports.Engine
     End Class
 
     Public Class ReportObjects
-        Implements IEnumerable
         Private ReadOnly m_list As New List(Of ReportObject)
         Friend Sub Add(o As ReportObject)
             m_list.Add(o)
@@ -46,9 +45,6 @@ Namespace Global.CrystalDecisions.CrystalReports.Engine
                 Return m_list.Find(Function(o) String.Equals(o.Name, name, StringComparison.OrdinalIgnoreCase))
             End Get
         End Property
-        Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
-            Return m_list.GetEnumerator()
-        End Function
     End Class
 
     Public Class ReportDefinition

@@ -12,26 +12,11 @@ Namespace Global.System.Data.OleDb
         SmallInt = 2
         [Integer] = 3
         [Single] = 4
-        [Double] = 5
         Currency = 6
         [Date] = 7
-        BSTR = 8
         [Boolean] = 11
-        [Decimal] = 14
-        UnsignedTinyInt = 17
-        BigInt = 20
-        Guid = 72
-        Binary = 128
-        [Char] = 129
-        WChar = 130
-        Numeric = 131
-        DBDate = 133
-        DBTimeStamp = 135
-        VarChar = 200
-        LongVarChar = 201
         VarWChar = 202
         LongVarWChar = 203
-        VarBinary = 204
         LongVarBinary = 205
     End Enum
 
@@ -51,19 +36,9 @@ Namespace Global.System.Data.OleDb
         Public Sub New()
         End Sub
 
-        Public Sub New(ByVal cmdText As String)
-            CommandText = cmdText
-        End Sub
-
         Public Sub New(ByVal cmdText As String, ByVal connection As OleDbConnection)
             CommandText = cmdText
             m_Connection = connection
-        End Sub
-
-        Public Sub New(ByVal cmdText As String, ByVal connection As OleDbConnection, ByVal transaction As OleDbTransaction)
-            CommandText = cmdText
-            m_Connection = connection
-            m_Transaction = transaction
         End Sub
 
         Public Overrides Property CommandText As String
@@ -160,12 +135,8 @@ Namespace Global.System.Data.OleDb
             End Get
         End Property
 
-        Public Shadows Function CreateParameter() As OleDbParameter
-            Return New OleDbParameter()
-        End Function
-
         Protected Overrides Function CreateDbParameter() As Global.System.Data.Common.DbParameter
-            Return CreateParameter()
+            Return New OleDbParameter()
         End Function
 
         ''' <summary>Commands are compiled when they run; there is nothing to prepare ahead.</summary>
@@ -221,14 +192,7 @@ Namespace Global.System.Data.OleDb
             If m_Connection.State <> ConnectionState.Open Then Throw New InvalidOperationException(method & " requires an open and available Connection. The connection's current state is closed.")
             If m_CommandText.Length = 0 Then Throw New InvalidOperationException(method & ": CommandText property has not been initialized")
             Dim cmd As SqliteCommand = m_Connection.Inner.CreateCommand()
-            Select Case m_CommandType
-                Case CommandType.TableDirect
-                    cmd.CommandText = "SELECT * FROM [" & m_CommandText & "]"
-                Case CommandType.StoredProcedure
-                    Throw New NotSupportedException("Stored procedures are not supported by this provider.")
-                Case Else
-                    cmd.CommandText = SqlDialect.Translate(m_CommandText)
-            End Select
+            cmd.CommandText = SqlDialect.Translate(m_CommandText)
             cmd.CommandTimeout = m_CommandTimeout
             If m_Transaction IsNot Nothing Then cmd.Transaction = m_Transaction.Inner
             For Each p As OleDbParameter In m_Parameters
@@ -251,8 +215,6 @@ Namespace Global.System.Data.OleDb
         Private m_Direction As ParameterDirection = ParameterDirection.Input
         Private m_IsNullable As Boolean
         Private m_Size As Integer
-        Private m_Precision As Byte
-        Private m_Scale As Byte
         Private m_SourceColumn As String = String.Empty
         Private m_SourceColumnNullMapping As Boolean
         Private m_SourceVersion As DataRowVersion = DataRowVersion.Current
@@ -266,36 +228,12 @@ Namespace Global.System.Data.OleDb
             m_Value = value
         End Sub
 
-        Public Sub New(ByVal name As String, ByVal dataType As OleDbType)
-            m_Name = If(name, String.Empty)
-            OleDbType = dataType
-        End Sub
-
-        Public Sub New(ByVal name As String, ByVal dataType As OleDbType, ByVal size As Integer)
-            Me.New(name, dataType)
-            m_Size = size
-        End Sub
-
-        Public Sub New(ByVal name As String, ByVal dataType As OleDbType, ByVal size As Integer, ByVal srcColumn As String)
-            Me.New(name, dataType, size)
-            m_SourceColumn = If(srcColumn, String.Empty)
-        End Sub
-
-        Public Sub New(ByVal parameterName As String, ByVal dbType As OleDbType, ByVal size As Integer, ByVal direction As ParameterDirection, ByVal isNullable As Boolean, ByVal precision As Byte, ByVal scale As Byte, ByVal srcColumn As String, ByVal srcVersion As DataRowVersion, ByVal value As Object)
-            Me.New(parameterName, dbType, size, srcColumn)
-            m_Direction = direction
-            m_IsNullable = isNullable
-            m_Precision = precision
-            m_Scale = scale
-            m_SourceVersion = srcVersion
-            m_Value = value
-        End Sub
-
         Public Sub New(ByVal parameterName As String, ByVal dbType As OleDbType, ByVal size As Integer, ByVal direction As ParameterDirection, ByVal precision As Byte, ByVal scale As Byte, ByVal sourceColumn As String, ByVal sourceVersion As DataRowVersion, ByVal sourceColumnNullMapping As Boolean, ByVal value As Object)
-            Me.New(parameterName, dbType, size, sourceColumn)
+            m_Name = If(parameterName, String.Empty)
+            OleDbType = dbType
+            m_Size = size
+            m_SourceColumn = If(sourceColumn, String.Empty)
             m_Direction = direction
-            m_Precision = precision
-            m_Scale = scale
             m_SourceVersion = sourceVersion
             m_SourceColumnNullMapping = sourceColumnNullMapping
             m_Value = value
@@ -360,24 +298,6 @@ Namespace Global.System.Data.OleDb
             End Set
         End Property
 
-        Public Overrides Property Precision As Byte
-            Get
-                Return m_Precision
-            End Get
-            Set(ByVal value As Byte)
-                m_Precision = value
-            End Set
-        End Property
-
-        Public Overrides Property Scale As Byte
-            Get
-                Return m_Scale
-            End Get
-            Set(ByVal value As Byte)
-                m_Scale = value
-            End Set
-        End Property
-
         Public Overrides Property SourceColumn As String
             Get
                 Return m_SourceColumn
@@ -414,10 +334,6 @@ Namespace Global.System.Data.OleDb
             End Set
         End Property
 
-        Public Overrides Function ToString() As String
-            Return m_Name
-        End Function
-
         ''' <summary>The value in the form the SQLite databases store it.</summary>
         Friend Function StoredValue() As Object
             Dim v As Object = m_Value
@@ -429,7 +345,7 @@ Namespace Global.System.Data.OleDb
                 Case OleDbType.Boolean
                     If TypeOf v Is String Then Return If(Boolean.Parse(CStr(v)), 1, 0)
                     Return If(Convert.ToDouble(v, Globalization.CultureInfo.InvariantCulture) <> 0, 1, 0)
-                Case OleDbType.Date, OleDbType.DBDate, OleDbType.DBTimeStamp
+                Case OleDbType.Date
                     If TypeOf v Is String Then Return SqlDialect.DateText(Date.Parse(CStr(v), Globalization.CultureInfo.CurrentCulture))
             End Select
             If TypeOf v Is Decimal Then Return Decimal.ToDouble(CDec(v))
@@ -441,18 +357,11 @@ Namespace Global.System.Data.OleDb
             Select Case t
                 Case OleDbType.SmallInt : Return DbType.Int16
                 Case OleDbType.Integer : Return DbType.Int32
-                Case OleDbType.BigInt : Return DbType.Int64
-                Case OleDbType.UnsignedTinyInt : Return DbType.Byte
                 Case OleDbType.Single : Return DbType.Single
-                Case OleDbType.Double : Return DbType.Double
                 Case OleDbType.Currency : Return DbType.Currency
-                Case OleDbType.Decimal, OleDbType.Numeric : Return DbType.Decimal
-                Case OleDbType.Date, OleDbType.DBTimeStamp : Return DbType.DateTime
-                Case OleDbType.DBDate : Return DbType.Date
+                Case OleDbType.Date : Return DbType.DateTime
                 Case OleDbType.Boolean : Return DbType.Boolean
-                Case OleDbType.Guid : Return DbType.Guid
-                Case OleDbType.Binary, OleDbType.VarBinary, OleDbType.LongVarBinary : Return DbType.Binary
-                Case OleDbType.Char, OleDbType.VarChar, OleDbType.LongVarChar : Return DbType.AnsiString
+                Case OleDbType.LongVarBinary : Return DbType.Binary
                 Case Else : Return DbType.String
             End Select
         End Function
@@ -467,40 +376,16 @@ Namespace Global.System.Data.OleDb
         Friend Sub New()
         End Sub
 
-        Default Public Shadows Property Item(ByVal index As Integer) As OleDbParameter
+        Default Public Shadows ReadOnly Property Item(ByVal index As Integer) As OleDbParameter
             Get
                 Return m_Items(index)
             End Get
-            Set(ByVal value As OleDbParameter)
-                m_Items(index) = value
-            End Set
-        End Property
-
-        Default Public Shadows Property Item(ByVal parameterName As String) As OleDbParameter
-            Get
-                Return m_Items(RequireIndex(parameterName))
-            End Get
-            Set(ByVal value As OleDbParameter)
-                m_Items(RequireIndex(parameterName)) = value
-            End Set
         End Property
 
         Public Overloads Function Add(ByVal value As OleDbParameter) As OleDbParameter
             If value Is Nothing Then Throw New ArgumentNullException("value")
             m_Items.Add(value)
             Return value
-        End Function
-
-        Public Overloads Function Add(ByVal parameterName As String, ByVal oleDbType As OleDbType) As OleDbParameter
-            Return Add(New OleDbParameter(parameterName, oleDbType))
-        End Function
-
-        Public Overloads Function Add(ByVal parameterName As String, ByVal oleDbType As OleDbType, ByVal size As Integer) As OleDbParameter
-            Return Add(New OleDbParameter(parameterName, oleDbType, size))
-        End Function
-
-        Public Overloads Function Add(ByVal parameterName As String, ByVal oleDbType As OleDbType, ByVal size As Integer, ByVal sourceColumn As String) As OleDbParameter
-            Return Add(New OleDbParameter(parameterName, oleDbType, size, sourceColumn))
         End Function
 
         Public Function AddWithValue(ByVal parameterName As String, ByVal value As Object) As OleDbParameter
@@ -563,24 +448,6 @@ Namespace Global.System.Data.OleDb
         Public Overrides Sub Insert(ByVal index As Integer, ByVal value As Object)
             m_Items.Insert(index, CType(value, OleDbParameter))
         End Sub
-
-        Public Overrides ReadOnly Property IsFixedSize As Boolean
-            Get
-                Return False
-            End Get
-        End Property
-
-        Public Overrides ReadOnly Property IsReadOnly As Boolean
-            Get
-                Return False
-            End Get
-        End Property
-
-        Public Overrides ReadOnly Property IsSynchronized As Boolean
-            Get
-                Return False
-            End Get
-        End Property
 
         Public Overrides Sub Remove(ByVal value As Object)
             m_Items.Remove(TryCast(value, OleDbParameter))

@@ -21,7 +21,6 @@ Namespace Global.System.Data.OleDb
 
         Private m_ConnectionString As String = String.Empty
         Private m_Inner As SqliteConnection
-        Private m_IsSqlServer As Boolean
         Private m_ProviderSource As String = String.Empty
 
         Public Sub New()
@@ -76,13 +75,6 @@ Namespace Global.System.Data.OleDb
             End Get
         End Property
 
-        ''' <summary>True when the connection string names the SQL Server stand-in (SQLOLEDB).</summary>
-        Friend ReadOnly Property IsSqlServer As Boolean
-            Get
-                Return m_IsSqlServer
-            End Get
-        End Property
-
         Friend ReadOnly Property ProviderSource As String
             Get
                 Return m_ProviderSource
@@ -133,26 +125,14 @@ Namespace Global.System.Data.OleDb
             Throw New NotSupportedException("ChangeDatabase is not supported by this provider.")
         End Sub
 
-        Public Shadows Function BeginTransaction() As OleDbTransaction
-            Return BeginTransaction(IsolationLevel.ReadCommitted)
-        End Function
-
-        Public Shadows Function BeginTransaction(ByVal isolationLevel As IsolationLevel) As OleDbTransaction
+        Protected Overrides Function BeginDbTransaction(ByVal isolationLevel As IsolationLevel) As Global.System.Data.Common.DbTransaction
             If m_Inner Is Nothing Then Throw New InvalidOperationException("BeginTransaction requires an open and available Connection. The connection's current state is closed.")
             ' SQLite takes the write lock at BEGIN IMMEDIATE, so two writers never deadlock mid-way.
             Return New OleDbTransaction(Me, m_Inner.BeginTransaction(IsolationLevel.Serializable), isolationLevel)
         End Function
 
-        Protected Overrides Function BeginDbTransaction(ByVal isolationLevel As IsolationLevel) As Global.System.Data.Common.DbTransaction
-            Return BeginTransaction(isolationLevel)
-        End Function
-
-        Public Shadows Function CreateCommand() As OleDbCommand
-            Return New OleDbCommand(String.Empty, Me)
-        End Function
-
         Protected Overrides Function CreateDbCommand() As Global.System.Data.Common.DbCommand
-            Return CreateCommand()
+            Return New OleDbCommand(String.Empty, Me)
         End Function
 
         Friend Const E_FAIL As Integer = -2147467259
@@ -164,14 +144,12 @@ Namespace Global.System.Data.OleDb
             Dim provider As String = GetPart(parts, "Provider")
             Dim source As String = GetPart(parts, "Data Source")
             If provider.StartsWith("Microsoft.ACE.OLEDB", StringComparison.OrdinalIgnoreCase) OrElse provider.StartsWith("Microsoft.Jet.OLEDB", StringComparison.OrdinalIgnoreCase) Then
-                m_IsSqlServer = False
                 m_ProviderSource = "Microsoft Access Database Engine"
                 If source.Length = 0 OrElse Not Global.System.IO.File.Exists(source) Then
                     Throw New OleDbException(String.Format("Could not find file '{0}'.", source), E_FAIL, "3024", 0, m_ProviderSource, Nothing)
                 End If
                 Return source
             ElseIf provider.StartsWith("SQLOLEDB", StringComparison.OrdinalIgnoreCase) Then
-                m_IsSqlServer = True
                 m_ProviderSource = "Microsoft OLE DB Provider for SQL Server"
                 Dim folder As String = SqlServerRoot
                 ' "SERVER\INSTANCE" is the folder SERVER/INSTANCE; a port after a comma is ignored.
@@ -234,12 +212,6 @@ Namespace Global.System.Data.OleDb
             m_Level = level
         End Sub
 
-        Public Shadows ReadOnly Property Connection As OleDbConnection
-            Get
-                Return m_Connection
-            End Get
-        End Property
-
         Protected Overrides ReadOnly Property DbConnection As Global.System.Data.Common.DbConnection
             Get
                 Return m_Connection
@@ -275,7 +247,7 @@ Namespace Global.System.Data.OleDb
             MyBase.New(message, inner)
             HResult = errorCode
             Me.Source = source
-            m_Errors = New OleDbErrorCollection(New OleDbError(message, nativeError, source, sqlState))
+            m_Errors = New OleDbErrorCollection(New OleDbError(message, nativeError, sqlState))
         End Sub
 
         Public ReadOnly Property Errors As OleDbErrorCollection
@@ -309,13 +281,11 @@ Namespace Global.System.Data.OleDb
     Public NotInheritable Class OleDbError
         Private ReadOnly m_Message As String
         Private ReadOnly m_NativeError As Integer
-        Private ReadOnly m_Source As String
         Private ReadOnly m_SqlState As String
 
-        Friend Sub New(ByVal message As String, ByVal nativeError As Integer, ByVal source As String, ByVal sqlState As String)
+        Friend Sub New(ByVal message As String, ByVal nativeError As Integer, ByVal sqlState As String)
             m_Message = message
             m_NativeError = nativeError
-            m_Source = source
             m_SqlState = sqlState
         End Sub
 
@@ -331,26 +301,14 @@ Namespace Global.System.Data.OleDb
             End Get
         End Property
 
-        Public ReadOnly Property Source As String
-            Get
-                Return m_Source
-            End Get
-        End Property
-
         Public ReadOnly Property SQLState As String
             Get
                 Return m_SqlState
             End Get
         End Property
-
-        Public Overrides Function ToString() As String
-            Return m_Message
-        End Function
     End Class
 
     Public NotInheritable Class OleDbErrorCollection
-        Implements IEnumerable
-
         Private ReadOnly m_Items As New List(Of OleDbError)
 
         Friend Sub New(ByVal ParamArray items() As OleDbError)
@@ -368,10 +326,6 @@ Namespace Global.System.Data.OleDb
                 Return m_Items(index)
             End Get
         End Property
-
-        Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
-            Return m_Items.GetEnumerator()
-        End Function
     End Class
 
 End Namespace
