@@ -54,6 +54,7 @@ Public Class PlanningTests
     Public Sub AddARecurringJobWithADailyPattern()
         Dim f = ProgramUnderTest.OpenMain()
         f.mnuShowRecurringJobs.PerformClick()
+        Dim patternsShown As Boolean
         Dialogs.Answer(Of frmRecurringJobCard)(
             Sub(c)
                 c.gexRecurring.SetValue("jobPaymentBy", "Acme Freight")
@@ -65,9 +66,12 @@ Public Class PlanningTests
                         Dialogs.Control(Of Button)(p, "btnOK").PerformClick()
                     End Sub)
                 c.tsbAddNewRecurrence.PerformClick()
+                ' The card's Recurrence Pattern panel shows the pattern just added.
+                patternsShown = c.gexRecurrencePattern.Visible AndAlso c.gexRecurrencePattern.RowCount = 1
                 c.tsbClose.PerformClick()
             End Sub)
         f.tsbRecurringAddNew.PerformClick()
+        Assert.True(patternsShown)
         Dim rid = CLng(Scalar("SELECT jobJobRID FROM RecurringJobs WHERE jobPaymentBy = 'Acme Freight'"))
         Assert.Equal(2L, CLng(Scalar("SELECT repDailyNumOfDays FROM RecurrencePattern WHERE repJobRID = " & rid)))
         WaitFor(Function() f.gexRecurring.RowCount > 0 AndAlso f.gexRecurrencePattern.RowCount > 0)

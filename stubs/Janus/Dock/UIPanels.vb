@@ -1,6 +1,6 @@
 ' Stand-in for Janus.Windows.UI.Dock (Janus docking panels): UIPanelManager lays the panels the designer
 ' registers (AddDockPanelInfo) out on its container with plain WinForms docking; UIPanel / UIPanelGroup are
-' Panels with a caption strip, a group stacks its panels top to bottom. Closed hides a panel.
+' Panels with a caption strip, a group stacks its panels top to bottom. A panel shows unless Closed.
 ' Floating, drag-docking and auto-hide tabs are not offered: panels always stay docked (AutoHide is kept
 ' as a setting only).
 Imports System.ComponentModel
@@ -151,6 +151,8 @@ Namespace Global.Janus.Windows.UI.Dock
         Private Sub Apply(p As UIPanelBase)
             Dim info As DockInfo
             If Not m_info.TryGetValue(p.Id, info) Then Return
+            ' The manager shows each of its panels unless it is closed (Closed, not Visible, is a panel's shown state).
+            p.Visible = Not p.Closed
             If info.ParentId = Guid.Empty Then
                 p.DockStyle = info.DockStyle
                 If info.Size.Width > 0 AndAlso info.Size.Height > 0 Then p.Size = info.Size
