@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports Lorrinix.dispatchGate.modDispatchGateDispatcher
 
 ' Reports (jobs 37-41): each through the frmMain menu item, toolbar button or key that starts it,
@@ -104,20 +103,31 @@ Public Class ReportTests
     <Fact>
     Public Sub ReportMaintenanceAddsAReportFromAFile()
         Dim f = ProgramUnderTest.OpenMain()
-        Dim layout = Path.Combine(DataFolder, "zones.rpt")
+        Dim layout = Path.Combine(DataFolder, "zones.rpt"), icon = Path.Combine(DataFolder, "zones.png")
         File.WriteAllText(layout, "Title=Zones" & vbLf & "txoDatabaseName=Dispatcher" & vbLf & "txoSelectQuery=SELECT zonDisplayName FROM Zones" & vbLf)
+        File.WriteAllText(icon, "icon")
         Dialogs.Raise(f, "OnKeyDown", New KeyEventArgs(Keys.Control Or Keys.F10))
         Dim uc = f.tcReports.TabPages("Report Maintenance").Controls.OfType(Of ucCrystalMaintenance)().Single()
         uc.tsbAddReport.PerformClick()
         Dim grid = uc.gexCrystalMaintenance
-        grid.Row = 0
-        grid.SetValue("rptReportDisplayName", "Zones")
-        grid.SetValue("rptReportNumber", 9)
+        Dialogs.WaitFor(Function() Dialogs.Table(grid).RowCount > 0)
+        Dialogs.TypeIn(grid, "rptReportDisplayName", "Zones", 0)
+        Dialogs.TypeIn(grid, "rptReportNumber", "9", 0)
         Dialogs.AnswerFileDialog(layout)
-        Dim buttonClick = CType(GetType(Janus.Windows.GridEX.GridEX).GetField("ColumnButtonClickEvent", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(grid), [Delegate])
-        buttonClick.DynamicInvoke(grid, New Janus.Windows.GridEX.ColumnActionEventArgs(grid.RootTable.Columns("rptReport")))
+        ClickCellButton(grid, "rptReport")
+        Dialogs.AnswerFileDialog(icon)
+        ClickCellButton(grid, "rptDisplayIcon")
         uc.tsbClose.PerformClick()
-        Assert.Equal("Zones:" & File.ReadAllText(layout), CStr(ZenveraScalar("SELECT rptReportDisplayName || ':' || CAST(rptReport AS TEXT) FROM zenveraReports WHERE rptReportNumber = 9")))
+        Assert.Equal("Zones:" & File.ReadAllText(layout) & ":icon", CStr(ZenveraScalar("SELECT rptReportDisplayName || ':' || CAST(rptReport AS TEXT) || ':' || CAST(rptDisplayIcon AS TEXT) FROM zenveraReports WHERE rptReportNumber = 9")))
+    End Sub
+
+    ''' <summary>Clicks the button at the right end of a cell of the grid's current row.</summary>
+    Private Shared Sub ClickCellButton(grid As Janus.Windows.GridEX.GridEX, key As String)
+        Dim dgv = Dialogs.Table(grid)
+        Dim r = dgv.GetCellDisplayRectangle(dgv.Columns.Cast(Of DataGridViewColumn)().First(Function(c) CType(c.Tag, Janus.Windows.GridEX.GridEXColumn).Key = key).Index, grid.Row, False)
+        For Each name In {"OnMouseDown", "OnMouseUp", "OnMouseClick"}
+            Dialogs.Raise(dgv, name, New MouseEventArgs(MouseButtons.Left, 1, r.Right - 6, r.Top + r.Height \ 2, 0))
+        Next
     End Sub
 
     <Fact>

@@ -143,7 +143,6 @@ Namespace Global.Janus.Windows.GridEX
         Public Property FormatStyles As New GridEXFormatStyleCollection
         Public ReadOnly Property Layouts As New GridEXLayoutCollection
         Public ReadOnly Property DropDowns As New GridEXDropDownCollection
-        Public Property DesignTimeLayout As GridEXLayout
         Public Property CardCaptionFormatStyle As New GridEXFormatStyle
         Public Property CardColumnHeaderFormatStyle As New GridEXFormatStyle
         Public Property CardCaptionPrefix As String
@@ -1490,6 +1489,23 @@ Namespace Global.Janus.Windows.GridEX
             col.SetWidthQuiet(e.Column.Width)
             RaiseEvent SizingColumn(Me, New SizingColumnEventArgs(col))
         End Sub
+
+#End Region
+
+#Region "Designer layout"
+
+        Private _designTimeLayout As GridEXLayout
+
+        ''' <summary>The designer's layout: the columns its layout string names join the root table.</summary>
+        Public Property DesignTimeLayout As GridEXLayout
+            Get
+                Return _designTimeLayout
+            End Get
+            Set(value As GridEXLayout)
+                _designTimeLayout = value
+                If value IsNot Nothing Then value.ApplyTo(RootTable)
+            End Set
+        End Property
 
 #End Region
 

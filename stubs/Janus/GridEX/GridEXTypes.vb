@@ -5,11 +5,26 @@ Imports System.ComponentModel
 
 Namespace Global.Janus.Windows.GridEX
 
-    ''' <summary>A designer layout. Its layout string is not interpreted (the grid takes its columns from the data).</summary>
+    ''' <summary>A designer layout. As a grid's DesignTimeLayout, the columns its layout string names (Janus's
+    ''' GridEXLayoutData: RootTable, Columns, a ColumnN element per column with its settings as elements) join the
+    ''' root table; other columns still come from the data.</summary>
     Public Class GridEXLayout
         Public Property Key As String
         Public Property IsCurrentLayout As Boolean
         Public Property LayoutString As String
+
+        Friend Sub ApplyTo(table As GridEXTable)
+            If String.IsNullOrWhiteSpace(LayoutString) Then Return
+            Dim columns = Xml.Linq.XElement.Parse(LayoutString).Element("RootTable")?.Element("Columns")
+            If columns Is Nothing Then Return
+            For Each c In columns.Elements()
+                Dim col = table.Columns(If(c.Element("Key")?.Value, CStr(c.Attribute("ID"))))
+                For Each setting In c.Elements().Where(Function(e) Not e.HasElements)
+                    Dim p = TypeDescriptor.GetProperties(col).Find(setting.Name.LocalName, False)
+                    If p IsNot Nothing AndAlso Not p.IsReadOnly Then p.SetValue(col, p.Converter.ConvertFromInvariantString(setting.Value))
+                Next
+            Next
+        End Sub
     End Class
 
     Public Class GridEXLayoutCollection
