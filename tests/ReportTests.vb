@@ -155,8 +155,22 @@ Public Class ReportTests
         AddCrystalReport(8, "Title=Jobs" & vbLf & "txoDatabaseName=Dispatcher" & vbLf & "txoSelectQuery=SELECT jobJobNumber FROM Jobs" & vbLf & "txoOrderBy=ORDER BY jobJobNumber" & vbLf)
         ZenveraScalar("UPDATE zenveraReportSelection SET rpsControlSQLOptions = '=' WHERE rpsReportNumber = 8")
         ZenveraScalar("INSERT INTO zenveraReportSelection (rpsReportNumber, rpsSelectionDisplayName, rpsListOrder, rpsFieldName, rpsDataType, rpsControlSQL, rpsControlSQLDatabase, rpsControlSQLOptions) VALUES " &
-                       "(8, 'Required', 2, 'jobDTRequired', 'dr', '', 'Dispatcher', ''), (8, 'Job', 3, 'jobJobNumber', 'n', '', 'Dispatcher', '>=')")
-        ZenveraScalar("INSERT INTO zenveraReportSortOrder (rpoReportNumber, rpoFieldIndex, rpoFieldName, rpoSortOrder, rpoListOrder) VALUES (8, 0, 'jobJobNumber', 1, 1)")
+                       "(8, 'Required', 2, 'jobDTRequired', 'dr', '', 'Dispatcher', '')")
+        ' The Job prompt and the sort order are added in Report Maintenance and typed into the report's child rows.
+        Dialogs.Raise(f, "OnKeyDown", New KeyEventArgs(Keys.Control Or Keys.F10))
+        Dim rm = f.tcReports.TabPages("Report Maintenance").Controls.OfType(Of ucCrystalMaintenance)().Single()
+        rm.tsbAddSelection.PerformClick()
+        rm.tsbAddSortOrder.PerformClick()
+        Dim children = rm.gexCrystalMaintenance.Controls.OfType(Of Janus.Windows.GridEX.GridEX)().ToList()
+        Dialogs.WaitFor(Function() children.Count = 2 AndAlso Dialogs.Table(children(0)).RowCount = 3 AndAlso Dialogs.Table(children(1)).RowCount = 1)
+        Dim newPrompt = children(0).GetRows().Single(Function(r) CStr(r.Cells("rpsSelectionDisplayName").Value) = "Display Name").RowIndex
+        Dim typed = {"rpsSelectionDisplayName", "Job", "rpsListOrder", "3", "rpsFieldName", "jobJobNumber", "rpsDataType", "Numeric", "rpsControlSQLOptions", ">="}
+        For i = 0 To typed.Length - 1 Step 2
+            Dialogs.TypeIn(children(0), typed(i), typed(i + 1), newPrompt, False)
+        Next
+        Dialogs.TypeIn(children(1), "rpoFieldName", "jobJobNumber", 0, False)
+        Dialogs.TypeIn(children(1), "rpoSortOrder", "Desc", 0, False)
+        rm.tsbSaveChanges.PerformClick()
         f.LoadReportsFromDatabase()
         f.mnuShowReports.PerformClick()
         CType(f.tsReports.Items("8"), ToolStripButton).PerformClick()

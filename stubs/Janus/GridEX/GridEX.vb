@@ -164,7 +164,6 @@ Namespace Global.Janus.Windows.GridEX
         Public Property FilterRowUpdateMode As FilterRowUpdateMode
         Public Property GridLines As GridLines = GridLines.Both
         Public Property GroupByBoxVisible As Boolean = True
-        Public Property Hierarchical As Boolean
         Public Property ImageList As ImageList
         Public Property KeepRowSettings As Boolean
         Public Property RecordNavigator As Boolean
@@ -437,6 +436,9 @@ Namespace Global.Janus.Windows.GridEX
                 Return False
             End Try
             FlushRow()
+            For Each g In _childGrids
+                g.UpdateData()
+            Next
             Return True
         End Function
 
@@ -1062,6 +1064,7 @@ Namespace Global.Janus.Windows.GridEX
                 SyncRows()
             End If
             _dgv.Invalidate()
+            SyncChildren()
             If Not quiet OrElse old <> _pos Then RaiseEvent SelectionChanged(Me, EventArgs.Empty)
         End Sub
 
@@ -1506,6 +1509,51 @@ Namespace Global.Janus.Windows.GridEX
                 If value IsNot Nothing Then value.ApplyTo(RootTable)
             End Set
         End Property
+
+#End Region
+
+#Region "Child tables"
+
+        Private _hierarchical As Boolean
+        Private ReadOnly _childGrids As New List(Of GridEX)
+        Private _childParent As Object
+
+        ''' <summary>A grid showing a child table (its columns and value lists are that table's).</summary>
+        Friend Sub New(table As GridEXTable)
+            Me.New()
+            RootTable = table
+            table.Grid = Me
+        End Sub
+
+        ''' <summary>A hierarchical grid shows the child rows of its current record below its own rows.</summary>
+        Public Property Hierarchical As Boolean
+            Get
+                Return _hierarchical
+            End Get
+            Set(value As Boolean)
+                If value AndAlso Not _hierarchical Then AddHandler SelectionChanged, AddressOf SyncChildren
+                _hierarchical = value
+            End Set
+        End Property
+
+        ''' <summary>Binds a grid per child list of the bound items (a DataSet relation: ChildTables(i) for the i-th) to the
+        ''' current record's child rows; they can be edited, added and deleted as in this grid.</summary>
+        Private Sub SyncChildren()
+            If Not _hierarchical OrElse _props Is Nothing Then Return
+            Dim item = If(_pos >= 0 AndAlso _pos < _items.Count, _items(_pos), Nothing)
+            Dim lists = _props.Cast(Of PropertyDescriptor)().Where(Function(p) GetType(IList).IsAssignableFrom(p.PropertyType) AndAlso Not p.PropertyType.IsArray).ToList()
+            If item Is _childParent AndAlso _childGrids.Count = lists.Count Then Return
+            _childParent = item
+            For i As Integer = 0 To lists.Count - 1
+                If i = _childGrids.Count Then
+                    _childGrids.Add(New GridEX(RootTable.ChildTables(i)) With {.Dock = DockStyle.Bottom, .Height = 120, .AllowEdit = _allowEdit, .AllowAddNew = _allowAddNew, .AllowDelete = _allowDelete})
+                    Controls.Add(_childGrids(i))
+                Else
+                    _childGrids(i).UpdateData()
+                End If
+                _childGrids(i).DataSource = If(item Is Nothing, Nothing, lists(i).GetValue(item))
+            Next
+        End Sub
 
 #End Region
 

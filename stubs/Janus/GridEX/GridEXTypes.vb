@@ -391,7 +391,7 @@ Namespace Global.Janus.Windows.GridEX
         End Property
     End Class
 
-    ''' <summary>Child tables of a hierarchical grid: created on first access (the stand-in does not show them).</summary>
+    ''' <summary>Child tables of a hierarchical grid: created on first access; the grid shows the i-th below its rows.</summary>
     Public Class GridEXTableCollection
         Private ReadOnly _list As New List(Of GridEXTable)
         Default Public ReadOnly Property Item(index As Integer) As GridEXTable
