@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports Lorrinix.dispatchGate.modDispatchGateDispatcher
 
 ' Reports (jobs 37-41): each through the frmMain menu item, toolbar button or key that starts it,
@@ -104,20 +103,31 @@ Public Class ReportTests
     <Fact>
     Public Sub ReportMaintenanceAddsAReportFromAFile()
         Dim f = ProgramUnderTest.OpenMain()
-        Dim layout = Path.Combine(DataFolder, "zones.rpt")
+        Dim layout = Path.Combine(DataFolder, "zones.rpt"), icon = Path.Combine(DataFolder, "zones.png")
         File.WriteAllText(layout, "Title=Zones" & vbLf & "txoDatabaseName=Dispatcher" & vbLf & "txoSelectQuery=SELECT zonDisplayName FROM Zones" & vbLf)
+        File.WriteAllText(icon, "icon")
         Dialogs.Raise(f, "OnKeyDown", New KeyEventArgs(Keys.Control Or Keys.F10))
         Dim uc = f.tcReports.TabPages("Report Maintenance").Controls.OfType(Of ucCrystalMaintenance)().Single()
         uc.tsbAddReport.PerformClick()
         Dim grid = uc.gexCrystalMaintenance
-        grid.Row = 0
-        grid.SetValue("rptReportDisplayName", "Zones")
-        grid.SetValue("rptReportNumber", 9)
+        Dialogs.WaitFor(Function() Dialogs.Table(grid).RowCount > 0)
+        Dialogs.TypeIn(grid, "rptReportDisplayName", "Zones", 0)
+        Dialogs.TypeIn(grid, "rptReportNumber", "9", 0)
         Dialogs.AnswerFileDialog(layout)
-        Dim buttonClick = CType(GetType(Janus.Windows.GridEX.GridEX).GetField("ColumnButtonClickEvent", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(grid), [Delegate])
-        buttonClick.DynamicInvoke(grid, New Janus.Windows.GridEX.ColumnActionEventArgs(grid.RootTable.Columns("rptReport")))
+        ClickCellButton(grid, "rptReport")
+        Dialogs.AnswerFileDialog(icon)
+        ClickCellButton(grid, "rptDisplayIcon")
         uc.tsbClose.PerformClick()
-        Assert.Equal("Zones:" & File.ReadAllText(layout), CStr(ZenveraScalar("SELECT rptReportDisplayName || ':' || CAST(rptReport AS TEXT) FROM zenveraReports WHERE rptReportNumber = 9")))
+        Assert.Equal("Zones:" & File.ReadAllText(layout) & ":icon", CStr(ZenveraScalar("SELECT rptReportDisplayName || ':' || CAST(rptReport AS TEXT) || ':' || CAST(rptDisplayIcon AS TEXT) FROM zenveraReports WHERE rptReportNumber = 9")))
+    End Sub
+
+    ''' <summary>Clicks the button at the right end of a cell of the grid's current row.</summary>
+    Private Shared Sub ClickCellButton(grid As Janus.Windows.GridEX.GridEX, key As String)
+        Dim dgv = Dialogs.Table(grid)
+        Dim r = dgv.GetCellDisplayRectangle(dgv.Columns.Cast(Of DataGridViewColumn)().First(Function(c) CType(c.Tag, Janus.Windows.GridEX.GridEXColumn).Key = key).Index, grid.Row, False)
+        For Each name In {"OnMouseDown", "OnMouseUp", "OnMouseClick"}
+            Dialogs.Raise(dgv, name, New MouseEventArgs(MouseButtons.Left, 1, r.Right - 6, r.Top + r.Height \ 2, 0))
+        Next
     End Sub
 
     <Fact>
@@ -145,8 +155,22 @@ Public Class ReportTests
         AddCrystalReport(8, "Title=Jobs" & vbLf & "txoDatabaseName=Dispatcher" & vbLf & "txoSelectQuery=SELECT jobJobNumber FROM Jobs" & vbLf & "txoOrderBy=ORDER BY jobJobNumber" & vbLf)
         ZenveraScalar("UPDATE zenveraReportSelection SET rpsControlSQLOptions = '=' WHERE rpsReportNumber = 8")
         ZenveraScalar("INSERT INTO zenveraReportSelection (rpsReportNumber, rpsSelectionDisplayName, rpsListOrder, rpsFieldName, rpsDataType, rpsControlSQL, rpsControlSQLDatabase, rpsControlSQLOptions) VALUES " &
-                       "(8, 'Required', 2, 'jobDTRequired', 'dr', '', 'Dispatcher', ''), (8, 'Job', 3, 'jobJobNumber', 'n', '', 'Dispatcher', '>=')")
-        ZenveraScalar("INSERT INTO zenveraReportSortOrder (rpoReportNumber, rpoFieldIndex, rpoFieldName, rpoSortOrder, rpoListOrder) VALUES (8, 0, 'jobJobNumber', 1, 1)")
+                       "(8, 'Required', 2, 'jobDTRequired', 'dr', '', 'Dispatcher', '')")
+        ' The Job prompt and the sort order are added in Report Maintenance and typed into the report's child rows.
+        Dialogs.Raise(f, "OnKeyDown", New KeyEventArgs(Keys.Control Or Keys.F10))
+        Dim rm = f.tcReports.TabPages("Report Maintenance").Controls.OfType(Of ucCrystalMaintenance)().Single()
+        rm.tsbAddSelection.PerformClick()
+        rm.tsbAddSortOrder.PerformClick()
+        Dim children = rm.gexCrystalMaintenance.Controls.OfType(Of Janus.Windows.GridEX.GridEX)().ToList()
+        Dialogs.WaitFor(Function() children.Count = 2 AndAlso Dialogs.Table(children(0)).RowCount = 3 AndAlso Dialogs.Table(children(1)).RowCount = 1)
+        Dim newPrompt = children(0).GetRows().Single(Function(r) CStr(r.Cells("rpsSelectionDisplayName").Value) = "Display Name").RowIndex
+        Dim typed = {"rpsSelectionDisplayName", "Job", "rpsListOrder", "3", "rpsFieldName", "jobJobNumber", "rpsDataType", "Numeric", "rpsControlSQLOptions", ">="}
+        For i = 0 To typed.Length - 1 Step 2
+            Dialogs.TypeIn(children(0), typed(i), typed(i + 1), newPrompt, False)
+        Next
+        Dialogs.TypeIn(children(1), "rpoFieldName", "jobJobNumber", 0, False)
+        Dialogs.TypeIn(children(1), "rpoSortOrder", "Desc", 0, False)
+        rm.tsbSaveChanges.PerformClick()
         f.LoadReportsFromDatabase()
         f.mnuShowReports.PerformClick()
         CType(f.tsReports.Items("8"), ToolStripButton).PerformClick()
