@@ -40,21 +40,55 @@ Public Class ClientTests
     <Fact>
     Public Sub ClientCardAddsSpecialPricing()
         Dim f = ShowClients("INSERT INTO Clients (cliCompany) VALUES ('Zeta'); INSERT INTO Types (typTypeName) VALUES ('Courier')")
+        ' The type and the amount typed into the new-record row are one price, added when Enter leaves the row.
         Dialogs.Answer(Of frmClientCard)(Sub(c)
                                              c.tsbShowPricing.PerformClick()
-                                             Dialogs.TypeIn(c.gexJobPrice, "prcTypeRID", "Courier", Dialogs.Table(c.gexJobPrice).RowCount - 1, False)
-                                             c.gexJobPrice.Row = 0
-                                             Dialogs.TypeIn(c.gexJobPrice, "prcAmount", "12.50", commit:=False)
-                                             c.gexJobPrice.UpdateData()
+                                             AddPrice(c.gexJobPrice, "Courier", "12.50")
                                              c.tsbClose.PerformClick()
                                          End Sub)
         f.tsbClientsCardView.PerformClick()
         WaitForClients(f)
         Assert.Equal(12.5, CDbl(Scalar("SELECT prcAmount FROM Price p JOIN Clients c ON c.cliClientRID = p.prcClientRID JOIN Types t ON t.typTypeRID = p.prcTypeRID WHERE cliCompany = 'Zeta' AND typTypeName = 'Courier'")))
-        ' The same on the Clients tab, typed as soon as Pricing is shown (the grid is bound then): the type is kept.
+        ' The same on the Clients tab; Enter from the last price into the new-record row, then a click back, adds nothing.
         f.tsbClientsPricing.PerformClick()
-        Dialogs.TypeIn(f.gexJobPrice, "prcTypeRID", "Courier", Dialogs.Table(f.gexJobPrice).RowCount - 1, False)
-        Assert.Equal(2L, Scalar("SELECT COUNT(*) FROM Price WHERE prcTypeRID IS NOT NULL"))
+        Dialogs.Click(f.gexJobPrice, 0)
+        Dialogs.Raise(Dialogs.Table(f.gexJobPrice), "OnKeyDown", New KeyEventArgs(Keys.Enter))
+        Dialogs.Click(f.gexJobPrice, 0)
+        AddPrice(f.gexJobPrice, "Courier", "20")
+        Assert.Equal("Courier 12.5, Courier 20", Scalar("SELECT group_concat(IFNULL(typTypeName || ' ' || prcAmount, 'empty'), ', ') FROM (SELECT * FROM Price LEFT JOIN Types ON typTypeRID = prcTypeRID ORDER BY prcAmount)"))
+    End Sub
+
+    ''' <summary>A type and an amount typed into the new-record row of a pricing grid, then Enter.</summary>
+    Private Shared Sub AddPrice(grid As Janus.Windows.GridEX.GridEX, type As String, amount As String)
+        Dim newRow = Dialogs.Table(grid).RowCount - 1
+        Dialogs.TypeIn(grid, "prcTypeRID", type, newRow, False)
+        Dialogs.TypeIn(grid, "prcAmount", amount, newRow, False)
+        Dialogs.Raise(Dialogs.Table(grid), "OnKeyDown", New KeyEventArgs(Keys.Enter))
+    End Sub
+
+    <Fact>
+    Public Sub ClientEditedInTheGridIsSavedWhenTheUserLeavesIt()
+        Dim f = ShowClients("INSERT INTO Clients (cliCompany) VALUES ('Zeta'), ('Acme')")
+        ' Clicking another row saves the client edited, not the one clicked; so does leaving the grid.
+        Dialogs.TypeIn(f.gexClients, "cliContact", "Ann", 0, False)
+        Dialogs.Click(f.gexClients, 1)
+        Dialogs.TypeIn(f.gexClients, "cliContact", "Bob", 1, False)
+        f.tsbClientsPricing.PerformClick()
+        f.gexJobPrice.Focus()
+        Assert.Equal("Acme Ann Zeta Bob", Scalar("SELECT group_concat(cliCompany || ' ' || cliContact, ' ') FROM (SELECT * FROM Clients ORDER BY cliCompany)"))
+    End Sub
+
+    <Fact>
+    Public Sub DeletingTheLastClientLeavesTheGridUsable()
+        Dim f = ShowClients("INSERT INTO Clients (cliCompany) VALUES ('Acme'), ('Bolt'), ('Zeta')")
+        Dialogs.Click(f.gexClients, 2)
+        Using Dialogs.WatchMessageBoxes(DialogResult.Yes)
+            Dialogs.Raise(Dialogs.Table(f.gexClients), "OnKeyDown", New KeyEventArgs(Keys.Delete))
+            WaitForClients(f)
+        End Using
+        Dialogs.Click(f.gexClients, 1)
+        Assert.Equal("Bolt", f.gexClients.GetValue("cliCompany"))
+        Assert.Equal("Acme,Bolt", Scalar("SELECT group_concat(cliCompany) FROM Clients"))
     End Sub
 
     <Fact>

@@ -108,6 +108,37 @@ Friend Module Dialogs
         Application.DoEvents()
     End Sub
 
+    ''' <summary>Calls a protected mouse handler of the control as the pointer does (left button).</summary>
+    Friend Sub Mouse(c As Windows.Forms.Control, name As String, p As Drawing.Point)
+        Raise(c, "On" & name, New MouseEventArgs(MouseButtons.Left, 1, p.X, p.Y, 0))
+    End Sub
+
+    ''' <summary>The left button pressed at one point of the control and let go at another (the same point: a click),
+    ''' in Mono's order: the click comes before the release.</summary>
+    Friend Sub Drag(c As Windows.Forms.Control, down As Drawing.Point, up As Drawing.Point)
+        For Each name In {"MouseDown", "MouseMove", "Click", "MouseClick", "MouseUp"}
+            Mouse(c, name, If(name = "MouseDown", down, up))
+        Next
+    End Sub
+
+    ''' <summary>Where a cell of the grid's table is shown (row -1: the column's header).</summary>
+    Friend Function CellBounds(grid As Janus.Windows.GridEX.GridEX, row As Integer, key As String) As Drawing.Rectangle
+        Dim dgv = Table(grid)
+        Return dgv.GetCellDisplayRectangle(dgv.Columns.Cast(Of DataGridViewColumn)().First(Function(c) CType(c.Tag, Janus.Windows.GridEX.GridEXColumn).Key = key).Index, row, False)
+    End Function
+
+    ''' <summary>The first column the grid's table shows.</summary>
+    Friend Function FirstShownColumn(grid As Janus.Windows.GridEX.GridEX) As DataGridViewColumn
+        Return Table(grid).Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.Visible).OrderBy(Function(c) c.DisplayIndex).First()
+    End Function
+
+    ''' <summary>A mouse click on a row of the grid (in its first shown column).</summary>
+    Friend Sub Click(grid As Janus.Windows.GridEX.GridEX, row As Integer)
+        Dim r = CellBounds(grid, row, CType(FirstShownColumn(grid).Tag, Janus.Windows.GridEX.GridEXColumn).Key)
+        Dim p As New Drawing.Point(r.X + r.Width \ 2, r.Y + r.Height \ 2)
+        Drag(Table(grid), p, p)
+    End Sub
+
     ''' <summary>Answers the next file dialog (Mono's own dialog form) by typing the path and pressing Open or Save.</summary>
     Friend Sub AnswerFileDialog(path As String)
         Answer(Function(x) x.GetType().Name = "DialogForm",

@@ -263,6 +263,9 @@ Public Class DispatchTests
         filterRow.EndEdit()
         WaitFor(Function() Board(f.gexSearch).Count > 0)
         Assert.Equal({b}, Board(f.gexSearch))
+        ' A click on the found row leaves the filter row: the row is current.
+        Dialogs.Click(f.gexSearch, 0)
+        Assert.Equal("(Job # " & b & ")", f.tslSearchStatus.Text)
     End Sub
 
     <Fact>

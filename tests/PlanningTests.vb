@@ -14,7 +14,8 @@ Public Class PlanningTests
         Dialogs.Answer(Of frmMessages)(
             Sub(m)
                 Dialogs.Control(Of CheckBox)(m, "chkVehicles").Checked = True
-                Dialogs.Control(Of Janus.Windows.GridEX.GridEX)(m, "gexSendCard").SetValue("MsgDetails", "Pick up at gate 3")
+                Application.DoEvents()
+                Dialogs.TypeIn(Dialogs.Control(Of Janus.Windows.GridEX.GridEX)(m, "gexSendCard"), "MsgDetails", "Pick up at gate 3", commit:=False)
                 Dialogs.Control(Of Button)(m, "btnSend").PerformClick()
                 m.Close()
             End Sub)
@@ -89,11 +90,6 @@ Public Class PlanningTests
         Assert.Equal(1L, CLng(Scalar("SELECT COUNT(*) FROM Jobs WHERE jobPaymentBy = 'Acme Freight'")))
     End Sub
 
-    ''' <summary>Calls a protected mouse handler of the control as the pointer does.</summary>
-    Private Shared Sub Mouse(c As Control, name As String, p As Drawing.Point)
-        Dialogs.Raise(c, "On" & name, New MouseEventArgs(MouseButtons.Left, 1, p.X, p.Y, 0))
-    End Sub
-
     <Fact>
     Public Sub TimelineDragMovesAJobToAnotherVehicleAndTime()
         Dim f = ProgramUnderTest.OpenMain()
@@ -107,9 +103,7 @@ Public Class PlanningTests
                                             Let item = tl.GetItemAt(x * 4, y * 4)
                                             Where item IsNot Nothing AndAlso item.Text.Contains(payer) Select New Drawing.Point(x * 4 + 2, y * 4)).First()
         Dim source = at("Acme"), target = at("Bolt")
-        Mouse(tl, "MouseDown", source)
-        Mouse(tl, "MouseMove", New Drawing.Point(source.X + 40, target.Y))
-        Mouse(tl, "MouseUp", New Drawing.Point(source.X + 40, target.Y))
+        Dialogs.Drag(tl, source, New Drawing.Point(source.X + 40, target.Y))
         Assert.Equal("Car 2", Scalar("SELECT jobVehicle FROM Jobs WHERE jobJobNumber = 1"))
         Assert.True(CDate(Scalar("SELECT jobDTRequired FROM Jobs WHERE jobJobNumber = 1")) > Date.Today.AddHours(1))
     End Sub

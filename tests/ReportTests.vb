@@ -129,12 +129,19 @@ Public Class ReportTests
         uc.txtReportName.Text = "Zones list"
         uc.txtSQLSelect.Text = "SELECT zonDisplayName FROM Zones"
         uc.txtSQLWhere.Text = ""
+        ' A selection prompt typed into the new-record row of its grid, the row left with Enter.
+        Dim prompts = uc.gexSelectionPromptCriteria, newRow = Dialogs.Table(prompts).RowCount - 1
+        Dialogs.TypeIn(prompts, "SelectionDisplayName", "Zone", newRow, False)
+        Dialogs.TypeIn(prompts, "ListOrder", "1", newRow, False)
+        Dialogs.TypeIn(prompts, "FieldName", "zonDisplayName", newRow, False)
+        Dialogs.Raise(Dialogs.Table(prompts), "OnKeyDown", New KeyEventArgs(Keys.Enter))
         Using Dialogs.WatchMessageBoxes()
             uc.tsbSaveToDatabase.PerformClick()
         End Using
         Assert.Equal({"Report saved to database."}, Dialogs.Messages)
         Dim saved As New LansatoExportReport("Zones list")
         Assert.Equal({"SELECT zonDisplayName FROM Zones", "", "ORDER BY ..."}, {saved.SQLSelect, saved.SQLWhere, saved.SQLOrderBy})
+        Assert.Equal({"Zone 1 zonDisplayName"}, saved.SelectionPromptCriteria.Select(Function(p) p.rpsSelectionDisplayName & " " & p.rpsListOrder & " " & p.rpsFieldName))
     End Sub
 
     <Fact>

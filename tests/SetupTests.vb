@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports Janus.Windows.GridEX
 Imports Lorrinix.dispatchGate.modDispatchGateDispatcher
 
@@ -15,12 +14,22 @@ Public Class SetupTests
         f.mnuAdminLogin.PerformClick()
     End Sub
 
-    ''' <summary>A user's drag of a column: the grid moves it and raises ColumnMoved.</summary>
-    Private Shared Sub DragColumn(grid As GridEX, col As GridEXColumn, position As Integer)
-        col.Position = position
-        Dim d = CType(GetType(GridEX).GetField("ColumnMovedEvent", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(grid), [Delegate])
-        d.DynamicInvoke(grid, New ColumnActionEventArgs(col))
-    End Sub
+    ''' <summary>A user's mouse drag of the column's header onto the grid's first shown column, then of its right
+    ''' border 30 pixels to the right; returns the position and width the column should then have.</summary>
+    Private Shared Function DragColumn(grid As GridEX, col As GridEXColumn) As String
+        Dim first = Dialogs.FirstShownColumn(grid)
+        Dim moved = first.DisplayIndex & " " & (col.Width + 30)
+        Dim r = Dialogs.CellBounds(grid, -1, col.Key), target = Dialogs.CellBounds(grid, -1, CType(first.Tag, GridEXColumn).Key)
+        Dialogs.Drag(Dialogs.Table(grid), New Drawing.Point(r.X + r.Width \ 2, r.Y + 5), New Drawing.Point(target.X + 5, target.Y + 5))
+        r = Dialogs.CellBounds(grid, -1, col.Key)
+        Dialogs.Drag(Dialogs.Table(grid), New Drawing.Point(r.Right - 2, r.Y + 5), New Drawing.Point(r.Right + 28, r.Y + 5))
+        Return moved
+    End Function
+
+    ''' <summary>The position and width saved for a column (its Tag is its grid options row).</summary>
+    Private Shared Function Saved(col As GridEXColumn) As String
+        Return CStr(ZenveraScalar("SELECT grdColPosition || ' ' || grdColWidth FROM zenveraGridOptions WHERE grdRID = " & CInt(col.Tag)))
+    End Function
 
     <Fact>
     Public Sub AdminLoginUnlocksAndLocksSetup()
@@ -120,26 +129,25 @@ Public Class SetupTests
     Public Sub JobRecordPositionsAreSaved()
         Dim f = ProgramUnderTest.OpenMain()
         AdminLogin(f)
-        Dim rid As Integer
+        Dim col As GridEXColumn = Nothing, moved As String = Nothing
         Dialogs.Answer(Of frmGridColumnPosition)(
             Sub(p)
-                Dim col = p.gexColumnPosition.RootTable.Columns.Cast(Of GridEXColumn)().First(Function(c) c.Tag IsNot Nothing AndAlso c.Visible AndAlso c.Position > 0)
-                rid = CInt(col.Tag)
-                DragColumn(p.gexColumnPosition, col, 0)
+                col = p.gexColumnPosition.RootTable.Columns.Cast(Of GridEXColumn)().Where(Function(c) c.Tag IsNot Nothing AndAlso c.Visible).OrderBy(Function(c) c.Position).ElementAt(1)
+                moved = DragColumn(p.gexColumnPosition, col)
                 p.btnClose.PerformClick()
             End Sub)
         f.mnuJobRecordPositions.PerformClick()
-        Assert.Equal(0L, CLng(ZenveraScalar("SELECT grdColPosition FROM zenveraGridOptions WHERE grdRID = " & rid)))
+        Assert.Equal(moved, Saved(col))
     End Sub
 
     <Fact>
     Public Sub MovedMainGridColumnIsSaved()
         Dim f = ProgramUnderTest.OpenMain()
         AdminLogin(f)
-        Dim col = f.gexToDispatch.RootTable.Columns.Cast(Of GridEXColumn)().First(Function(c) c.Tag IsNot Nothing AndAlso c.Visible AndAlso c.Position > 0)
-        DragColumn(f.gexToDispatch, col, 0)
+        Dim col = f.gexToDispatch.RootTable.Columns.Cast(Of GridEXColumn)().Where(Function(c) c.Tag IsNot Nothing AndAlso c.Visible).OrderBy(Function(c) c.Position).ElementAt(1)
+        Dim moved = DragColumn(f.gexToDispatch, col)
         f.mnuSaveGridChanges.PerformClick()
-        Assert.Equal(0L, CLng(ZenveraScalar("SELECT grdColPosition FROM zenveraGridOptions WHERE grdRID = " & CInt(col.Tag))))
+        Assert.Equal(moved, Saved(col))
     End Sub
 
     <Fact>

@@ -69,7 +69,8 @@ Namespace Global.Janus.Windows.GridEX
         Private _selectionMode As SelectionMode = SelectionMode.SingleSelection
         Private _columnAutoResize As Boolean
         Private _allowColumnDrag As Boolean = True
-        Private _movedColumn As GridEXColumn
+        Private _pressedColumn As DataGridViewColumn
+        Private _pressedWidth As Integer
         Private _cm As CurrencyManager
 
         Public Sub New()
@@ -107,8 +108,6 @@ Namespace Global.Janus.Windows.GridEX
             AddHandler _dgv.CellDoubleClick, AddressOf Dgv_CellDoubleClick
             AddHandler _dgv.SelectionChanged, AddressOf Dgv_SelectionChanged
             AddHandler _dgv.CellBeginEdit, AddressOf Dgv_CellBeginEdit
-            AddHandler _dgv.NewRowNeeded, AddressOf Dgv_NewRowNeeded
-            AddHandler _dgv.UserAddedRow, AddressOf Dgv_NewRowNeeded
             AddHandler _dgv.RowValidated, AddressOf Dgv_RowValidated
             AddHandler _dgv.CancelRowEdit, Sub(s, e) If _newItem IsNot Nothing Then BeginInvokeSafe(AddressOf CancelNew)
             AddHandler _dgv.KeyDown, AddressOf Dgv_KeyDown
@@ -121,8 +120,9 @@ Namespace Global.Janus.Windows.GridEX
                                        End Sub
             AddHandler _dgv.CurrentCellDirtyStateChanged, Sub(s, e) If _dgv.IsCurrentCellDirty AndAlso TypeOf _dgv.CurrentCell Is DataGridViewCheckBoxCell Then _dgv.CommitEdit(DataGridViewDataErrorContexts.Commit)
             AddHandler _dgv.ColumnHeaderMouseClick, AddressOf Dgv_ColumnHeaderMouseClick
-            AddHandler _dgv.ColumnDisplayIndexChanged, AddressOf Dgv_ColumnDisplayIndexChanged
             AddHandler _dgv.ColumnWidthChanged, AddressOf Dgv_ColumnWidthChanged
+            AddHandler _dgv.MouseDown, AddressOf Dgv_MouseDown
+            AddHandler _dgv.MouseUp, AddressOf Dgv_MouseUp
             AddHandler _dgv.DataError, Sub(s, e)
                                            e.ThrowException = False
                                            If e.Exception IsNot Nothing AndAlso (e.Context And DataGridViewDataErrorContexts.Commit) <> 0 Then RaiseError(e.Exception)
@@ -134,6 +134,8 @@ Namespace Global.Janus.Windows.GridEX
             AddHandler _filterDgv.CellValueNeeded, Sub(s, e) e.Value = FilterValue(TryCast(_filterDgv.Columns(e.ColumnIndex).Tag, GridEXColumn))
             AddHandler _filterDgv.CellValuePushed, Sub(s, e) SetFilterValue(TryCast(_filterDgv.Columns(e.ColumnIndex).Tag, GridEXColumn), e.Value, True)
             AddHandler _filterDgv.CellEnter, Sub(s, e) _pos = -2
+            ' A click on a data row leaves the filter row, though the table may still have that row as its current one.
+            AddHandler _dgv.CellMouseDown, Sub(s, e) If _pos = -2 AndAlso _view = View.TableView AndAlso e.RowIndex >= 0 AndAlso e.RowIndex < _items.Count Then MoveTo(e.RowIndex)
             AddHandler _filterDgv.DataError, Sub(s, e) e.ThrowException = False
         End Sub
 
@@ -801,6 +803,9 @@ Namespace Global.Janus.Windows.GridEX
 
         Private Sub SyncCurrency()
             If _cm Is Nothing OrElse _pos < 0 OrElse _pos >= _items.Count Then Return
+            ' A list without change notices may have shrunk under the CurrencyManager; Mono's throws on any move from
+            ' a position past the list's end, so it is left alone until its position is inside the list again.
+            If _cm.Position >= _cm.Count Then Return
             Dim idx = _cm.List.IndexOf(_items(_pos))
             If idx >= 0 AndAlso _cm.Position <> idx Then _cm.Position = idx
         End Sub
@@ -836,6 +841,8 @@ Namespace Global.Janus.Windows.GridEX
                 Return
             End If
             If e.ListChangedType = ListChangedType.ItemAdded AndAlso _newItem IsNot Nothing Then Return
+            ' A reset of the data drops the pending new record.
+            If e.ListChangedType = ListChangedType.Reset AndAlso _newItem IsNot Nothing Then CancelNew()
             If e.ListChangedType = ListChangedType.Reset OrElse e.ListChangedType = ListChangedType.PropertyDescriptorChanged OrElse e.ListChangedType = ListChangedType.PropertyDescriptorAdded Then
                 _props = ItemProperties(_list)
                 _propCache.Clear()
@@ -1219,7 +1226,7 @@ Namespace Global.Janus.Windows.GridEX
         Private Sub Dgv_CellBeginEdit(sender As Object, e As DataGridViewCellCancelEventArgs)
             If _building Then Return
             ' Editing the new-record row starts its pending record (the row may predate the data source).
-            If _view = View.TableView AndAlso e.RowIndex = _items.Count Then Dgv_NewRowNeeded(sender, Nothing)
+            If _view = View.TableView AndAlso e.RowIndex = _items.Count Then StartNew()
             Dim col = ColumnAt(e.RowIndex, e.ColumnIndex)
             Dim item = ItemAt(e.RowIndex)
             If col Is Nothing Then e.Cancel = True : Return
@@ -1251,7 +1258,8 @@ Namespace Global.Janus.Windows.GridEX
             drop.Show(_dgv, New Point(cellRect.Left, cellRect.Bottom))
         End Sub
 
-        Private Sub Dgv_NewRowNeeded(sender As Object, e As DataGridViewRowEventArgs)
+        ''' <summary>Starts the pending new record when the user first edits the new-record row (entering the row starts nothing).</summary>
+        Private Sub StartNew()
             If _building OrElse _newItem IsNot Nothing OrElse _list Is Nothing Then Return
             _suppressList = True
             Try
@@ -1287,10 +1295,15 @@ Namespace Global.Janus.Windows.GridEX
             End If
         End Sub
 
-        ''' <summary>AddingRecord (may cancel), then the new item joins the list and RecordAdded is raised.</summary>
+        ''' <summary>AddingRecord (may cancel), then the new item joins the list and RecordAdded is raised; a new-record row
+        ''' left with nothing typed in it adds nothing.</summary>
         Private Sub CommitNew()
             If _newItem Is Nothing Then Return
             If _dgv.IsCurrentCellInEditMode Then _dgv.EndEdit()
+            If Not _rowDirty Then
+                CancelNew()
+                Return
+            End If
             Dim item = _newItem
             _pos = _items.Count
             Dim args As New CancelEventArgs
@@ -1382,8 +1395,9 @@ Namespace Global.Janus.Windows.GridEX
             Finally
                 _suppressList = False
             End Try
+            If Not deleted Then Return
             Refetch()
-            If deleted Then RaiseEvent RecordsDeleted(Me, EventArgs.Empty)
+            RaiseEvent RecordsDeleted(Me, EventArgs.Empty)
         End Sub
 
 #End Region
@@ -1400,7 +1414,11 @@ Namespace Global.Janus.Windows.GridEX
                 If _newItem IsNot Nothing AndAlso old = _items.Count Then
                     BeginInvokeSafe(AddressOf CommitNew)
                 ElseIf _rowDirty Then
-                    BeginInvokeSafe(AddressOf FlushRow)
+                    ' RecordUpdated sees the row being left as the current row, as in Janus.
+                    Dim target = _pos
+                    _pos = old
+                    FlushRow()
+                    _pos = target
                 End If
             End If
             If _pos >= 0 AndAlso _pos < _items.Count Then
@@ -1454,6 +1472,7 @@ Namespace Global.Janus.Windows.GridEX
 
         Private Sub Dgv_ColumnHeaderMouseClick(sender As Object, e As DataGridViewCellMouseEventArgs)
             If Not AutomaticSort OrElse e.Button <> MouseButtons.Left OrElse _view <> View.TableView Then Return
+            If _pressedColumn IsNot Nothing AndAlso _pressedColumn.Index <> e.ColumnIndex Then Return   ' the end of a drag, not a click
             Dim col = ColumnAt(0, e.ColumnIndex)
             If col Is Nothing Then Return
             Dim order As SortOrder = SortOrder.Ascending
@@ -1465,30 +1484,48 @@ Namespace Global.Janus.Windows.GridEX
             Next
         End Sub
 
-        Private Sub Dgv_ColumnDisplayIndexChanged(sender As Object, e As DataGridViewColumnEventArgs)
-            If _building OrElse MouseButtons <> MouseButtons.Left Then Return
-            If _movedColumn Is Nothing Then
-                _movedColumn = TryCast(e.Column.Tag, GridEXColumn)
-                BeginInvokeSafe(Sub()
-                                    Dim moved = _movedColumn
-                                    _movedColumn = Nothing
-                                    For Each dc As DataGridViewColumn In _dgv.Columns
-                                        Dim c = TryCast(dc.Tag, GridEXColumn)
-                                        If c IsNot Nothing Then c.SetPositionQuiet(dc.DisplayIndex)
-                                        If c IsNot Nothing AndAlso dc.DisplayIndex < _filterDgv.Columns.Count Then _filterDgv.Columns(dc.Index).DisplayIndex = dc.DisplayIndex
-                                    Next
-                                    If moved IsNot Nothing Then RaiseEvent ColumnMoved(Me, New ColumnActionEventArgs(moved))
-                                End Sub)
-            End If
-        End Sub
-
         Private Sub Dgv_ColumnWidthChanged(sender As Object, e As DataGridViewColumnEventArgs)
             If _building Then Return
             If e.Column.Index < _filterDgv.Columns.Count Then _filterDgv.Columns(e.Column.Index).Width = e.Column.Width
             Dim col = TryCast(e.Column.Tag, GridEXColumn)
-            If col Is Nothing OrElse MouseButtons <> MouseButtons.Left Then Return
+            If col Is Nothing OrElse _pressedColumn Is Nothing Then Return
             col.SetWidthQuiet(e.Column.Width)
             RaiseEvent SizingColumn(Me, New SizingColumnEventArgs(col))
+        End Sub
+
+        ''' <summary>A press on a column header: dragging its border sizes the column (Mono sets the width after the button
+        ''' is let go), dragging the header onto another one moves the column there (Mono's table does not).</summary>
+        Private Sub Dgv_MouseDown(sender As Object, e As MouseEventArgs)
+            Dim h = _dgv.HitTest(e.X, e.Y)
+            _pressedColumn = If(h.Type = DataGridViewHitTestType.ColumnHeader AndAlso h.ColumnIndex >= 0, _dgv.Columns(h.ColumnIndex), Nothing)
+            If _pressedColumn IsNot Nothing Then _pressedWidth = _pressedColumn.Width
+        End Sub
+
+        Private Sub Dgv_MouseUp(sender As Object, e As MouseEventArgs)
+            Dim pressed = _pressedColumn
+            If pressed Is Nothing Then Return
+            Dim h = _dgv.HitTest(e.X, e.Y)
+            BeginInvokeSafe(Sub()
+                                If pressed.Width = _pressedWidth AndAlso _dgv.AllowUserToOrderColumns AndAlso h.Type = DataGridViewHitTestType.ColumnHeader AndAlso h.ColumnIndex >= 0 AndAlso h.ColumnIndex <> pressed.Index Then
+                                    MoveColumn(pressed, _dgv.Columns(h.ColumnIndex))
+                                End If
+                                _pressedColumn = Nothing
+                            End Sub)
+        End Sub
+
+        ''' <summary>Puts a column at the place of another (the columns between shift over), then raises ColumnMoved.</summary>
+        Private Sub MoveColumn(moved As DataGridViewColumn, target As DataGridViewColumn)
+            Dim order = _dgv.Columns.Cast(Of DataGridViewColumn)().OrderBy(Function(c) c.DisplayIndex).ToList()
+            Dim at = order.IndexOf(target)
+            order.Remove(moved)
+            order.Insert(at, moved)
+            For i As Integer = 0 To order.Count - 1
+                order(i).DisplayIndex = i
+                If order(i).Index < _filterDgv.Columns.Count Then _filterDgv.Columns(order(i).Index).DisplayIndex = i
+                Dim c = TryCast(order(i).Tag, GridEXColumn)
+                If c IsNot Nothing Then c.SetPositionQuiet(i)
+            Next
+            If moved.Tag IsNot Nothing Then RaiseEvent ColumnMoved(Me, New ColumnActionEventArgs(CType(moved.Tag, GridEXColumn)))
         End Sub
 
 #End Region

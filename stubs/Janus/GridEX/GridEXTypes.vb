@@ -360,7 +360,17 @@ Namespace Global.Janus.Windows.GridEX
         Public ReadOnly Property Groups As GridEXGroupCollection
         Public ReadOnly Property ChildTables As New GridEXTableCollection
         Public Property Caption As String
-        Public Property AllowEdit As InheritableBoolean = InheritableBoolean.Default
+        Private _allowEdit As InheritableBoolean = InheritableBoolean.Default
+        ''' <summary>Setting it makes the grid's cells editable or read-only.</summary>
+        Public Property AllowEdit As InheritableBoolean
+            Get
+                Return _allowEdit
+            End Get
+            Set(value As InheritableBoolean)
+                _allowEdit = value
+                If Grid IsNot Nothing Then Grid.LayoutChanged()
+            End Set
+        End Property
         Public Property PreviewRow As Boolean
         Public Property PreviewRowMember As String
         Public Property RowHeight As Integer
