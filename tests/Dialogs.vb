@@ -77,15 +77,7 @@ Friend Module Dialogs
     ''' <summary>Types a value into a cell of the grid's current record (or of the given row) as the user does
     ''' (a text box, the item of that text in a list cell, a tick in a check box cell); commit leaves the record.</summary>
     Friend Sub TypeIn(grid As Janus.Windows.GridEX.GridEX, key As String, value As Object, Optional row As Integer = -1, Optional commit As Boolean = True)
-        Dim dgv = Table(grid)
-        If grid.View = Janus.Windows.GridEX.View.CardView Then
-            For i = 0 To dgv.RowCount - 1
-                dgv.CurrentCell = dgv.Rows(i).Cells(1)
-                If grid.CurrentColumn.Key = key Then Exit For
-            Next
-        Else
-            dgv.CurrentCell = dgv.Rows(If(row < 0, grid.Row, row)).Cells(dgv.Columns.Cast(Of DataGridViewColumn)().First(Function(c) CType(c.Tag, Janus.Windows.GridEX.GridEXColumn).Key = key).Index)
-        End If
+        Dim dgv = GoToCell(grid, key, row)
         dgv.BeginEdit(True)
         If TypeOf dgv.CurrentCell Is DataGridViewCheckBoxCell Then
             CType(dgv.CurrentCell, IDataGridViewEditingCell).EditingCellFormattedValue = value
@@ -99,6 +91,27 @@ Friend Module Dialogs
         End If
         dgv.EndEdit()
         If commit Then grid.UpdateData() Else Application.DoEvents()
+    End Sub
+
+    ''' <summary>Makes the column's cell of the grid's current record (or of the given row) current, as a click on it does; returns the grid's table.</summary>
+    Friend Function GoToCell(grid As Janus.Windows.GridEX.GridEX, key As String, Optional row As Integer = -1) As DataGridView
+        Dim dgv = Table(grid)
+        If grid.View = Janus.Windows.GridEX.View.CardView Then
+            For i = 0 To dgv.RowCount - 1
+                dgv.CurrentCell = dgv.Rows(i).Cells(1)
+                If grid.CurrentColumn.Key = key Then Exit For
+            Next
+        Else
+            dgv.CurrentCell = dgv.Rows(If(row < 0, grid.Row, row)).Cells(dgv.Columns.Cast(Of DataGridViewColumn)().First(Function(c) CType(c.Tag, Janus.Windows.GridEX.GridEXColumn).Key = key).Index)
+        End If
+        Return dgv
+    End Function
+
+    ''' <summary>Clicks the button at the right of the column's cell in the grid's current record.</summary>
+    Friend Sub ClickCellButton(grid As Janus.Windows.GridEX.GridEX, key As String)
+        Dim c = GoToCell(grid, key).CurrentCell
+        Dim r = c.DataGridView.GetCellDisplayRectangle(c.ColumnIndex, c.RowIndex, False)
+        Raise(c.DataGridView, "OnCellMouseClick", New DataGridViewCellMouseEventArgs(c.ColumnIndex, c.RowIndex, r.Width - 5, r.Height \ 2, New MouseEventArgs(MouseButtons.Left, 1, r.Right - 5, r.Top + r.Height \ 2, 0)))
     End Sub
 
     ''' <summary>Raises a protected On... method of a control as the user's action does (a key, a double-click),

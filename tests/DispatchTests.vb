@@ -102,6 +102,22 @@ Public Class DispatchTests
     End Sub
 
     <Fact>
+    Public Sub PickedPayingClientFillsTheEmptyFromFields()
+        Dim f = ProgramUnderTest.OpenMain(Sub()
+                                              Execute("UPDATE Options SET optUsePaymentByDDL = 1, optClientDetails = 1")
+                                              Execute("INSERT INTO Clients (cliCompany, cliPhysicalAddress1, cliContact) VALUES ('Acme', '1 High St', 'Ann')")
+                                          End Sub)
+        Dialogs.Answer(Of frmJobRecord)(Sub(j)
+                                            Dialogs.TypeIn(j.gexJobRecord, "jobFromContactName", "Bob")
+                                            Dialogs.ClickCellButton(j.gexJobRecord, "jobPaymentBy")
+                                            Dialogs.Raise(Dialogs.Table(j.gexClients), "OnCellDoubleClick", New DataGridViewCellEventArgs(1, 0))
+                                            j.tsbSaveClose.PerformClick()
+                                        End Sub)
+        f.mnuNewJob.PerformClick()
+        Assert.Equal({"Acme", "Acme", "1 High St", "Bob"}, {"jobPaymentBy", "jobFromClient", "jobFromAddressLine1", "jobFromContactName"}.Select(Function(c) JobValue(1, c).ToString()))
+    End Sub
+
+    <Fact>
     Public Sub CancelledNewJobIsRemoved()
         Dim f = ProgramUnderTest.OpenMain()
         Dialogs.Answer(Of frmJobRecord)(Sub(j) j.tsbCancel.PerformClick())

@@ -44,7 +44,14 @@ Public Class SetupTests
             Sub(s)
                 Dim list = s.Controls.OfType(Of ListBox)().First()
                 list.SelectedIndex = list.Items.Cast(Of DataRowView)().ToList().FindIndex(Function(r) CStr(r("supTableName")) = "Zones")
-                CType(s.Controls.OfType(Of DataGridView)().First().DataSource, DataTable).Rows.Add(Nothing, "North")
+                ' Two zones typed one after the other in the grid's new row, as a user types them.
+                Dim grid = s.Controls.OfType(Of DataGridView)().First()
+                For Each zone In {"North", "South"}
+                    grid.CurrentCell = grid.Rows(grid.RowCount - 1).Cells(1)
+                    grid.BeginEdit(True)
+                    grid.EditingControl.Text = zone
+                    grid.EndEdit()
+                Next
                 s.Controls.OfType(Of FlowLayoutPanel)().First().Controls.OfType(Of Button)().First(Function(b) b.Text = "&Save").PerformClick()
                 s.Close()
             End Sub)
@@ -52,7 +59,7 @@ Public Class SetupTests
             f.mnuSupportTables.PerformClick()
         End Using
         Assert.Equal({"Support tables changes are now being applied to the Dispatcher."}, Dialogs.Messages)
-        Assert.Contains(SupportEntities.Zones, Function(z) z.zonDisplayName = "North")
+        Assert.Equal({"North", "South"}, SupportEntities.Zones.Select(Function(z) z.zonDisplayName).OrderBy(Function(n) n))
     End Sub
 
     <Fact>

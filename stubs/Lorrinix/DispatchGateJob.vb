@@ -291,10 +291,11 @@ Namespace Global.Lorrinix.dispatchGateJob
             End Using
         End Function
 
-        ''' <summary>A database value as the property type (DBNull gives Nothing / the default).</summary>
+        ''' <summary>A database value as the property type (DBNull gives an empty string for text, Nothing / the default otherwise).</summary>
         Private Shared Function ToPropertyValue(value As Object, propertyType As Type) As Object
             Dim t As Type = If(Nullable.GetUnderlyingType(propertyType), propertyType)
             If value Is Nothing OrElse TypeOf value Is DBNull Then
+                If t Is GetType(String) Then Return String.Empty
                 Return If(t Is propertyType AndAlso t.IsValueType, Activator.CreateInstance(t), Nothing)
             End If
             If t Is GetType(Date) AndAlso TypeOf value Is String Then Return Date.Parse(CStr(value), CultureInfo.InvariantCulture)

@@ -1,6 +1,7 @@
 ' Stand-in for the maker's Lorrinix.dispatchGateJob DispatchGateJobRecord: one job as the job engine
 ' reads and writes it. Every column of the Dispatcher Jobs table is a read/write property of the same
-' name (types as the program's typed DataSet has them, date columns Nullable(Of Date)), so it binds to
+' name (types as the program's typed DataSet has them, date columns Nullable(Of Date), text columns
+' empty strings when new or read from NULL, as the program calls .ToString on them), so it binds to
 ' grids, serialises to XML (<DispatchGateJobRecord><jobXxx>..</jobXxx></DispatchGateJobRecord>) and
 ' can be set by reflection; plus the few non-column members the program uses.
 Imports System.Xml.Serialization
@@ -11,15 +12,15 @@ Namespace Global.Lorrinix.dispatchGateJob
 
         Public Property jobJobRID As Integer
         Public Property jobJobNumber As Integer
-        Public Property jobClientRef As String
-        Public Property jobFromClient As String
-        Public Property jobToClient As String
-        Public Property jobPaymentBy As String
+        Public Property jobClientRef As String = String.Empty
+        Public Property jobFromClient As String = String.Empty
+        Public Property jobToClient As String = String.Empty
+        Public Property jobPaymentBy As String = String.Empty
         Public Property jobCost As Decimal
-        Public Property jobVehicle As String
-        Public Property jobType As String
-        Public Property jobNotes As String
-        Public Property jobRep As String
+        Public Property jobVehicle As String = String.Empty
+        Public Property jobType As String = String.Empty
+        Public Property jobNotes As String = String.Empty
+        Public Property jobRep As String = String.Empty
         Public Property jobSusRID As Integer
         Public Property jobZonRID As Integer
         Public Property jobDTScheduledTime As Nullable(Of Date)
@@ -30,16 +31,16 @@ Namespace Global.Lorrinix.dispatchGateJob
         Public Property jobDTJobComplete As Nullable(Of Date)
         Public Property jobDTJobClosed As Nullable(Of Date)
         Public Property jobDTLatestStatus As Nullable(Of Date)
-        Public Property jobGroup As String
-        Public Property jobText1 As String
-        Public Property jobText2 As String
-        Public Property jobText3 As String
-        Public Property jobText4 As String
-        Public Property jobText5 As String
-        Public Property jobText6 As String
-        Public Property jobText7 As String
-        Public Property jobText8 As String
-        Public Property jobText9 As String
+        Public Property jobGroup As String = String.Empty
+        Public Property jobText1 As String = String.Empty
+        Public Property jobText2 As String = String.Empty
+        Public Property jobText3 As String = String.Empty
+        Public Property jobText4 As String = String.Empty
+        Public Property jobText5 As String = String.Empty
+        Public Property jobText6 As String = String.Empty
+        Public Property jobText7 As String = String.Empty
+        Public Property jobText8 As String = String.Empty
+        Public Property jobText9 As String = String.Empty
         Public Property jobYesNo1 As Boolean
         Public Property jobYesNo2 As Boolean
         Public Property jobYesNo3 As Boolean
@@ -76,57 +77,57 @@ Namespace Global.Lorrinix.dispatchGateJob
         Public Property jobDateTime1 As Nullable(Of Date)
         Public Property jobDateTime2 As Nullable(Of Date)
         Public Property jobDateTime3 As Nullable(Of Date)
-        Public Property jobMemo1 As String
-        Public Property jobProducts As String
-        Public Property jobToContactName As String
-        Public Property jobToContactTel As String
-        Public Property jobToContactMob As String
-        Public Property jobAccountNumber As String
-        Public Property jobCustomID As String
-        Public Property jobLog As String
+        Public Property jobMemo1 As String = String.Empty
+        Public Property jobProducts As String = String.Empty
+        Public Property jobToContactName As String = String.Empty
+        Public Property jobToContactTel As String = String.Empty
+        Public Property jobToContactMob As String = String.Empty
+        Public Property jobAccountNumber As String = String.Empty
+        Public Property jobCustomID As String = String.Empty
+        Public Property jobLog As String = String.Empty
         Public Property jobAccAction As Short
-        Public Property jobPS As String
-        Public Property jobPO As String
-        Public Property jobTenantName As String
-        Public Property jobTenantPhone As String
+        Public Property jobPS As String = String.Empty
+        Public Property jobPO As String = String.Empty
+        Public Property jobTenantName As String = String.Empty
+        Public Property jobTenantPhone As String = String.Empty
         Public Property jobDTDispatch As Nullable(Of Date)
         Public Property jobDTRequired As Nullable(Of Date)
-        Public Property jobToAddressLine1 As String
-        Public Property jobToAddressLine2 As String
-        Public Property jobToSuburb As String
-        Public Property jobToCity As String
-        Public Property jobSiteAddress As String
-        Public Property jobInvoiceRef As String
+        Public Property jobToAddressLine1 As String = String.Empty
+        Public Property jobToAddressLine2 As String = String.Empty
+        Public Property jobToSuburb As String = String.Empty
+        Public Property jobToCity As String = String.Empty
+        Public Property jobSiteAddress As String = String.Empty
+        Public Property jobInvoiceRef As String = String.Empty
         Public Property jobEmailStatus As Short
-        Public Property jobResponseTime As String
+        Public Property jobResponseTime As String = String.Empty
         Public Property jobDTJobAccepted As Nullable(Of Date)
-        Public Property jobFromAddressLine1 As String
-        Public Property jobFromAddressLine2 As String
-        Public Property jobFromSuburb As String
-        Public Property jobFromCity As String
-        Public Property jobFromContactName As String
-        Public Property jobFromContactTel As String
-        Public Property jobFromContactMob As String
-        Public Property jobList1 As String
-        Public Property jobList2 As String
-        Public Property jobList3 As String
-        Public Property jobList4 As String
-        Public Property jobList5 As String
-        Public Property jobList6 As String
-        Public Property jobList7 As String
-        Public Property jobList8 As String
-        Public Property jobList9 As String
+        Public Property jobFromAddressLine1 As String = String.Empty
+        Public Property jobFromAddressLine2 As String = String.Empty
+        Public Property jobFromSuburb As String = String.Empty
+        Public Property jobFromCity As String = String.Empty
+        Public Property jobFromContactName As String = String.Empty
+        Public Property jobFromContactTel As String = String.Empty
+        Public Property jobFromContactMob As String = String.Empty
+        Public Property jobList1 As String = String.Empty
+        Public Property jobList2 As String = String.Empty
+        Public Property jobList3 As String = String.Empty
+        Public Property jobList4 As String = String.Empty
+        Public Property jobList5 As String = String.Empty
+        Public Property jobList6 As String = String.Empty
+        Public Property jobList7 As String = String.Empty
+        Public Property jobList8 As String = String.Empty
+        Public Property jobList9 As String = String.Empty
         Public Property jobDTEndTime As Nullable(Of Date)
         Public Property jobClientRID As Integer
         Public Property jobExportStatus As Integer
         Public Property jobVehicleOrder As Integer
-        Public Property jobEmailAddress As String
-        Public Property jobToPostCode As String
-        Public Property jobToState As String
-        Public Property jobToCountry As String
-        Public Property jobFromPostCode As String
-        Public Property jobFromState As String
-        Public Property jobFromCountry As String
+        Public Property jobEmailAddress As String = String.Empty
+        Public Property jobToPostCode As String = String.Empty
+        Public Property jobToState As String = String.Empty
+        Public Property jobToCountry As String = String.Empty
+        Public Property jobFromPostCode As String = String.Empty
+        Public Property jobFromState As String = String.Empty
+        Public Property jobFromCountry As String = String.Empty
         Public Property jobDispatchCentreRID As Integer
 
         ''' <summary>When False, CreateNewJob refuses a job that has neither a client RID nor a paying client.</summary>
@@ -184,7 +185,7 @@ Namespace Global.Lorrinix.dispatchGateJob
             jobDTJobStarted = Nothing
             jobDTJobComplete = Nothing
             jobDTJobClosed = Nothing
-            jobResponseTime = Nothing
+            jobResponseTime = String.Empty
             jobExportStatus = 0
             If jobEmailStatus = 2S Then jobEmailStatus = 1S
             m_IsNewRecord = False

@@ -2,7 +2,9 @@
 ' form built in code: it lists the tables that the ZenveraLib table zenveraSupportTables defines
 ' (supShow true, by supListOrder) and edits the chosen Dispatcher table's rows (ordered by
 ' supOrderByName) in a DataGridView, honouring supAllowAddNew, supAllowDelete, supHideFirstCol,
-' supRowHeight and the column titles and widths. The first column of each table is its key.
+' supRowHeight and the column titles and widths. The first column of each table is its key. New rows
+' are typed into a blank row kept at the end of the table (not the DataGridView's own new row, which
+' under Mono duplicates or loses values), a fresh one added as soon as the last one gets a value.
 ' Changes are saved with explicit parameterised INSERT / UPDATE / DELETE commands on the program's
 ' connections; DataChanged tells the caller whether anything was saved.
 Imports System.Data.OleDb
@@ -107,7 +109,11 @@ Namespace Global.Lorrinix.xBasic.UI
                     grdRows.RowTemplate.Height = CInt(m_Definition("supRowHeight"))
                 End If
                 grdRows.DataSource = m_Rows
-                grdRows.AllowUserToAddRows = Flag("supAllowAddNew")
+                grdRows.AllowUserToAddRows = False
+                If Flag("supAllowAddNew") Then
+                    m_Rows.Rows.Add()
+                    AddHandler m_Rows.ColumnChanged, Sub(s, e) If e.Row Is m_Rows.Rows(m_Rows.Rows.Count - 1) AndAlso Not TypeOf e.ProposedValue Is DBNull Then m_Rows.Rows.Add()
+                End If
                 grdRows.AllowUserToDeleteRows = Flag("supAllowDelete")
                 If grdRows.Columns.Count > 0 Then
                     grdRows.Columns(0).ReadOnly = True
@@ -148,7 +154,12 @@ Namespace Global.Lorrinix.xBasic.UI
             If m_Rows Is Nothing Then Return False
             grdRows.EndEdit()
             BindingContext(m_Rows).EndCurrentEdit()
-            Return m_Rows.GetChanges() IsNot Nothing
+            Return m_Rows.Rows.Cast(Of DataRow)().Any(Function(r) r.RowState <> DataRowState.Unchanged AndAlso Not IsBlankNewRow(r))
+        End Function
+
+        ''' <summary>A new row still empty, such as the blank row kept at the end.</summary>
+        Private Function IsBlankNewRow(row As DataRow) As Boolean
+            Return row.RowState = DataRowState.Added AndAlso m_Rows.Columns.Cast(Of DataColumn)().Skip(1).All(Function(c) TypeOf row(c) Is DBNull)
         End Function
 
         ''' <summary>False when the user cancels; otherwise pending changes are saved or dropped.</summary>
@@ -175,10 +186,7 @@ Namespace Global.Lorrinix.xBasic.UI
                 If wasClosed Then DispatcherConn.Open()
                 ' Each row is accepted as soon as it is saved, so a failure part way leaves only the unsaved rows pending.
                 For Each row As DataRow In m_Rows.Rows.Cast(Of DataRow)().Where(Function(r) r.RowState <> DataRowState.Unchanged).ToList()
-                    If row.RowState = DataRowState.Added AndAlso others.All(Function(c) TypeOf row(c) Is DBNull) Then
-                        m_Rows.Rows.Remove(row) ' a blank new row is dropped, not saved
-                        Continue For
-                    End If
+                    If IsBlankNewRow(row) Then Continue For ' a blank new row is not saved
                     Using cmd As New OleDbCommand With {.Connection = DispatcherConn}
                         Select Case row.RowState
                             Case DataRowState.Added
