@@ -114,20 +114,11 @@ Public Class ReportTests
         Dialogs.TypeIn(grid, "rptReportDisplayName", "Zones", 0)
         Dialogs.TypeIn(grid, "rptReportNumber", "9", 0)
         Dialogs.AnswerFileDialog(layout)
-        ClickCellButton(grid, "rptReport")
+        Dialogs.ClickCellButton(grid, "rptReport")
         Dialogs.AnswerFileDialog(icon)
-        ClickCellButton(grid, "rptDisplayIcon")
+        Dialogs.ClickCellButton(grid, "rptDisplayIcon")
         uc.tsbClose.PerformClick()
         Assert.Equal("Zones:" & File.ReadAllText(layout) & ":icon", CStr(ZenveraScalar("SELECT rptReportDisplayName || ':' || CAST(rptReport AS TEXT) || ':' || CAST(rptDisplayIcon AS TEXT) FROM zenveraReports WHERE rptReportNumber = 9")))
-    End Sub
-
-    ''' <summary>Clicks the button at the right end of a cell of the grid's current row.</summary>
-    Private Shared Sub ClickCellButton(grid As Janus.Windows.GridEX.GridEX, key As String)
-        Dim dgv = Dialogs.Table(grid)
-        Dim r = dgv.GetCellDisplayRectangle(dgv.Columns.Cast(Of DataGridViewColumn)().First(Function(c) CType(c.Tag, Janus.Windows.GridEX.GridEXColumn).Key = key).Index, grid.Row, False)
-        For Each name In {"OnMouseDown", "OnMouseUp", "OnMouseClick"}
-            Dialogs.Raise(dgv, name, New MouseEventArgs(MouseButtons.Left, 1, r.Right - 6, r.Top + r.Height \ 2, 0))
-        Next
     End Sub
 
     <Fact>
