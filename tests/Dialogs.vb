@@ -108,6 +108,19 @@ Friend Module Dialogs
         Application.DoEvents()
     End Sub
 
+    ''' <summary>Presses and releases a mouse button on a row of the grid's table, as a user's click does: the button's
+    ''' messages go to the table (a right click then opens the menu as Mono's WinForms opens one), then the UI runs.</summary>
+    Friend Sub ClickRow(grid As Janus.Windows.GridEX.GridEX, row As Integer, Optional button As MouseButtons = MouseButtons.Left)
+        Dim dgv = Table(grid)
+        Dim r = dgv.GetRowDisplayRectangle(row, True)
+        Dim at As New IntPtr(((r.Top + r.Height \ 2) << 16) Or (r.Left + If(dgv.RowHeadersVisible, dgv.RowHeadersWidth, 0) + 10))
+        Dim down As Integer = If(button = MouseButtons.Right, &H204, &H201)
+        Dim wndProc = GetType(Windows.Forms.Control).GetMethod("WndProc", BindingFlags.Instance Or BindingFlags.NonPublic)
+        wndProc.Invoke(dgv, {Message.Create(dgv.Handle, down, New IntPtr(If(button = MouseButtons.Right, 2, 1)), at)})
+        wndProc.Invoke(dgv, {Message.Create(dgv.Handle, down + 1, IntPtr.Zero, at)})
+        Application.DoEvents()
+    End Sub
+
     ''' <summary>Answers the next file dialog (Mono's own dialog form) by typing the path and pressing Open or Save.</summary>
     Friend Sub AnswerFileDialog(path As String)
         Answer(Function(x) x.GetType().Name = "DialogForm",

@@ -24,13 +24,12 @@ Public Class DispatchTests
         grid.Row = Board(grid).IndexOf(jobNumber)
     End Sub
 
-    ''' <summary>Right-clicks the grid and clicks the item of its context menu (Mono's right-click sets the
-    ''' menu's SourceControl through SetSourceControl, then shows it).</summary>
-    Private Shared Sub ContextMenuClick(grid As GridEX, item As ToolStripMenuItem)
-        GetType(ContextMenuStrip).GetMethod("SetSourceControl", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(grid.ContextMenuStrip, {grid})
-        grid.ContextMenuStrip.Show(grid, Drawing.Point.Empty)
+    ''' <summary>Right-clicks a row of the grid's table and clicks the item of the menu that opens.</summary>
+    Private Shared Sub ContextMenuClick(grid As GridEX, row As Integer, item As ToolStripMenuItem)
+        Dialogs.ClickRow(grid, row, MouseButtons.Right)
         item.PerformClick()
         grid.ContextMenuStrip.Close()
+        Application.DoEvents()
     End Sub
 
     Private Shared Function JobValue(jobNumber As Integer, column As String) As Object
@@ -51,6 +50,11 @@ Public Class DispatchTests
                                           End Sub)
         Assert.Equal({newJob}, Board(f.gexToDispatch))
         Assert.Equal({dispatched}, Board(f.gexDispatched))
+        ' The boards show just the columns their grid options show.
+        Dim shown = CStr(ZenveraScalar("SELECT group_concat(fsrFieldName) FROM (SELECT fsrFieldName FROM zenveraGridOptions JOIN zenveraFieldSource ON fsrFieldID = grdFieldID WHERE grdGridName = 'gexToDispatch' AND grdColVisible = 1 ORDER BY fsrFieldName)"))
+        For Each grid In {f.gexToDispatch, f.gexDispatched}
+            Assert.Equal(shown, String.Join(",", Dialogs.Table(grid).Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.Visible).Select(Function(c) CType(c.Tag, GridEXColumn).Key).OrderBy(Function(k) k, StringComparer.Ordinal)))
+        Next
     End Sub
 
     <Fact>
@@ -91,14 +95,20 @@ Public Class DispatchTests
     <Fact>
     Public Sub NewJobIsSavedAndShownOnToDispatch()
         Dim f = ProgramUnderTest.OpenMain()
+        Dim second As String = Nothing
         Dialogs.Answer(Of frmJobRecord)(Sub(j)
                                             Dialogs.TypeIn(j.gexJobRecord, "jobPaymentBy", "Acme")
                                             Dialogs.TypeIn(j.gexJobRecord, "jobNotes", "two boxes")
+                                            ' Save & New: the card shows the next job, empty.
+                                            j.tsmSaveNew.PerformClick()
+                                            second = j.gexJobRecord.GetValue("jobJobNumber") & " " & CStr(j.gexJobRecord.GetValue("jobNotes"))
+                                            Dialogs.TypeIn(j.gexJobRecord, "jobNotes", "a crate")
                                             j.tsbSaveClose.PerformClick()
                                         End Sub)
         f.mnuNewJob.PerformClick()
-        Assert.Equal("two boxes", JobValue(1, "jobNotes"))
-        Assert.Equal({1}, Board(f.gexToDispatch))
+        Assert.Equal("2 ", second)
+        Assert.Equal({"two boxes", "a crate"}, {JobValue(1, "jobNotes"), JobValue(2, "jobNotes")})
+        Assert.Equal({1, 2}, Board(f.gexToDispatch).OrderBy(Function(n) n))
     End Sub
 
     <Fact>
@@ -128,13 +138,14 @@ Public Class DispatchTests
         Dim f = ProgramUnderTest.OpenMain(Sub()
                                               job = NewJob()
                                               Execute("UPDATE Jobs SET jobNotes = 'fragile' WHERE jobJobNumber = " & job)
+                                              NewJob()
                                           End Sub)
-        SelectJob(f.gexToDispatch, job)
+        ' The right click makes the job's row current (the other job's is).
         Dialogs.Answer(Of frmJobRecord)(Sub(j) j.tsbSaveClose.PerformClick())
-        ContextMenuClick(f.gexToDispatch, f.tsmCopyJob)
-        Assert.Equal("fragile", JobValue(job + 1, "jobNotes"))
-        Assert.Equal(CInt(DispatchGateEnums.JobStatus.NewJob), CInt(JobValue(job + 1, "jobSusRID")))
-        Assert.Equal({job, job + 1}, Board(f.gexToDispatch).OrderBy(Function(n) n))
+        ContextMenuClick(f.gexToDispatch, Board(f.gexToDispatch).IndexOf(job), f.tsmCopyJob)
+        Assert.Equal("fragile", JobValue(job + 2, "jobNotes"))
+        Assert.Equal(CInt(DispatchGateEnums.JobStatus.NewJob), CInt(JobValue(job + 2, "jobSusRID")))
+        Assert.Equal({job, job + 1, job + 2}, Board(f.gexToDispatch).OrderBy(Function(n) n))
     End Sub
 
     <Fact>
@@ -142,17 +153,14 @@ Public Class DispatchTests
         Dim job As Integer
         Dim f = ProgramUnderTest.OpenMain(Sub() job = NewJob())
         Using Dialogs.WatchMessageBoxes(DialogResult.Yes)
-            SelectJob(f.gexToDispatch, job)
-            ContextMenuClick(f.gexToDispatch, f.tsmDispatchJob)
+            ContextMenuClick(f.gexToDispatch, 0, f.tsmDispatchJob)
             Assert.IsNotType(Of DBNull)(JobValue(job, "jobDTPendingDispatch"))
             f.mnuRefresh.PerformClick()
             Assert.Equal({job}, Board(f.gexDispatched))
             Assert.Empty(Board(f.gexToDispatch))
-            SelectJob(f.gexDispatched, job)
-            ContextMenuClick(f.gexDispatched, f.tsmRecallJob)
+            ContextMenuClick(f.gexDispatched, 0, f.tsmRecallJob)
             Assert.Equal(CInt(DispatchGateEnums.JobStatus.Recall), CInt(JobValue(job, "jobSusRID")))
-            SelectJob(f.gexDispatched, job)
-            ContextMenuClick(f.gexDispatched, f.tsmCloseJob)
+            ContextMenuClick(f.gexDispatched, 0, f.tsmCloseJob)
         End Using
         ' Dispatch and Recall each ask about the job having no vehicle; Close asks nothing.
         Assert.Equal(2, Dialogs.Messages.Count)
@@ -177,11 +185,24 @@ Public Class DispatchTests
 
     <Fact>
     Public Sub GroupAndFilterABoard()
-        Dim f = ProgramUnderTest.OpenMain(Sub() NewJob())
-        ContextMenuClick(f.gexToDispatch, f.tsmGroupByStatus)
-        Assert.Equal("susStatusOrder", f.gexToDispatch.RootTable.Groups(0).Column.Key)
-        ContextMenuClick(f.gexToDispatch, f.tsmListByStatus)
-        Assert.Equal(0, f.gexToDispatch.RootTable.Groups.Count)
+        Dim f = ProgramUnderTest.OpenMain(Sub()
+                                              NewJob()
+                                              NewJob()
+                                          End Sub)
+        Dim table = Dialogs.Table(f.gexToDispatch)
+        ContextMenuClick(f.gexToDispatch, 0, f.tsmGroupByStatus)
+        ' A group row (its status and job count) above the group's jobs.
+        Assert.Equal(3, table.RowCount)
+        Assert.Equal("Status: New Job (2)", table.Rows(0).Cells(0).Value)
+        ContextMenuClick(f.gexToDispatch, 0, f.tsmCollaspeAll)
+        Assert.Equal(1, table.RowCount)
+        ContextMenuClick(f.gexToDispatch, 0, f.tsmExpandAll)
+        Assert.Equal(3, table.RowCount)
+        ' A click on the group row hides its jobs.
+        Dialogs.ClickRow(f.gexToDispatch, 0)
+        Assert.Equal(1, table.RowCount)
+        ContextMenuClick(f.gexToDispatch, 0, f.tsmListByStatus)
+        Assert.Equal(2, table.RowCount)
         f.tsbToDispatchFilter.PerformClick()
         Assert.Equal(FilterMode.Automatic, f.gexToDispatch.FilterMode)
     End Sub
@@ -207,9 +228,8 @@ Public Class DispatchTests
                                               job = NewJob()
                                               Execute("UPDATE Jobs SET jobNotes = 'weekly' WHERE jobJobNumber = " & job)
                                           End Sub)
-        SelectJob(f.gexToDispatch, job)
         Using Dialogs.WatchMessageBoxes(DialogResult.Yes)
-            ContextMenuClick(f.gexToDispatch, f.tsmMakeRecurringJob)
+            ContextMenuClick(f.gexToDispatch, Board(f.gexToDispatch).IndexOf(job), f.tsmMakeRecurringJob)
         End Using
         Assert.Equal("weekly", Scalar("SELECT jobNotes FROM RecurringJobs"))
     End Sub
@@ -275,6 +295,10 @@ Public Class DispatchTests
         f.tcMain.SelectedTab = f.tabClosed
         WaitFor(Function() Board(f.gexClosed).Count > 0)
         Assert.Equal({closed}, Board(f.gexClosed))
+        ' The closed job's menu copies it into a new job.
+        Dialogs.Answer(Of frmJobRecord)(Sub(j) j.tsbSaveClose.PerformClick())
+        ContextMenuClick(f.gexClosed, 0, f.tsmCopyJob)
+        Assert.Equal(CInt(DispatchGateEnums.JobStatus.NewJob), CInt(JobValue(closed + 1, "jobSusRID")))
     End Sub
 
     <Fact>

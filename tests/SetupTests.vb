@@ -89,7 +89,7 @@ Public Class SetupTests
 
     <Fact>
     Public Sub CustomLabelRenamesAJobColumn()
-        Dim f = ProgramUnderTest.OpenMain()
+        Dim f = ProgramUnderTest.OpenMain(Sub() Execute("INSERT INTO Jobs (jobJobNumber, jobSusRID, jobPaymentBy) VALUES (1, 1, 'Acme')"))
         AdminLogin(f)
         Dialogs.Answer(Of frmGridCustomLabels)(
             Sub(c)
@@ -98,6 +98,20 @@ Public Class SetupTests
             End Sub)
         f.mnuJobsLabels.PerformClick()
         Assert.Contains(f.gexToDispatch.RootTable.Columns.Cast(Of GridEXColumn)(), Function(c) c.Caption = "Docket")
+        ' The board, set up again (its row font now applied), still draws the Status cell's text: more than its background colour.
+        Application.DoEvents()
+        Dim table = Dialogs.Table(f.gexToDispatch)
+        Dim cell = table.GetCellDisplayRectangle(table.Columns.Cast(Of DataGridViewColumn)().First(Function(c) CType(c.Tag, GridEXColumn).Key = "jobSusRID").Index, 0, False)
+        Using shot As New Drawing.Bitmap(table.Width, table.Height)
+            table.DrawToBitmap(shot, New Drawing.Rectangle(Drawing.Point.Empty, table.Size))
+            Dim colours As New HashSet(Of Integer)
+            For x = cell.Left + 2 To cell.Right - 24
+                For y = cell.Top + 2 To cell.Bottom - 3
+                    colours.Add(shot.GetPixel(x, y).ToArgb())
+                Next
+            Next
+            Assert.True(colours.Count > 1)
+        End Using
     End Sub
 
     <Fact>

@@ -1,7 +1,8 @@
 ' Stand-in for Janus.Windows.GridEX.GridEX (Janus GridEX grid control): a Control hosting a DataGridView in
 ' virtual mode over the bound list (DataTable/DataView, BindingSource, List(Of T), CollectionView). Columns come
-' from the code-built layout or from the data's fields; rows, cells, values, filter row, sorting, grouping (as
-' sorting), card view (one record as caption/value rows) and the grid events are driven by the user's actions.
+' from the code-built layout or from the data's fields; rows, cells, values, filter row, sorting, grouping (a
+' header row per group above its rows), card view (one record as caption/value rows) and the grid events are
+' driven by the user's actions.
 
 Imports System.ComponentModel
 
@@ -71,6 +72,9 @@ Namespace Global.Janus.Windows.GridEX
         Private _allowColumnDrag As Boolean = True
         Private _movedColumn As GridEXColumn
         Private _cm As CurrencyManager
+        Private _rows As List(Of Object)
+        Private ReadOnly _groupRows As New List(Of GroupRow)
+        Private ReadOnly _collapsed As New HashSet(Of String)
 
         Public Sub New()
             RootTable = New GridEXTable(Me)
@@ -102,10 +106,12 @@ Namespace Global.Janus.Windows.GridEX
             AddHandler _dgv.CellFormatting, AddressOf Dgv_CellFormatting
             AddHandler _dgv.CellParsing, AddressOf Dgv_CellParsing
             AddHandler _dgv.RowPrePaint, Sub(s, e) _formattedRow = -1
+            AddHandler _dgv.RowPrePaint, AddressOf Dgv_RowPrePaint
+            AddHandler _dgv.CellMouseDown, AddressOf Dgv_CellMouseDown
             AddHandler _dgv.CellPainting, AddressOf Dgv_CellPainting
             AddHandler _dgv.CellMouseClick, AddressOf Dgv_CellMouseClick
             AddHandler _dgv.CellDoubleClick, AddressOf Dgv_CellDoubleClick
-            AddHandler _dgv.SelectionChanged, AddressOf Dgv_SelectionChanged
+            AddHandler _dgv.SelectionChanged, Sub(s, e) If GroupAt(If(_dgv.CurrentCell?.RowIndex, -1)) Is Nothing Then Dgv_SelectionChanged(s, e)
             AddHandler _dgv.CellBeginEdit, AddressOf Dgv_CellBeginEdit
             AddHandler _dgv.NewRowNeeded, AddressOf Dgv_NewRowNeeded
             AddHandler _dgv.UserAddedRow, AddressOf Dgv_NewRowNeeded
@@ -345,7 +351,8 @@ Namespace Global.Janus.Windows.GridEX
                 Dim sel As New GridEXSelectedItemCollection
                 If _view = View.TableView Then
                     For Each r As DataGridViewRow In _dgv.SelectedRows
-                        If r.Index < _items.Count Then sel.Add(New GridEXSelectedItem(Me, r.Index))
+                        Dim p = PosOf(r.Index)
+                        If p >= 0 AndAlso p < _items.Count Then sel.Add(New GridEXSelectedItem(Me, p))
                     Next
                     sel.Sort(Function(a, b) a.Position.CompareTo(b.Position))
                 End If
@@ -542,11 +549,24 @@ Namespace Global.Janus.Windows.GridEX
             Return GridArea.Nowhere
         End Function
 
-        ''' <summary>Groups are shown as rows sorted by the group columns; there is nothing to expand.</summary>
+        ''' <summary>Shows the rows of every group.</summary>
         Public Sub ExpandGroups()
+            _collapsed.Clear()
+            ShowGroups()
         End Sub
 
+        ''' <summary>Hides the rows of every group: only the outer group rows stay.</summary>
         Public Sub CollapseGroups()
+            EnsureFresh()
+            BuildGroupRows()
+            _collapsed.UnionWith(_groupRows.Select(Function(g) g.Key))
+            ShowGroups()
+        End Sub
+
+        ''' <summary>Redraws the grid; a list that sends no change notices is read again, so the grid shows its current items.</summary>
+        Public Overrides Sub Refresh()
+            If _list IsNot Nothing AndAlso Not TypeOf _list Is IBindingList Then Refetch()
+            MyBase.Refresh()
         End Sub
 
 #End Region
@@ -810,8 +830,11 @@ Namespace Global.Janus.Windows.GridEX
             HookCurrency()
         End Sub
 
+        ''' <summary>Types the table's columns from the data's fields. The fields become columns when the table has none, or
+        ''' stand in for a designer layout's columns (its layout string is not read); code-built columns are kept as they are.</summary>
         Private Sub AddDataColumns()
             If _props Is Nothing Then Return
+            Dim makeColumns As Boolean = RootTable.Columns.Count = 0 OrElse DesignTimeLayout IsNot Nothing
             Dim table As DataTable = Nothing
             Dim dv = TryCast(_list, DataView)
             If dv IsNot Nothing Then table = dv.Table
@@ -819,6 +842,7 @@ Namespace Global.Janus.Windows.GridEX
                 If GetType(IList).IsAssignableFrom(p.PropertyType) Then Continue For
                 Dim col = RootTable.Columns.Find(p.Name)
                 Dim isNew As Boolean = col Is Nothing
+                If isNew AndAlso Not makeColumns Then Continue For
                 If isNew Then col = New GridEXColumn(p.Name)
                 Dim t As Type = If(Nullable.GetUnderlyingType(p.PropertyType), p.PropertyType)
                 If col.DataTypeCode = TypeCode.Object Then col.DataTypeCode = Type.GetTypeCode(t)
@@ -888,11 +912,6 @@ Namespace Global.Janus.Windows.GridEX
             End Try
             FlushRow()
             MyBase.OnLeave(e)
-        End Sub
-
-        Protected Overrides Sub OnContextMenuStripChanged(e As EventArgs)
-            _dgv.ContextMenuStrip = ContextMenuStrip
-            MyBase.OnContextMenuStripChanged(e)
         End Sub
 
         Protected Overrides Sub OnHandleCreated(e As EventArgs)
@@ -1004,6 +1023,7 @@ Namespace Global.Janus.Windows.GridEX
 
         ''' <summary>Sets the DataGridView's row count from the current rows.</summary>
         Private Sub SyncRows()
+            BuildGroupRows()
             If _layoutDirty OrElse _dgv.Columns.Count = 0 Then Return
             _building = True
             Try
@@ -1022,7 +1042,7 @@ Namespace Global.Janus.Windows.GridEX
                     Next
                     If _cardCols.Count > 0 AndAlso (_dgv.CurrentCell Is Nothing OrElse _dgv.CurrentCell.ColumnIndex = 0) Then _dgv.CurrentCell = _dgv.Rows(If(_dgv.CurrentCell Is Nothing, 0, _dgv.CurrentCell.RowIndex)).Cells(1)
                 Else
-                    Dim n As Integer = _items.Count + If(_newItem IsNot Nothing, 1, 0)
+                    Dim n As Integer = If(_rows, _items).Count + If(_newItem IsNot Nothing, 1, 0)
                     If _dgv.AllowUserToAddRows Then n += 1
                     _dgv.Rows.Clear()
                     If n > 0 Then _dgv.RowCount = n
@@ -1045,12 +1065,13 @@ Namespace Global.Janus.Windows.GridEX
             If _view = View.TableView AndAlso Not _layoutDirty AndAlso _dgv.Columns.Count > 0 Then
                 _building = True
                 Try
-                    If _pos >= 0 AndAlso _pos < _dgv.RowCount Then
+                    Dim r = RowOf(_pos)
+                    If _pos >= 0 AndAlso r >= 0 AndAlso r < _dgv.RowCount Then
                         Dim ci = If(_dgv.CurrentCell IsNot Nothing AndAlso _dgv.Columns(_dgv.CurrentCell.ColumnIndex).Visible, _dgv.CurrentCell.ColumnIndex, _dgv.Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.Visible).Select(Function(c) c.Index).DefaultIfEmpty(-1).First())
                         If ci >= 0 Then
-                            _dgv.CurrentCell = _dgv.Rows(_pos).Cells(ci)
+                            _dgv.CurrentCell = _dgv.Rows(r).Cells(ci)
                             _dgv.ClearSelection()
-                            _dgv.Rows(_pos).Selected = True
+                            _dgv.Rows(r).Selected = True
                         End If
                     ElseIf _pos < 0 Then
                         _dgv.ClearSelection()
@@ -1068,10 +1089,100 @@ Namespace Global.Janus.Windows.GridEX
 
 #End Region
 
+#Region "Groups"
+
+        ''' <summary>A group row: its level, the group values down to it (its key), its caption and record count.</summary>
+        Private Class GroupRow
+            Public Level As Integer
+            Public Key As String
+            Public Caption As String
+            Public Count As Integer
+
+            Public ReadOnly Property Text As String
+                Get
+                    Return Caption & " (" & Count & ")"
+                End Get
+            End Property
+        End Class
+
+        ''' <summary>With groups (table view) the table shows a row per group above its records (sorted by the group
+        ''' columns); the records of a collapsed group, and its inner groups, are left out.</summary>
+        Private Sub BuildGroupRows()
+            _rows = Nothing
+            _groupRows.Clear()
+            Dim groups = RootTable.Groups.ToList()
+            If groups.Count = 0 OrElse _view <> View.TableView Then Return
+            _rows = New List(Of Object)
+            Dim open(groups.Count - 1) As GroupRow
+            For i As Integer = 0 To _items.Count - 1
+                Dim item = _items(i)
+                Dim key As String = ""
+                Dim isNew As Boolean = False, hidden As Boolean = False
+                For l As Integer = 0 To groups.Count - 1
+                    Dim cols = groups(l).SortColumns
+                    Dim shown = If(cols.Any(Function(c) c.Visible), cols.Where(Function(c) c.Visible).ToArray(), cols)
+                    key &= vbTab & String.Join(vbLf, cols.Select(Function(c) c.Key & "=" & Convert.ToString(ReadCell(item, c, True))))
+                    If isNew OrElse open(l) Is Nothing OrElse open(l).Key <> key Then
+                        isNew = True
+                        open(l) = New GroupRow With {.Level = l, .Key = key, .Caption = String.Join(", ", shown.Select(Function(c) c.Caption & ": " & Convert.ToString(ReadCell(item, c, True))))}
+                        _groupRows.Add(open(l))
+                        If Not hidden Then _rows.Add(open(l))
+                    End If
+                    open(l).Count += 1
+                    hidden = hidden OrElse _collapsed.Contains(key)
+                Next
+                If Not hidden Then _rows.Add(i)
+            Next
+        End Sub
+
+        ''' <summary>The record position shown on a row of the table (-1 on a group row; rows after the shown ones are the new record's).</summary>
+        Private Function PosOf(rowIndex As Integer) As Integer
+            If _rows Is Nothing OrElse rowIndex < 0 Then Return rowIndex
+            If rowIndex >= _rows.Count Then Return _items.Count + rowIndex - _rows.Count
+            Return If(TypeOf _rows(rowIndex) Is Integer, CInt(_rows(rowIndex)), -1)
+        End Function
+
+        ''' <summary>The table row of a record position (-1 while its group is collapsed).</summary>
+        Private Function RowOf(position As Integer) As Integer
+            If _rows Is Nothing OrElse position < 0 Then Return position
+            If position >= _items.Count Then Return _rows.Count + position - _items.Count
+            Return _rows.IndexOf(position)
+        End Function
+
+        Private Function GroupAt(rowIndex As Integer) As GroupRow
+            If _rows Is Nothing OrElse rowIndex < 0 OrElse rowIndex >= _rows.Count Then Return Nothing
+            Return TryCast(_rows(rowIndex), GroupRow)
+        End Function
+
+        ''' <summary>Lays the rows out again after groups open or close; the current record stays current.</summary>
+        Private Sub ShowGroups()
+            SyncRows()
+            MoveTo(_pos, True)
+        End Sub
+
+        ''' <summary>Draws a group row across the table: an expand box, then its caption and count.</summary>
+        Private Sub Dgv_RowPrePaint(sender As Object, e As DataGridViewRowPrePaintEventArgs)
+            Dim g = GroupAt(e.RowIndex)
+            If g Is Nothing Then Return
+            Dim b = e.RowBounds
+            e.Graphics.FillRectangle(SystemBrushes.Control, b)
+            e.Graphics.DrawLine(SystemPens.ControlDark, b.Left, b.Bottom - 1, b.Right, b.Bottom - 1)
+            Dim box As New Rectangle(b.Left + 4 + g.Level * 16, b.Top + (b.Height - 9) \ 2, 8, 8)
+            e.Graphics.DrawRectangle(SystemPens.ControlDark, box)
+            e.Graphics.DrawLine(SystemPens.ControlText, box.Left + 2, box.Top + 4, box.Right - 2, box.Top + 4)
+            If _collapsed.Contains(g.Key) Then e.Graphics.DrawLine(SystemPens.ControlText, box.Left + 4, box.Top + 2, box.Left + 4, box.Bottom - 2)
+            TextRenderer.DrawText(e.Graphics, g.Text, _dgv.Font, New Rectangle(box.Right + 6, b.Top, Math.Max(0, b.Right - box.Right - 6), b.Height), SystemColors.ControlText,
+                                  TextFormatFlags.VerticalCenter Or TextFormatFlags.EndEllipsis Or TextFormatFlags.NoPrefix)
+            e.Handled = True
+        End Sub
+
+#End Region
+
 #Region "Editing"
 
         Private Function ItemAt(rowIndex As Integer) As Object
             If _view = View.CardView Then Return If(_pos >= 0 AndAlso _pos < _items.Count, _items(_pos), Nothing)
+            rowIndex = PosOf(rowIndex)
             If rowIndex >= 0 AndAlso rowIndex < _items.Count Then Return _items(rowIndex)
             If rowIndex = _items.Count Then Return _newItem
             Return Nothing
@@ -1079,7 +1190,7 @@ Namespace Global.Janus.Windows.GridEX
 
         Private Function ColumnAt(rowIndex As Integer, columnIndex As Integer) As GridEXColumn
             If _view = View.CardView Then Return If(columnIndex = 1 AndAlso rowIndex >= 0 AndAlso rowIndex < _cardCols.Count, _cardCols(rowIndex), Nothing)
-            If columnIndex < 0 OrElse columnIndex >= _dgv.Columns.Count Then Return Nothing
+            If columnIndex < 0 OrElse columnIndex >= _dgv.Columns.Count OrElse GroupAt(rowIndex) IsNot Nothing Then Return Nothing
             Return TryCast(_dgv.Columns(columnIndex).Tag, GridEXColumn)
         End Function
 
@@ -1094,6 +1205,8 @@ Namespace Global.Janus.Windows.GridEX
                 If e.RowIndex < _cardCols.Count Then e.Value = _cardCols(e.RowIndex).Caption
                 Return
             End If
+            Dim g = GroupAt(e.RowIndex)
+            If g IsNot Nothing AndAlso Not TypeOf CellAt(e.RowIndex, e.ColumnIndex) Is DataGridViewCheckBoxCell Then e.Value = g.Text
             Dim col = ColumnAt(e.RowIndex, e.ColumnIndex)
             Dim item = ItemAt(e.RowIndex)
             If col Is Nothing OrElse item Is Nothing Then Return
@@ -1219,7 +1332,7 @@ Namespace Global.Janus.Windows.GridEX
         Private Sub Dgv_CellBeginEdit(sender As Object, e As DataGridViewCellCancelEventArgs)
             If _building Then Return
             ' Editing the new-record row starts its pending record (the row may predate the data source).
-            If _view = View.TableView AndAlso e.RowIndex = _items.Count Then Dgv_NewRowNeeded(sender, Nothing)
+            If _view = View.TableView AndAlso PosOf(e.RowIndex) = _items.Count Then Dgv_NewRowNeeded(sender, Nothing)
             Dim col = ColumnAt(e.RowIndex, e.ColumnIndex)
             Dim item = ItemAt(e.RowIndex)
             If col Is Nothing Then e.Cancel = True : Return
@@ -1412,7 +1525,7 @@ Namespace Global.Janus.Windows.GridEX
         Private Sub Dgv_CellDoubleClick(sender As Object, e As DataGridViewCellEventArgs)
             If e.RowIndex < 0 Then Return
             Dim r = CurrentRow
-            If _view = View.TableView Then r = GetRow(e.RowIndex)
+            If _view = View.TableView Then r = GetRow(PosOf(e.RowIndex))
             If r IsNot Nothing Then BeginInvokeSafe(Sub() RaiseEvent RowDoubleClick(Me, New RowActionEventArgs(r)))
         End Sub
 
@@ -1429,8 +1542,15 @@ Namespace Global.Janus.Windows.GridEX
             If col Is Nothing OrElse item Is Nothing Then Return
             Dim img As Integer = GetCellImage(item, col)
             Dim br = ButtonRect(col, e.CellBounds)
-            If img < 0 AndAlso br.IsEmpty Then Return
-            e.Paint(e.ClipBounds, DataGridViewPaintParts.All)
+            ' A list cell shows its item's text (Mono draws a shared combo cell's text nowhere).
+            Dim list As Boolean = TypeOf CellAt(e.RowIndex, e.ColumnIndex) Is DataGridViewComboBoxCell
+            If img < 0 AndAlso br.IsEmpty AndAlso Not list Then Return
+            e.Paint(e.ClipBounds, If(list, DataGridViewPaintParts.All And Not DataGridViewPaintParts.ContentForeground, DataGridViewPaintParts.All))
+            If list Then
+                Dim sel As Boolean = (e.State And DataGridViewElementStates.Selected) <> 0
+                TextRenderer.DrawText(e.Graphics, Convert.ToString(e.FormattedValue), e.CellStyle.Font, Rectangle.Inflate(e.CellBounds, -2, 0),
+                                      If(sel, e.CellStyle.SelectionForeColor, e.CellStyle.ForeColor), TextFormatFlags.VerticalCenter Or TextFormatFlags.EndEllipsis Or TextFormatFlags.NoPrefix)
+            End If
             If img >= 0 AndAlso ImageList IsNot Nothing AndAlso img < ImageList.Images.Count Then
                 e.Graphics.DrawImage(ImageList.Images(img), e.CellBounds.Left + 2, e.CellBounds.Top + Math.Max(0, (e.CellBounds.Height - ImageList.ImageSize.Height) \ 2))
             End If
@@ -1444,6 +1564,14 @@ Namespace Global.Janus.Windows.GridEX
             e.Handled = True
         End Sub
 
+        ''' <summary>A click on a group row shows or hides its rows.</summary>
+        Private Sub Dgv_CellMouseDown(sender As Object, e As DataGridViewCellMouseEventArgs)
+            Dim g = GroupAt(e.RowIndex)
+            If g Is Nothing OrElse e.Button <> MouseButtons.Left Then Return
+            If Not _collapsed.Remove(g.Key) Then _collapsed.Add(g.Key)
+            BeginInvokeSafe(AddressOf ShowGroups)
+        End Sub
+
         Private Sub Dgv_CellMouseClick(sender As Object, e As DataGridViewCellMouseEventArgs)
             If e.RowIndex < 0 OrElse e.ColumnIndex < 0 Then Return
             Dim col = ColumnAt(e.RowIndex, e.ColumnIndex)
@@ -1454,7 +1582,7 @@ Namespace Global.Janus.Windows.GridEX
 
         Private Sub Dgv_ColumnHeaderMouseClick(sender As Object, e As DataGridViewCellMouseEventArgs)
             If Not AutomaticSort OrElse e.Button <> MouseButtons.Left OrElse _view <> View.TableView Then Return
-            Dim col = ColumnAt(0, e.ColumnIndex)
+            Dim col = ColumnAt(-1, e.ColumnIndex)
             If col Is Nothing Then Return
             Dim order As SortOrder = SortOrder.Ascending
             If RootTable.SortKeys.Count > 0 AndAlso RootTable.SortKeys(0).Column Is col AndAlso RootTable.SortKeys(0).SortOrder = SortOrder.Ascending Then order = SortOrder.Descending

@@ -307,6 +307,11 @@ Namespace Global.Janus.Windows.GridEX
             Return _list.FirstOrDefault(Function(x) String.Equals(x.Key, key, StringComparison.OrdinalIgnoreCase))
         End Function
 
+        ''' <summary>The column a sort or group names; one the table lacks is made hidden (sorted or grouped on, not shown).</summary>
+        Friend Function KeyColumn(key As String) As GridEXColumn
+            Return If(Find(key), Add(New GridEXColumn(key) With {.Visible = False}))
+        End Function
+
         Public Function Add(key As String) As GridEXColumn
             Dim c As New GridEXColumn(key)
             Return Add(c)
@@ -409,7 +414,7 @@ Namespace Global.Janus.Windows.GridEX
         End Sub
 
         Public Overloads Function Add(columnKey As String, order As SortOrder) As GridEXSortKey
-            Return Add(_table.Columns(columnKey), order)
+            Return Add(_table.Columns.KeyColumn(columnKey), order)
         End Function
 
         Public Overloads Function Add(column As GridEXColumn, Optional order As SortOrder = SortOrder.Ascending) As GridEXSortKey
@@ -430,7 +435,7 @@ Namespace Global.Janus.Windows.GridEX
         Public Property CompositeColumns As GridEXColumn()
     End Class
 
-    ''' <summary>A grouping: the stand-in shows groups as rows sorted by the group columns.</summary>
+    ''' <summary>A grouping: rows sorted by the group columns, a group row above each group's rows.</summary>
     Public Class GridEXGroup
         Friend Owner As GridEXGroupCollection
         Public Property Column As GridEXColumn
@@ -479,7 +484,7 @@ Namespace Global.Janus.Windows.GridEX
         End Function
 
         Public Overloads Function Add(columnKey As String, order As SortOrder) As GridEXGroup
-            Return Add(_table.Columns(columnKey), order)
+            Return Add(_table.Columns.KeyColumn(columnKey), order)
         End Function
 
         Public Overloads Sub Clear()
