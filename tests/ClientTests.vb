@@ -51,9 +51,9 @@ Public Class ClientTests
         Assert.Equal(12.5, CDbl(Scalar("SELECT prcAmount FROM Price p JOIN Clients c ON c.cliClientRID = p.prcClientRID JOIN Types t ON t.typTypeRID = p.prcTypeRID WHERE cliCompany = 'Zeta' AND typTypeName = 'Courier'")))
         ' The same on the Clients tab; Enter from the last price into the new-record row, then a click back, adds nothing.
         f.tsbClientsPricing.PerformClick()
-        Dialogs.Click(f.gexJobPrice, 0)
+        Dialogs.ClickRow(f.gexJobPrice, 0)
         Dialogs.Raise(Dialogs.Table(f.gexJobPrice), "OnKeyDown", New KeyEventArgs(Keys.Enter))
-        Dialogs.Click(f.gexJobPrice, 0)
+        Dialogs.ClickRow(f.gexJobPrice, 0)
         AddPrice(f.gexJobPrice, "Courier", "20")
         Assert.Equal("Courier 12.5, Courier 20", Scalar("SELECT group_concat(IFNULL(typTypeName || ' ' || prcAmount, 'empty'), ', ') FROM (SELECT * FROM Price LEFT JOIN Types ON typTypeRID = prcTypeRID ORDER BY prcAmount)"))
     End Sub
@@ -71,7 +71,7 @@ Public Class ClientTests
         Dim f = ShowClients("INSERT INTO Clients (cliCompany) VALUES ('Zeta'), ('Acme')")
         ' Clicking another row saves the client edited, not the one clicked; so does leaving the grid.
         Dialogs.TypeIn(f.gexClients, "cliContact", "Ann", 0, False)
-        Dialogs.Click(f.gexClients, 1)
+        Dialogs.ClickRow(f.gexClients, 1)
         Dialogs.TypeIn(f.gexClients, "cliContact", "Bob", 1, False)
         f.tsbClientsPricing.PerformClick()
         f.gexJobPrice.Focus()
@@ -81,12 +81,12 @@ Public Class ClientTests
     <Fact>
     Public Sub DeletingTheLastClientLeavesTheGridUsable()
         Dim f = ShowClients("INSERT INTO Clients (cliCompany) VALUES ('Acme'), ('Bolt'), ('Zeta')")
-        Dialogs.Click(f.gexClients, 2)
+        Dialogs.ClickRow(f.gexClients, 2)
         Using Dialogs.WatchMessageBoxes(DialogResult.Yes)
             Dialogs.Raise(Dialogs.Table(f.gexClients), "OnKeyDown", New KeyEventArgs(Keys.Delete))
             WaitForClients(f)
         End Using
-        Dialogs.Click(f.gexClients, 1)
+        Dialogs.ClickRow(f.gexClients, 1)
         Assert.Equal("Bolt", f.gexClients.GetValue("cliCompany"))
         Assert.Equal("Acme,Bolt", Scalar("SELECT group_concat(cliCompany) FROM Clients"))
     End Sub

@@ -145,11 +145,17 @@ Friend Module Dialogs
         Return Table(grid).Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.Visible).OrderBy(Function(c) c.DisplayIndex).First()
     End Function
 
-    ''' <summary>A mouse click on a row of the grid (in its first shown column).</summary>
-    Friend Sub Click(grid As Janus.Windows.GridEX.GridEX, row As Integer)
-        Dim r = CellBounds(grid, row, CType(FirstShownColumn(grid).Tag, Janus.Windows.GridEX.GridEXColumn).Key)
-        Dim p As New Drawing.Point(r.X + r.Width \ 2, r.Y + r.Height \ 2)
-        Drag(Table(grid), p, p)
+    ''' <summary>Presses and releases a mouse button on a row of the grid's table, as a user's click does: the button's
+    ''' messages go to the table (a right click then opens the menu as Mono's WinForms opens one), then the UI runs.</summary>
+    Friend Sub ClickRow(grid As Janus.Windows.GridEX.GridEX, row As Integer, Optional button As MouseButtons = MouseButtons.Left)
+        Dim dgv = Table(grid)
+        Dim r = dgv.GetRowDisplayRectangle(row, True)
+        Dim at As New IntPtr(((r.Top + r.Height \ 2) << 16) Or (r.Left + If(dgv.RowHeadersVisible, dgv.RowHeadersWidth, 0) + 10))
+        Dim down As Integer = If(button = MouseButtons.Right, &H204, &H201)
+        Dim wndProc = GetType(Windows.Forms.Control).GetMethod("WndProc", BindingFlags.Instance Or BindingFlags.NonPublic)
+        wndProc.Invoke(dgv, {Message.Create(dgv.Handle, down, New IntPtr(If(button = MouseButtons.Right, 2, 1)), at)})
+        wndProc.Invoke(dgv, {Message.Create(dgv.Handle, down + 1, IntPtr.Zero, at)})
+        Application.DoEvents()
     End Sub
 
     ''' <summary>Answers the next file dialog (Mono's own dialog form) by typing the path and pressing Open or Save.</summary>
