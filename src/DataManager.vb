@@ -1281,7 +1281,7 @@ Public Class DataManager
                                     If Not drUser.IsusrViewAllDispatchCentresNull Then
                                         user.ViewAllDispatchCentres = drUser.usrViewAllDispatchCentres
                                     End If
-                                    If user.AccessLevel >= 0 Then
+                                    If user.AccessLevel > DispatchGateEnums.AccessLevel.Disabled Then
                                         user.LoginResult = DispatchGateEnums.LoginResult.Success
                                         drUser.usrLoginDateTime = ICU.DateNow
                                         drUser.SetusrLogoutDateTimeNull()

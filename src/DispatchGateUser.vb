@@ -137,6 +137,14 @@ Friend Class DispatchGateUser
     End Sub
 
     ''' <summary>
+    ''' Records the logout of a user who logged in through the Users table (frmMain calls this as
+    ''' the program ends).
+    ''' </summary>
+    Friend Sub LogOut()
+        If m_LoginRequired Then DataManager.Instance.UserLogout(Me)
+    End Sub
+
+    ''' <summary>
     ''' Asks for the name and password of a user with at least the given access level, every
     ''' time it is called. promptFormat takes "Log in" as {0} and becomes the login box's title,
     ''' e.g. "Log in to Import Clients.". Returns True when such a user was given.

@@ -81,6 +81,8 @@ Partial Public Class frmMain
     Private Sub frmMain_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles Me.FormClosed
         ' A closed form refreshes nothing more.
         tmrMainGridRefresh.Enabled = False
+        ' The program ends with the main form: the user's logout is recorded.
+        LoggedInUser.LogOut()
     End Sub
 
     Private Sub ResetMainTimerInterval()

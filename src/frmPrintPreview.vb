@@ -45,6 +45,8 @@ Public Class frmPrintPreview
             ' The dialog edits the preview's own document, so Print uses the printer chosen there;
             ' cancelling keeps the preview open.
             If myDialog.ShowDialog = DialogResult.OK Then
+                ' Under Mono the preview's own print controller stays on the document and only draws pages.
+                ppPrintPreview.Document.PrintController = New PrintControllerWithStatusDialog(New StandardPrintController)
                 ppPrintPreview.Document.Print()
                 Me.Close()
             End If

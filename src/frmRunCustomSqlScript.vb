@@ -11,7 +11,6 @@ Public Class frmRunCustomSqlScript
     ''' Run writes the stamped script back to this path.
     ''' </summary>
     Dim scriptFileName As String = String.Empty
-    Private blSqls As BindingList(Of CustomSqlText)
     Private cSql As CustomSqlScript
     Private editCSql As CustomSqlScript
 
@@ -210,7 +209,7 @@ Public Class frmRunCustomSqlScript
 
     Public Class CustomSqlText
         ''' <summary>
-        ''' Rows added in the grid start with these values.
+        ''' Elements missing from a file keep these values.
         ''' </summary>
         Public Property Database As String = "Dispatcher"
         Public Property SQLText As String = "SQL goes here"
@@ -241,10 +240,9 @@ Public Class frmRunCustomSqlScript
         editCSql = New CustomSqlScript
 
         txtCreatedFor.Text = editCSql.CreatedFor
-        ' BindingList wraps editCSql.Sqls rather than copying it, so rows added or edited in the
-        ' grid land directly in the list that Save As serializes.
-        blSqls = New BindingList(Of CustomSqlText)(editCSql.Sqls)
-        dataFiles.DataSource = blSqls
+        ' The grid holds its rows itself (under Mono a grid bound to a list loses the rows typed into
+        ' its new row); Save As copies them into editCSql.Sqls.
+        dataFiles.Rows.Clear()
     End Sub
 
     Private Sub btnSaveAs_Click(sender As Object, e As EventArgs) Handles btnSaveAs.Click
@@ -253,6 +251,7 @@ Public Class frmRunCustomSqlScript
             ' RunDate is cleared so the saved copy can run, even when it was loaded from a file
             ' that had already been run.
             editCSql.RunDate = String.Empty
+            editCSql.Sqls = (From r As DataGridViewRow In dataFiles.Rows Where Not r.IsNewRow Select New CustomSqlText With {.Database = r.Cells(0).Value, .SQLText = r.Cells(1).Value}).ToList()
 
             Using sfd = New SaveFileDialog()
                 With sfd
@@ -286,8 +285,8 @@ Public Class frmRunCustomSqlScript
                 LogMessage("Custom SQL Script file selected [{1}] ({0})", System.Reflection.MethodBase.GetCurrentMethod.Name.ToString, ofd.FileName)
                 editCSql = DeserializeFromXmlString(My.Computer.FileSystem.ReadAllText(ofd.FileName))
                 txtCreatedFor.Text = editCSql.CreatedFor
-                blSqls = New BindingList(Of CustomSqlText)(editCSql.Sqls)
-                dataFiles.DataSource = blSqls
+                dataFiles.Rows.Clear()
+                editCSql.Sqls.ForEach(Sub(sql) dataFiles.Rows.Add(sql.Database, sql.SQLText))
             End With
         End Using
     End Sub

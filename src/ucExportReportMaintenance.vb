@@ -357,15 +357,15 @@ Public Class ucExportReportMaintenance
             With .ValueList
                 .Clear()
 
-                .Add("Boolean", "System.Boolean")
-                .Add("DateTime", "System.DateTime")
-                .Add("Decimal", "System.Decimal")
-                .Add("Double", "System.Double")
-                .Add("Integer", "System.Int32")
-                .Add("Long", "System.Int64")
-                .Add("Short", "System.Int16")
-                .Add("Single", "System.Single")
-                .Add("String", "System.String")
+                .Add("System.Boolean", "Boolean")
+                .Add("System.DateTime", "DateTime")
+                .Add("System.Decimal", "Decimal")
+                .Add("System.Double", "Double")
+                .Add("System.Int32", "Integer")
+                .Add("System.Int64", "Long")
+                .Add("System.Int16", "Short")
+                .Add("System.Single", "Single")
+                .Add("System.String", "String")
 
             End With
 
@@ -428,7 +428,7 @@ Public Class ucExportReportMaintenance
             With .ValueList
                 .Clear()
 
-                .Add("", "HoursMinutes")
+                .Add("HoursMinutes", "HoursMinutes")
             End With
 
             .EditType = EditType.Combo

@@ -743,9 +743,9 @@ RetryCommand:
             ' A null status is treated as 0 when checking EditableStatus.
             If Not dr.IsjobSusRIDNull Then rowStatus = dr.jobSusRID
 
-            ' Dragging is allowed only when the job's status RID appears in the EditableStatus
-            ' setting.
-            If SharedUserSettings.Timeline.EditableStatus.Contains(rowStatus.ToString) Then
+            ' Dragging is allowed only when the job's status RID is one of the numbers listed in the
+            ' EditableStatus setting.
+            If Array.IndexOf(SharedUserSettings.Timeline.EditableStatus.Split(","c), rowStatus.ToString) >= 0 Then
 
                 e.Cancel = False
 

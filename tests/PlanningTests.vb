@@ -99,19 +99,25 @@ Public Class PlanningTests
         Dim f = ProgramUnderTest.OpenMain()
         Dim day = Date.Today.ToString("yyyy-MM-dd")
         Execute("INSERT INTO Jobs (jobJobNumber, jobSusRID, jobVehicle, jobPaymentBy, jobDTRequired, jobDTEndTime) VALUES " &
-                "(1, 1, 'Car 1', 'Acme', '" & day & " 01:00:00', '" & day & " 02:00:00'), (2, 1, 'Car 2', 'Bolt', '" & day & " 01:00:00', '" & day & " 02:00:00')")
+                "(1, 1, 'Car 1', 'Acme', '" & day & " 01:00:00', '" & day & " 02:00:00'), (2, 1, 'Car 2', 'Bolt', '" & day & " 01:00:00', '" & day & " 02:00:00'), " &
+                "(3, 2, 'Car 3', 'Cole', '" & day & " 01:00:00', '" & day & " 02:00:00')")
         f.mnuShowTimeline.PerformClick()
         Dim tl = f.tabTimeline.Controls.OfType(Of ucTimeline)().Single().tmlTimeline
         Application.DoEvents()
         Dim at = Function(payer As String) (From x In Enumerable.Range(0, tl.Width \ 4) From y In Enumerable.Range(0, tl.Height \ 4)
                                             Let item = tl.GetItemAt(x * 4, y * 4)
                                             Where item IsNot Nothing AndAlso item.Text.Contains(payer) Select New Drawing.Point(x * 4 + 2, y * 4)).First()
-        Dim source = at("Acme"), target = at("Bolt")
-        Mouse(tl, "MouseDown", source)
-        Mouse(tl, "MouseMove", New Drawing.Point(source.X + 40, target.Y))
-        Mouse(tl, "MouseUp", New Drawing.Point(source.X + 40, target.Y))
+        Dim target = at("Bolt")
+        ' Editable statuses are 1, 4, 20 and 10 by default: a New job moves, a Dispatch job (2) stays.
+        For Each payer In {"Cole", "Acme"}
+            Dim source = at(payer)
+            Mouse(tl, "MouseDown", source)
+            Mouse(tl, "MouseMove", New Drawing.Point(source.X + 40, target.Y))
+            Mouse(tl, "MouseUp", New Drawing.Point(source.X + 40, target.Y))
+        Next
         Assert.Equal("Car 2", Scalar("SELECT jobVehicle FROM Jobs WHERE jobJobNumber = 1"))
         Assert.True(CDate(Scalar("SELECT jobDTRequired FROM Jobs WHERE jobJobNumber = 1")) > Date.Today.AddHours(1))
+        Assert.Equal("Car 3", Scalar("SELECT jobVehicle FROM Jobs WHERE jobJobNumber = 3"))
     End Sub
 
     <Fact>

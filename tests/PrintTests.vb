@@ -7,18 +7,22 @@ Imports Lorrinix.dispatchGateJob
 Public Class PrintTests
 
     <Fact>
-    Public Sub PrintPreviewShowsTheBoardsPages()
+    Public Sub PrintPreviewShowsTheBoardsPagesAndPrintsThem()
         Dim f = ProgramUnderTest.OpenMain(Sub()
                                               For i = 1 To 30
                                                   IDJ.CreateNewJob(New DispatchGateJobRecord With {.jobPaymentBy = "Acme", .jobSusRID = DispatchGateEnums.JobStatus.NewJob, .jobDTRequired = Date.Now})
                                               Next
                                           End Sub)
+        ' cups-pdf writes what the default printer (PDF) gets into the user's PDF folder.
+        Dim pdfs As New DirectoryInfo(Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF"))
+        Dim sent = Date.Now.AddSeconds(-1)
         Dim doc As GridEXPrintDocument = Nothing
         Using Dialogs.WatchMessageBoxes()
             Dialogs.Answer(Of frmPrintPreview)(Sub(p)
                                                    p.ppPrintPreview.Refresh()
                                                    doc = CType(p.ppPrintPreview.Document, GridEXPrintDocument)
-                                                   p.tsbClose.PerformClick()
+                                                   Dialogs.Answer(Function(d) d.Text = "Print", Sub(d) CType(d.AcceptButton, Button).PerformClick())
+                                                   p.tsbPrint.PerformClick()
                                                End Sub)
             f.tsbToDispatchPrint.PerformClick()
         End Using
@@ -27,6 +31,8 @@ Public Class PrintTests
         Assert.True(doc.DefaultPageSettings.Landscape)
         ' The program numbers each page as the preview draws it: 31 lines in landscape make two pages.
         Assert.Equal("Page 2 of 2", doc.PageFooterRight)
+        Dialogs.WaitFor(Function() pdfs.Exists AndAlso pdfs.GetFiles("*.pdf").Any(Function(x) x.LastWriteTime >= sent))
+        Assert.Contains(pdfs.GetFiles("*.pdf"), Function(x) x.LastWriteTime >= sent)
     End Sub
 
 End Class

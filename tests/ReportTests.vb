@@ -167,4 +167,62 @@ Public Class ReportTests
         Dim rows = Grid(uc.crViewer).Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow)
         Assert.Equal({"4", "2"}, rows.Select(Function(r) CStr(r.Cells(0).FormattedValue)))
     End Sub
+
+    <Fact>
+    Public Sub ExportReportMaintenanceSavesATypedReportToAFileAndTheDatabase()
+        Dim f = ProgramUnderTest.OpenMain()
+        Execute("INSERT INTO Jobs (jobJobNumber, jobNumericLong1) VALUES (1, 1500)")
+        Dialogs.Raise(f, "OnKeyDown", New KeyEventArgs(Keys.Control Or Keys.F11))
+        Dim uc = f.tcReports.TabPages("Export Report Maintenance").Controls.OfType(Of ucExportReportMaintenance)().Single()
+        uc.tsbNew.PerformClick()
+        uc.txtReportName.Text = "Durations"
+        ' A column of each type the Field Type list offers; the duration (a String) is formatted as hours and minutes.
+        Dim fields = {"jobYesNo1", "jobDTRequired", "jobCost", "jobNumericSng1", "jobJobNumber", "jobNumericLong2", "jobAccAction", "jobNumericSng2", "jobNumericLong1"}
+        Dim types = {"Boolean", "DateTime", "Decimal", "Double", "Integer", "Long", "Short", "Single", "String"}
+        uc.txtSQLSelect.Text = "SELECT " & String.Join(", ", fields) & " FROM Jobs"
+        uc.txtSQLWhere.Text = ""
+        uc.txtSQLOrderBy.Text = "ORDER BY jobJobNumber"
+        ' The grid stand-in keeps the pending record it started before New cleared the tables; committing drops it.
+        uc.gexReportColumns.UpdateData()
+        uc.gexFormattedFields.UpdateData()
+        ' Each record is typed into the grid's new row.
+        Dim typeRecord = Sub(grid As Janus.Windows.GridEX.GridEX, cols As String(), values As String())
+                             Dim newRow = Dialogs.Table(grid).Rows.Count - 1
+                             For k = 0 To cols.Length - 1
+                                 Dialogs.TypeIn(grid, cols(k), values(k), newRow, k = cols.Length - 1)
+                             Next
+                         End Sub
+        For i = 0 To types.Length - 1
+            typeRecord(uc.gexReportColumns, {"FieldName", "DisplayName", "FieldTypeFullName"}, {fields(i), types(i), types(i)})
+        Next
+        typeRecord(uc.gexFormattedFields, {"Name", "Format"}, {"jobNumericLong1", "HoursMinutes"})
+        Dim oxml = Path.Combine(DataFolder, "durations.oxml")
+        Dialogs.AnswerFileDialog(oxml)
+        uc.tsbSave.PerformClick()
+        Using Dialogs.WatchMessageBoxes()
+            uc.tsbSaveToDatabase.PerformClick()
+        End Using
+        Assert.Equal({"Report saved to database."}, Dialogs.Messages)
+        Dim typeNames = {GetType(Boolean), GetType(Date), GetType(Decimal), GetType(Double), GetType(Integer), GetType(Long), GetType(Short), GetType(Single), GetType(String)}.Select(Function(t) t.FullName)
+        Assert.Equal(typeNames, New LansatoExportReport("Durations").ReportColumns.Select(Function(c) c.FieldType.FullName))
+        uc.tsbNew.PerformClick()
+        Dialogs.AnswerFileDialog(oxml)
+        uc.tsbOpen.PerformClick()
+        Assert.Equal(typeNames, uc.gexReportColumns.GetRows().Select(Function(r) CStr(r.Cells("FieldTypeFullName").Value)))
+        ' Closing the screen reloads the Export menu; the saved report exports the duration as hours and minutes.
+        uc.tsbClose.PerformClick()
+        Dim xlsx = Path.Combine(DataFolder, "durations.xlsx")
+        Dialogs.AnswerFileDialog(xlsx)
+        Dim info As String = Nothing
+        Dialogs.Answer(Of frmInfoBox)(Sub(i)
+                                          info = i.lblMessage.Text
+                                          i.btnOne.PerformClick()
+                                      End Sub)
+        CType(f.mnuExport.DropDownItems("Durations"), ToolStripMenuItem).PerformClick()
+        Dialogs.WaitFor(Function() info IsNot Nothing)
+        Assert.StartsWith("1 record exported to", info)
+        Using book As New ClosedXML.Excel.XLWorkbook(xlsx)
+            Assert.Equal({"String", "25:00"}, {book.Worksheet(1).Cell(6, 9).GetString(), book.Worksheet(1).Cell(7, 9).GetString()})
+        End Using
+    End Sub
 End Class

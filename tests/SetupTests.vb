@@ -152,17 +152,30 @@ Public Class SetupTests
         Assert.Contains(SupportEntities.Zones, Function(z) z.zonDisplayName = "South")
     End Sub
 
+    ''' <summary>Clicks the grid's new row in the column, types the text and presses Enter, as a user does.</summary>
+    Private Shared Sub TypeInNewRow(dgv As DataGridView, column As String, text As String)
+        Dim cell = dgv.GetCellDisplayRectangle(dgv.Columns(column).Index, dgv.NewRowIndex, False)
+        Dim click As New MouseEventArgs(MouseButtons.Left, 1, cell.X + 5, cell.Y + cell.Height \ 2, 0)
+        Dialogs.Raise(dgv, "OnMouseDown", click)
+        Dialogs.Raise(dgv, "OnMouseUp", click)
+        dgv.BeginEdit(True)
+        dgv.EditingControl.Text = text
+        dgv.EditingControl.PreProcessMessage(Message.Create(dgv.EditingControl.Handle, &H100, New IntPtr(Keys.Enter), IntPtr.Zero))
+    End Sub
+
     <Fact>
-    Public Sub CustomSqlScriptRunsOnce()
+    Public Sub CustomSqlScriptTypedSavedAndRunOnce()
         Dim f = ProgramUnderTest.OpenMain()
         Dim file = Path.Combine(DataFolder, "script.xml")
-        Dim script As New frmRunCustomSqlScript.CustomSqlScript
-        script.Sqls.Add(New frmRunCustomSqlScript.CustomSqlText With {.SQLText = "INSERT INTO Zones (zonDisplayName) VALUES ('West')"})
-        Using w As New StreamWriter(file)
-            Call New Xml.Serialization.XmlSerializer(script.GetType()).Serialize(w, script)
-        End Using
         Dialogs.Answer(Of frmRunCustomSqlScript)(
             Sub(r)
+                Dialogs.Raise(r, "OnKeyDown", New KeyEventArgs(Keys.F2))
+                r.btnAddNew.PerformClick()
+                For Each name In {"West", "East"}
+                    TypeInNewRow(r.dataFiles, "SQLText", "INSERT INTO Zones (zonDisplayName) VALUES ('" & name & "')")
+                Next
+                Dialogs.AnswerFileDialog(file)
+                r.btnSaveAs.PerformClick()
                 For i = 1 To 2
                     Dialogs.AnswerFileDialog(file)
                     r.btnSelect.PerformClick()
@@ -173,7 +186,7 @@ Public Class SetupTests
         Using Dialogs.WatchMessageBoxes()
             Dialogs.Raise(f, "OnKeyDown", New KeyEventArgs(Keys.Control Or Keys.F12))
         End Using
-        Assert.Equal(1L, CLng(Scalar("SELECT COUNT(*) FROM Zones WHERE zonDisplayName = 'West'")))
+        Assert.Equal("West,East", Scalar("SELECT group_concat(zonDisplayName) FROM Zones WHERE zonDisplayName IN ('West', 'East')"))
         Assert.Equal({"The script has alreay been run, contact Software Support for assistance."}, Dialogs.Messages)
     End Sub
 

@@ -27,9 +27,21 @@ Public Class StartTests
         Assert.Equal(AccessLevel.Disabled, user.AccessLevel)
     End Sub
 
-    ''' <summary>File>Exit closes the dispatch window, which keeps its size and state for the next start.</summary>
+    ''' <summary>The login box lets in a user of each access level Setup > Users gives, except Disabled.</summary>
     <Fact>
-    Public Sub ExitKeepsTheWindowSize()
+    Public Sub DisabledUserIsRefused()
+        ProgramUnderTest.OpenDatabases()
+        For Each level In {AccessLevel.Disabled, AccessLevel.Limited, AccessLevel.Full, AccessLevel.Administrator}
+            Execute("UPDATE Users SET usrDesktopAccLv = " & CInt(level) & " WHERE usrName = 'admin'")
+            Dialogs.Answer(Of frmLogin)(Sub(f) Dialogs.LogIn(f, "admin", "admin"))
+            Dim user As New DispatchGateUser
+            Assert.Equal(If(level = AccessLevel.Disabled, LoginResult.InvalidAccess, LoginResult.Success), user.LoginResult)
+        Next
+    End Sub
+
+    ''' <summary>File>Exit closes the dispatch window, which keeps its size and state for the next start, and logs the user out.</summary>
+    <Fact>
+    Public Sub ExitKeepsTheWindowSizeAndLogsOut()
         ProgramUnderTest.Start()
         Dim f As New frmMain
         Dim h = f.Handle
@@ -39,6 +51,7 @@ Public Class StartTests
         Assert.True(f.IsDisposed)
         Assert.Equal(New Drawing.Size(900, 700), saved.MainFormSize)
         Assert.Equal(FormWindowState.Normal, saved.MainFormState)
+        Assert.IsType(Of Date)(Scalar("SELECT usrLogoutDateTime FROM Users WHERE usrName = 'admin'"))
     End Sub
 
     ''' <summary>Startup's registration check refuses and shows the About box, where a typed key is
