@@ -139,7 +139,7 @@ Public Class SetupTests
             Sub(v)
                 Dim row = v.gexColumnVisibility.GetRows().First(Function(r) Not CBool(r.Cells("grdColVisible").Value))
                 key = CStr(row.Cells("fsrFieldName").Value)
-                Dialogs.TypeIn(v.gexColumnVisibility, "grdColVisible", True, row.Position)
+                Dialogs.TypeIn(v.gexColumnVisibility, "grdColVisible", True, row.RowIndex)
                 v.btnClose.PerformClick()
             End Sub)
         f.mnuToDispatchVisibilty.PerformClick()

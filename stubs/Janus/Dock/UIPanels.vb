@@ -52,18 +52,6 @@ Namespace Global.Janus.Windows.UI.Dock
             End If
         End Sub
 
-        Public ReadOnly Property Count As Integer
-            Get
-                Return m_list.Count
-            End Get
-        End Property
-
-        Default Public ReadOnly Property Item(index As Integer) As UIPanelBase
-            Get
-                Return m_list(index)
-            End Get
-        End Property
-
         Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
             Return m_list.GetEnumerator()
         End Function
@@ -79,7 +67,6 @@ Namespace Global.Janus.Windows.UI.Dock
             Public Size As Size
             Public ParentId As Guid
             Public Extent As Integer
-            Public Visible As Boolean
         End Structure
 
         Private ReadOnly m_info As New Dictionary(Of Guid, DockInfo)
@@ -102,17 +89,17 @@ Namespace Global.Janus.Windows.UI.Dock
 
         ''' <summary>A panel or group docked on a side of the container.</summary>
         Public Sub AddDockPanelInfo(id As Guid, dockStyle As PanelDockStyle, size As Size, visible As Boolean)
-            m_info(id) = New DockInfo With {.DockStyle = dockStyle, .Size = size, .Visible = visible}
+            m_info(id) = New DockInfo With {.DockStyle = dockStyle, .Size = size}
         End Sub
 
         ''' <summary>A group docked on a side of the container.</summary>
         Public Sub AddDockPanelInfo(id As Guid, groupStyle As PanelGroupStyle, dockStyle As PanelDockStyle, staticGroup As Boolean, size As Size, visible As Boolean)
-            m_info(id) = New DockInfo With {.DockStyle = dockStyle, .Size = size, .Visible = visible}
+            m_info(id) = New DockInfo With {.DockStyle = dockStyle, .Size = size}
         End Sub
 
         ''' <summary>A panel inside a group, extent = its height in the group.</summary>
         Public Sub AddDockPanelInfo(id As Guid, parentId As Guid, extent As Integer, visible As Boolean)
-            m_info(id) = New DockInfo With {.ParentId = parentId, .Extent = extent, .Visible = visible}
+            m_info(id) = New DockInfo With {.ParentId = parentId, .Extent = extent}
         End Sub
 
         ''' <summary>Where a panel goes when floated. Panels are never floated here, so this is not kept.</summary>

@@ -37,7 +37,6 @@ Namespace Global.Janus.Windows.GridEX
         Private ReadOnly _dgv As New DataGridView
         Private ReadOnly _filterDgv As New DataGridView
         Private _dataSource As Object
-        Private _dataMember As String = ""
         Private _list As IList
         Private _props As PropertyDescriptorCollection
         Private ReadOnly _propCache As New Dictionary(Of String, PropertyDescriptor)(StringComparer.OrdinalIgnoreCase)
@@ -187,16 +186,6 @@ Namespace Global.Janus.Windows.GridEX
             Set(value As Object)
                 _dataSource = value
                 If InvokeRequired Then Invoke(New Action(AddressOf Bind)) Else Bind()
-            End Set
-        End Property
-
-        Public Property DataMember As String
-            Get
-                Return _dataMember
-            End Get
-            Set(value As String)
-                _dataMember = If(value, "")
-                Bind()
             End Set
         End Property
 
@@ -794,7 +783,7 @@ Namespace Global.Janus.Windows.GridEX
             _pos = -1
             _extra.Clear() : _rowStyles.Clear() : _cellStyles.Clear() : _cellImages.Clear()
             If _dataSource IsNot Nothing Then
-                _list = ResolveList(_dataSource, _dataMember)
+                _list = ResolveList(_dataSource, Nothing)
                 _props = ItemProperties(_list)
                 bl = TryCast(_list, IBindingList)
                 If bl IsNot Nothing Then AddHandler bl.ListChanged, AddressOf List_ListChanged
@@ -810,7 +799,7 @@ Namespace Global.Janus.Windows.GridEX
             _cm = Nothing
             If _dataSource Is Nothing OrElse BindingContext Is Nothing Then Return
             Try
-                _cm = TryCast(BindingContext(_dataSource, _dataMember), CurrencyManager)
+                _cm = TryCast(BindingContext(_dataSource), CurrencyManager)
             Catch
             End Try
             If _cm IsNot Nothing Then AddHandler _cm.PositionChanged, AddressOf Cm_PositionChanged
@@ -1620,7 +1609,7 @@ Namespace Global.Janus.Windows.GridEX
             Dim col = TryCast(e.Column.Tag, GridEXColumn)
             If col Is Nothing OrElse _pressedColumn Is Nothing Then Return
             col.SetWidthQuiet(e.Column.Width)
-            RaiseEvent SizingColumn(Me, New SizingColumnEventArgs(col))
+            RaiseEvent SizingColumn(Me, New SizingColumnEventArgs)
         End Sub
 
         ''' <summary>A press on a column header: dragging its border sizes the column (Mono sets the width after the button

@@ -40,9 +40,8 @@ Namespace Global.Janus.Windows.GridEX
 
     Public Enum ButtonStyle
         NoButton = 0
-        ButtonCell
-        Ellipsis
-        Image
+        Ellipsis = 2
+        Image = 3
     End Enum
 
     Public Enum CardViewGridlines
@@ -115,15 +114,11 @@ Namespace Global.Janus.Windows.GridEX
     End Enum
 
     Public Enum FilterEditType
-        NoEdit = 0
         TextBox = 1
         Combo = 2
         DropDownList = 3
-        CalendarDropDown = 4
         DateTimePicker = 5
-        AutoComplete = 6
         CheckBox = 7
-        Custom = 8
     End Enum
 
     Public Enum EnterKeyBehavior
@@ -164,8 +159,7 @@ Namespace Global.Janus.Windows.GridEX
     End Enum
 
     Public Enum LogicalOperator
-        [And] = 0
-        [Or]
+        [Or] = 1
     End Enum
 
     Public Enum RowType

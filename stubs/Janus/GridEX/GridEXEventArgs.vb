@@ -94,10 +94,6 @@ Namespace Global.Janus.Windows.GridEX
 
     Public Class SizingColumnEventArgs
         Inherits EventArgs
-        Public ReadOnly Property Column As GridEXColumn
-        Public Sub New(column As GridEXColumn)
-            Me.Column = column
-        End Sub
     End Class
 
 End Namespace

@@ -104,12 +104,6 @@ Namespace Global.Janus.Windows.GridEX
             End Get
         End Property
 
-        Public ReadOnly Property ValueList As GridEXValueListItemCollection
-            Get
-                Return Me
-            End Get
-        End Property
-
         Public Sub PopulateValueList(list As Object, valueMember As String, displayMember As String)
             For Each o As Object In CType(list, IEnumerable)
                 Add(GridEX.ReadMember(o, valueMember), Convert.ToString(GridEX.ReadMember(o, displayMember)))
@@ -131,9 +125,6 @@ Namespace Global.Janus.Windows.GridEX
         Private _width As Integer = 100
         Private _caption As String
         Private _position As Integer = -1
-
-        Public Sub New()
-        End Sub
 
         Public Sub New(key As String)
             Me.Key = key
@@ -597,11 +588,6 @@ Namespace Global.Janus.Windows.GridEX
         ''' <summary>The bound item itself (DataRowView for tables, the object for lists).</summary>
         Public ReadOnly Property DataRow As Object
         Public ReadOnly Property RowIndex As Integer
-        Public ReadOnly Property Position As Integer
-            Get
-                Return RowIndex
-            End Get
-        End Property
         Public ReadOnly Property RowType As RowType
         Public ReadOnly Property Cells As GridEXCellCollection
         Public Property Expanded As Boolean

@@ -218,11 +218,10 @@ Namespace Global.Janus.Windows.TimeLine
 
     Public Class TimeLineFilterCondition
         Private ReadOnly m_field As TimeLineField
-        Private ReadOnly m_op As ConditionOperator
         Private ReadOnly m_value As Object
 
         Public Sub New(field As TimeLineField, conditionOperator As ConditionOperator, value As Object)
-            m_field = field : m_op = conditionOperator : m_value = value
+            m_field = field : m_value = value
         End Sub
 
         ''' <summary>True when the item's row holds the value in the field.</summary>
@@ -264,12 +263,6 @@ Namespace Global.Janus.Windows.TimeLine
             m_list.Clear()
             m_owner.Invalidate()
         End Sub
-
-        Public ReadOnly Property Count As Integer
-            Get
-                Return m_list.Count
-            End Get
-        End Property
 
         ''' <summary>The condition with the key, Nothing if there is none.</summary>
         Default Public ReadOnly Property Item(key As String) As TimeLineFormatCondition
@@ -332,18 +325,6 @@ Namespace Global.Janus.Windows.TimeLine
             m_list.Clear()
             m_owner.Invalidate()
         End Sub
-
-        Public ReadOnly Property Count As Integer
-            Get
-                Return m_list.Count
-            End Get
-        End Property
-
-        Default Public ReadOnly Property Item(index As Integer) As TimeLineGroup
-            Get
-                Return m_list(index)
-            End Get
-        End Property
 
         Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
             Return m_list.GetEnumerator()

@@ -9,7 +9,6 @@ Namespace Global.Janus.Windows.UI
     End Enum
 
     Public Enum Office2007ColorScheme
-        [Default] = 0
         Black = 1
     End Enum
 
