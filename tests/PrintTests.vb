@@ -31,8 +31,11 @@ Public Class PrintTests
         Assert.True(doc.DefaultPageSettings.Landscape)
         ' The program numbers each page as the preview draws it: 31 lines in landscape make two pages.
         Assert.Equal("Page 2 of 2", doc.PageFooterRight)
-        Dialogs.WaitFor(Function() pdfs.Exists AndAlso pdfs.GetFiles("*.pdf").Any(Function(x) x.LastWriteTime >= sent))
-        Assert.Contains(pdfs.GetFiles("*.pdf"), Function(x) x.LastWriteTime >= sent)
+        ' The printed pages carry the board's text (a blank page holds no font).
+        Dim printed = Function() pdfs.Exists AndAlso pdfs.GetFiles("*.pdf").Any(
+                          Function(x) x.LastWriteTime >= sent AndAlso New StreamReader(New FileStream(x.FullName, FileMode.Open, FileAccess.Read, FileShare.ReadWrite)).ReadToEnd().Contains("/Font"))
+        Dialogs.WaitFor(printed)
+        Assert.True(printed())
     End Sub
 
 End Class

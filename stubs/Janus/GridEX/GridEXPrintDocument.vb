@@ -90,27 +90,41 @@ Namespace Global.Janus.Windows.GridEX
             MyBase.OnPrintPage(e)
             Dim r = e.MarginBounds
             Dim g = e.Graphics
-            Dim sf As New StringFormat With {.FormatFlags = StringFormatFlags.NoWrap, .Trimming = StringTrimming.EllipsisCharacter}
             Using f = BodyFont(), hf = StyleFont(PageHeaderFormatStyle, 10), ff = StyleFont(PageFooterFormatStyle, 8)
                 Dim y As Single = r.Top
                 Dim hh = hf.GetHeight(g)
-                g.DrawString(If(PageHeaderLeft, ""), hf, Brushes.Black, New RectangleF(r.Left, y, r.Width, hh), sf)
-                g.DrawString(If(PageHeaderCenter, ""), hf, Brushes.Black, New RectangleF(r.Left, y, r.Width, hh), New StringFormat(sf) With {.Alignment = StringAlignment.Center})
-                g.DrawString(If(PageHeaderRight, ""), hf, Brushes.Black, New RectangleF(r.Left, y, r.Width, hh), New StringFormat(sf) With {.Alignment = StringAlignment.Far})
+                DrawText(g, PageHeaderLeft, hf, r, y, StringAlignment.Near)
+                DrawText(g, PageHeaderCenter, hf, r, y, StringAlignment.Center)
+                DrawText(g, PageHeaderRight, hf, r, y, StringAlignment.Far)
                 y += hh * 2
                 Dim lh = f.GetHeight(g)
                 Dim n As Integer = 0
                 While _next < _lines.Count AndAlso n < _perPage
-                    g.DrawString(_lines(_next), f, Brushes.Black, New RectangleF(r.Left, y, r.Width, lh), sf)
+                    DrawText(g, _lines(_next), f, r, y, StringAlignment.Near)
                     y += lh
                     _next += 1
                     n += 1
                 End While
                 Dim fy As Single = r.Bottom - ff.GetHeight(g)
-                g.DrawString(If(PageFooterLeft, ""), ff, Brushes.Black, New RectangleF(r.Left, fy, r.Width, ff.GetHeight(g)), sf)
-                g.DrawString(If(PageFooterRight, ""), ff, Brushes.Black, New RectangleF(r.Left, fy, r.Width, ff.GetHeight(g)), New StringFormat(sf) With {.Alignment = StringAlignment.Far})
+                DrawText(g, PageFooterLeft, ff, r, fy, StringAlignment.Near)
+                DrawText(g, PageFooterRight, ff, r, fy, StringAlignment.Far)
             End Using
             e.HasMorePages = _next < _lines.Count
+        End Sub
+
+        ''' <summary>One line of text at y, aligned within the margins and cut to their width with an ellipsis
+        ''' (drawn at a point: Mono's printer graphics draw no text laid out in a rectangle).</summary>
+        Private Shared Sub DrawText(g As Graphics, s As String, f As Font, r As Rectangle, y As Single, align As StringAlignment)
+            If String.IsNullOrEmpty(s) Then Return
+            If g.MeasureString(s, f).Width > r.Width Then
+                Do While s.Length > 0 AndAlso g.MeasureString(s & "...", f).Width > r.Width
+                    s = s.Substring(0, s.Length - 1)
+                Loop
+                s &= "..."
+            End If
+            Dim w = g.MeasureString(s, f).Width
+            Dim x As Single = If(align = StringAlignment.Near, r.Left, If(align = StringAlignment.Center, r.Left + (r.Width - w) / 2, r.Right - w))
+            g.DrawString(s, f, Brushes.Black, x, y)
         End Sub
 
     End Class
