@@ -1,8 +1,9 @@
 ' Stand-in for Janus.Windows.GridEX.GridEX (Janus GridEX grid control): a Control hosting a DataGridView in
 ' virtual mode over the bound list (DataTable/DataView, BindingSource, List(Of T), CollectionView). Columns come
-' from the code-built layout or from the data's fields; rows, cells, values, filter row, sorting, grouping (a
-' header row per group above its rows), card view (one record as caption/value rows) and the grid events are
-' driven by the user's actions.
+' from the code-built layout, the designer's layout string or, where the table has none, the data's fields; rows,
+' cells, values, filter row, sorting, grouping (a header row per group above its rows), card view (one record as
+' caption/value rows), child tables (grids below a hierarchical grid showing the current record's child rows) and
+' the grid events are driven by the user's actions.
 
 Imports System.ComponentModel
 
