@@ -85,14 +85,7 @@ Public Class ReportTests
                 Dialogs.AnswerFileDialog(file)
                 Dialogs.Control(Of Button)(r, "btnApply").PerformClick()
             End Sub)
-        Dim info As String = Nothing
-        Dialogs.Answer(Of frmInfoBox)(Sub(i)
-                                          info = i.lblMessage.Text
-                                          i.btnOne.PerformClick()
-                                      End Sub)
-        CType(f.mnuExport.DropDownItems("Durations"), ToolStripMenuItem).PerformClick()
-        Dialogs.WaitFor(Function() info IsNot Nothing)
-        Assert.StartsWith("1 record exported to", info)
+        Assert.StartsWith("1 record exported to", ExportFromMenu(f, "Durations"))
         Using book As New ClosedXML.Excel.XLWorkbook(file)
             Dim sheet = book.Worksheet(1)
             Assert.Equal({"Job", "Duration", "1", "25:00"}, {sheet.Cell(6, 1).GetString(), sheet.Cell(6, 2).GetString(), sheet.Cell(7, 1).GetString(), sheet.Cell(7, 2).GetString()})
@@ -232,16 +225,21 @@ Public Class ReportTests
         uc.tsbClose.PerformClick()
         Dim xlsx = Path.Combine(DataFolder, "durations.xlsx")
         Dialogs.AnswerFileDialog(xlsx)
+        Assert.StartsWith("1 record exported to", ExportFromMenu(f, "Durations"))
+        Using book As New ClosedXML.Excel.XLWorkbook(xlsx)
+            Assert.Equal({"String", "25:00"}, {book.Worksheet(1).Cell(6, 9).GetString(), book.Worksheet(1).Cell(7, 9).GetString()})
+        End Using
+    End Sub
+
+    ''' <summary>Runs the export report from the Export menu; returns the program's closing message.</summary>
+    Private Shared Function ExportFromMenu(f As frmMain, report As String) As String
         Dim info As String = Nothing
         Dialogs.Answer(Of frmInfoBox)(Sub(i)
                                           info = i.lblMessage.Text
                                           i.btnOne.PerformClick()
                                       End Sub)
-        CType(f.mnuExport.DropDownItems("Durations"), ToolStripMenuItem).PerformClick()
+        CType(f.mnuExport.DropDownItems(report), ToolStripMenuItem).PerformClick()
         Dialogs.WaitFor(Function() info IsNot Nothing)
-        Assert.StartsWith("1 record exported to", info)
-        Using book As New ClosedXML.Excel.XLWorkbook(xlsx)
-            Assert.Equal({"String", "25:00"}, {book.Worksheet(1).Cell(6, 9).GetString(), book.Worksheet(1).Cell(7, 9).GetString()})
-        End Using
-    End Sub
+        Return info
+    End Function
 End Class
