@@ -826,8 +826,8 @@ Namespace Global.Janus.Windows.GridEX
             HookCurrency()
         End Sub
 
-        ''' <summary>Types the table's columns from the data's fields. The fields become columns when the table has none, or
-        ''' stand in for a designer layout's columns (its layout string is not read); code-built columns are kept as they are.</summary>
+        ''' <summary>Types the table's columns from the data's fields. The fields become columns when the table has none, when the
+        ''' grid has a designer layout (most layout strings here are empty) or shows a child table; code-built columns are kept.</summary>
         Private Sub AddDataColumns()
             If _props Is Nothing Then Return
             Dim makeColumns As Boolean = RootTable.Columns.Count = 0 OrElse DesignTimeLayout IsNot Nothing OrElse _isChild
