@@ -102,7 +102,7 @@ Friend Module Dialogs
                 If grid.CurrentColumn.Key = key Then Exit For
             Next
         Else
-            dgv.CurrentCell = dgv.Rows(If(row < 0, grid.Row, row)).Cells(dgv.Columns.Cast(Of DataGridViewColumn)().First(Function(c) CType(c.Tag, Janus.Windows.GridEX.GridEXColumn).Key = key).Index)
+            dgv.CurrentCell = dgv.Rows(If(row < 0, grid.Row, row)).Cells(ColumnIndex(grid, key))
         End If
         Return dgv
     End Function
@@ -136,8 +136,12 @@ Friend Module Dialogs
 
     ''' <summary>Where a cell of the grid's table is shown (row -1: the column's header).</summary>
     Friend Function CellBounds(grid As Janus.Windows.GridEX.GridEX, row As Integer, key As String) As Drawing.Rectangle
-        Dim dgv = Table(grid)
-        Return dgv.GetCellDisplayRectangle(dgv.Columns.Cast(Of DataGridViewColumn)().First(Function(c) CType(c.Tag, Janus.Windows.GridEX.GridEXColumn).Key = key).Index, row, False)
+        Return Table(grid).GetCellDisplayRectangle(ColumnIndex(grid, key), row, False)
+    End Function
+
+    ''' <summary>The index of the grid's column in its table.</summary>
+    Private Function ColumnIndex(grid As Janus.Windows.GridEX.GridEX, key As String) As Integer
+        Return Table(grid).Columns.Cast(Of DataGridViewColumn)().First(Function(c) CType(c.Tag, Janus.Windows.GridEX.GridEXColumn).Key = key).Index
     End Function
 
     ''' <summary>The first column the grid's table shows.</summary>

@@ -117,7 +117,7 @@ Public Class SetupTests
         ' The board, set up again (its row font now applied), still draws the Status cell's text: more than its background colour.
         Application.DoEvents()
         Dim table = Dialogs.Table(f.gexToDispatch)
-        Dim cell = table.GetCellDisplayRectangle(table.Columns.Cast(Of DataGridViewColumn)().First(Function(c) CType(c.Tag, GridEXColumn).Key = "jobSusRID").Index, 0, False)
+        Dim cell = Dialogs.CellBounds(f.gexToDispatch, 0, "jobSusRID")
         Using shot As New Drawing.Bitmap(table.Width, table.Height)
             table.DrawToBitmap(shot, New Drawing.Rectangle(Drawing.Point.Empty, table.Size))
             Dim colours As New HashSet(Of Integer)
@@ -184,9 +184,9 @@ Public Class SetupTests
     ''' <summary>Clicks the grid's new row in the column, types the text and presses Enter, as a user does.</summary>
     Private Shared Sub TypeInNewRow(dgv As DataGridView, column As String, text As String)
         Dim cell = dgv.GetCellDisplayRectangle(dgv.Columns(column).Index, dgv.NewRowIndex, False)
-        Dim click As New MouseEventArgs(MouseButtons.Left, 1, cell.X + 5, cell.Y + cell.Height \ 2, 0)
-        Dialogs.Raise(dgv, "OnMouseDown", click)
-        Dialogs.Raise(dgv, "OnMouseUp", click)
+        Dim at As New Drawing.Point(cell.X + 5, cell.Y + cell.Height \ 2)
+        Dialogs.Mouse(dgv, "MouseDown", at)
+        Dialogs.Mouse(dgv, "MouseUp", at)
         dgv.BeginEdit(True)
         dgv.EditingControl.Text = text
         dgv.EditingControl.PreProcessMessage(Message.Create(dgv.EditingControl.Handle, &H100, New IntPtr(Keys.Enter), IntPtr.Zero))

@@ -140,8 +140,6 @@ Namespace Global.Janus.Windows.GridEX
             AddHandler _filterDgv.CellValueNeeded, Sub(s, e) e.Value = FilterValue(TryCast(_filterDgv.Columns(e.ColumnIndex).Tag, GridEXColumn))
             AddHandler _filterDgv.CellValuePushed, Sub(s, e) SetFilterValue(TryCast(_filterDgv.Columns(e.ColumnIndex).Tag, GridEXColumn), e.Value, True)
             AddHandler _filterDgv.CellEnter, Sub(s, e) _pos = -2
-            ' A click on a data row leaves the filter row, though the table may still have that row as its current one.
-            AddHandler _dgv.CellMouseDown, Sub(s, e) If _pos = -2 AndAlso _view = View.TableView AndAlso PosOf(e.RowIndex) >= 0 AndAlso PosOf(e.RowIndex) < _items.Count Then MoveTo(PosOf(e.RowIndex))
             AddHandler _filterDgv.DataError, Sub(s, e) e.ThrowException = False
         End Sub
 
@@ -1574,8 +1572,11 @@ Namespace Global.Janus.Windows.GridEX
             e.Handled = True
         End Sub
 
-        ''' <summary>A click on a group row shows or hides its rows.</summary>
+        ''' <summary>A click on a group row shows or hides its rows; a click on a data row leaves the filter row, though the
+        ''' table may still have that row as its current one.</summary>
         Private Sub Dgv_CellMouseDown(sender As Object, e As DataGridViewCellMouseEventArgs)
+            Dim p = PosOf(e.RowIndex)
+            If _pos = -2 AndAlso _view = View.TableView AndAlso p >= 0 AndAlso p < _items.Count Then MoveTo(p)
             Dim g = GroupAt(e.RowIndex)
             If g Is Nothing OrElse e.Button <> MouseButtons.Left Then Return
             If Not _collapsed.Remove(g.Key) Then _collapsed.Add(g.Key)
