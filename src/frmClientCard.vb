@@ -267,6 +267,9 @@ Public Class frmClientCard
                 m_DataChanged = result.Succeeded
                 ' Read by the caller through NewClientRID.
                 m_NewClientRID = result.NewRID
+                ' Once inserted, the card's record is that client, so later saves update it.
+                If result.Succeeded Then client.cliClientRID = m_NewClientRID
+                isNewClient = Not result.Succeeded
             Else
                 LogMessage(
                     "Updating client data for Client RID [{1}] ({0})",

@@ -17,7 +17,7 @@ Public Class ClientTests
 
     <Fact>
     Public Sub ClientCardSavesAnEditAndANewClient()
-        Dim f = ShowClients("INSERT INTO Clients (cliCompany) VALUES ('Zeta')")
+        Dim f = ShowClients("INSERT INTO Clients (cliCompany) VALUES ('Zeta'); INSERT INTO Types (typTypeName) VALUES ('Courier')")
         Dialogs.Answer(Of frmClientCard)(Sub(c)
                                              Dialogs.TypeIn(c.gexClients, "cliContact", "Ann Lee " & New String("x"c, 50), commit:=False)
                                              c.tsbClose.PerformClick()
@@ -28,13 +28,18 @@ Public Class ClientTests
         Assert.Equal("Ann Lee " & New String("x"c, 42), Scalar("SELECT cliContact FROM Clients WHERE cliCompany = 'Zeta'"))
 
         Dialogs.Answer(Of frmClientCard)(Sub(c)
-                                             Dialogs.TypeIn(c.gexClients, "cliCompany", "Acme", commit:=False)
+                                             Dialogs.TypeIn(c.gexClients, "cliCompany", "Acme")
+                                             ' After the first save, a price and a second edit saved on Close belong to that one client.
+                                             c.tsbShowPricing.PerformClick()
+                                             AddPrice(c.gexJobPrice, "Courier", "12.50")
+                                             Dialogs.TypeIn(c.gexClients, "cliContact", "Ann", commit:=False)
                                              c.tsbClose.PerformClick()
                                          End Sub)
         f.tsbClientsAddNew.PerformClick()
         WaitForClients(f)
         Assert.Equal("Acme", f.gexClients.GetValue("cliCompany"))
         Assert.Equal(2L, Scalar("SELECT COUNT(*) FROM Clients"))
+        Assert.Equal("Acme", Scalar("SELECT cliCompany FROM Price JOIN Clients ON cliClientRID = prcClientRID"))
     End Sub
 
     <Fact>
