@@ -53,13 +53,18 @@ Public Class SetupTests
             Sub(s)
                 Dim list = s.Controls.OfType(Of ListBox)().First()
                 list.SelectedIndex = list.Items.Cast(Of DataRowView)().ToList().FindIndex(Function(r) CStr(r("supTableName")) = "Zones")
-                ' Two zones typed one after the other in the grid's new row, as a user types them.
+                ' Two zones typed one after the other in the grid's blank row and ended with Return, as a user
+                ' types them, with a click on the Zone column's header between them.
                 Dim grid = s.Controls.OfType(Of DataGridView)().First()
                 For Each zone In {"North", "South"}
-                    grid.CurrentCell = grid.Rows(grid.RowCount - 1).Cells(1)
+                    If zone = "South" Then
+                        Dim header = grid.GetCellDisplayRectangle(1, -1, False).Location + New Drawing.Size(10, 5)
+                        Dialogs.Drag(grid, header, header)
+                    End If
+                    grid.CurrentCell = grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) TypeOf r.Cells(1).Value Is DBNull).Cells(1)
                     grid.BeginEdit(True)
                     grid.EditingControl.Text = zone
-                    grid.EndEdit()
+                    Dialogs.Raise(grid, "OnKeyDown", New KeyEventArgs(Keys.Enter))
                 Next
                 s.Controls.OfType(Of FlowLayoutPanel)().First().Controls.OfType(Of Button)().First(Function(b) b.Text = "&Save").PerformClick()
                 s.Close()

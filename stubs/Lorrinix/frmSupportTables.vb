@@ -123,6 +123,7 @@ Namespace Global.Lorrinix.xBasic.UI
                 Dim widths As String() = SplitList(TextOf("supColWidths"))
                 For i As Integer = 0 To grdRows.Columns.Count - 1
                     If i < titles.Length AndAlso titles(i).Length > 0 Then grdRows.Columns(i).HeaderText = titles(i)
+                    grdRows.Columns(i).SortMode = DataGridViewColumnSortMode.NotSortable
                     Dim w As Integer
                     If i < widths.Length AndAlso Integer.TryParse(widths(i), w) AndAlso w > 0 Then grdRows.Columns(i).Width = w
                 Next
