@@ -68,6 +68,7 @@ Partial Class frmReportFilter
         Me.tlpCrystalReportFilter.Dock = System.Windows.Forms.DockStyle.Fill
         Me.tlpCrystalReportFilter.Location = New System.Drawing.Point(0, 0)
         Me.tlpCrystalReportFilter.Margin = New System.Windows.Forms.Padding(0)
+        Me.tlpCrystalReportFilter.MinimumSize = New System.Drawing.Size(384, 0)
         Me.tlpCrystalReportFilter.Name = "tlpCrystalReportFilter"
         Me.tlpCrystalReportFilter.Padding = New System.Windows.Forms.Padding(5)
         Me.tlpCrystalReportFilter.RowCount = 2

@@ -146,7 +146,7 @@ Public Class ReportTests
         AddCrystalReport(8, "Title=Jobs" & vbLf & "txoDatabaseName=Dispatcher" & vbLf & "txoSelectQuery=SELECT jobJobNumber FROM Jobs" & vbLf & "txoOrderBy=ORDER BY jobJobNumber" & vbLf)
         ZenveraScalar("UPDATE zenveraReportSelection SET rpsControlSQLOptions = '=' WHERE rpsReportNumber = 8")
         ZenveraScalar("INSERT INTO zenveraReportSelection (rpsReportNumber, rpsSelectionDisplayName, rpsListOrder, rpsFieldName, rpsDataType, rpsControlSQL, rpsControlSQLDatabase, rpsControlSQLOptions) VALUES " &
-                       "(8, 'Required', 2, 'jobDTRequired', 'dr', '', 'Dispatcher', '')")
+                       "(8, 'Required', 2, 'jobDTRequired', 'dr', '', 'Dispatcher', ''), (8, 'Client list', 4, 'jobPaymentBy', 'cbo', 'SELECT DISTINCT jobPaymentBy FROM Jobs', 'Dispatcher', '=;jobPaymentBy;jobPaymentBy')")
         ' The Job prompt and the sort order are added in Report Maintenance and typed into the report's child rows.
         Dialogs.Raise(f, "OnKeyDown", New KeyEventArgs(Keys.Control Or Keys.F10))
         Dim rm = f.tcReports.TabPages("Report Maintenance").Controls.OfType(Of ucCrystalMaintenance)().Single()
@@ -166,12 +166,16 @@ Public Class ReportTests
         f.mnuShowReports.PerformClick()
         CType(f.tsReports.Items("8"), ToolStripButton).PerformClick()
         Dim uc = f.tcReports.SelectedTab.Controls.OfType(Of ucCrystalReport)().Single()
+        Dim outside As List(Of String) = Nothing
         Dialogs.Answer(Of frmReportFilter)(
             Sub(r)
                 Dim texts = AllControls(r).Where(Function(c) c.Name = "txtTextNumeric").ToList()
                 texts(0).Text = "O'Brien"
                 texts(1).Text = "2"
                 Dim range = AllControls(r).OfType(Of ucDateRangePrompt)().Single()
+                ' The client list and the date pickers lie inside the dialog.
+                Dim right = Function(c As Control) r.RectangleToClient(c.RectangleToScreen(c.ClientRectangle)).Right
+                outside = AllControls(r).Where(Function(c) (TypeOf c Is ComboBox OrElse TypeOf c Is DateTimePicker) AndAlso right(c) > r.ClientSize.Width).Select(Function(c) c.Name).ToList()
                 range.chkEnableDate1.Checked = True
                 range.dtpDate1.Value = New Date(2026, 12, 9)
                 range.dtpDate2.Value = New Date(2026, 12, 10)
@@ -181,6 +185,7 @@ Public Class ReportTests
         Dialogs.WaitFor(Function() uc.crViewer.ReportSource IsNot Nothing)
         Dim rows = Grid(uc.crViewer).Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow)
         Assert.Equal({"4", "2"}, rows.Select(Function(r) CStr(r.Cells(0).FormattedValue)))
+        Assert.Empty(outside)
     End Sub
 
     <Fact>
