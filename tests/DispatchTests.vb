@@ -79,6 +79,27 @@ Public Class DispatchTests
     End Sub
 
     <Fact>
+    Public Sub BoardsThatGrowShowAllTheirRows()
+        Dim f = ProgramUnderTest.OpenMain(Sub()
+                                              For i = 1 To 6
+                                                  NewJob()
+                                                  NewJob(DispatchGateEnums.JobStatus.Dispatch)
+                                              Next
+                                          End Sub)
+        ' Each board scrolled down to its last job, then given room for all six: View > Grid Split Ratio 80/20
+        ' grows To Dispatch, View > Show To Dispatch off grows Dispatched.
+        For Each grid In {f.gexToDispatch, f.gexDispatched}
+            SelectJob(grid, Board(grid).Last())
+        Next
+        f.mnu8020.PerformClick()
+        Application.DoEvents()
+        Assert.Equal(6, Dialogs.Table(f.gexToDispatch).DisplayedRowCount(False))
+        f.mnuShowToDispatch.PerformClick()
+        Application.DoEvents()
+        Assert.Equal(6, Dialogs.Table(f.gexDispatched).DisplayedRowCount(False))
+    End Sub
+
+    <Fact>
     Public Sub NewJobFilterHidesJobsRequiredLater()
         Dim today, later As Integer
         Dim f = ProgramUnderTest.OpenMain(Sub()

@@ -169,6 +169,9 @@ Public Class SetupTests
         Dim moved = DragColumn(f.gexToDispatch, col)
         f.mnuSaveGridChanges.PerformClick()
         Assert.Equal(moved, Saved(col))
+        ' The columns stand on screen in the order of the positions saved.
+        Dim onScreen = Dialogs.Table(f.gexToDispatch).Columns.Cast(Of DataGridViewColumn)().OrderBy(Function(c) c.DisplayIndex).Select(Function(c) CType(c.Tag, GridEXColumn)).Where(Function(c) c.Tag IsNot Nothing).ToList()
+        Assert.Equal(onScreen.Select(Function(c) c.Key), onScreen.OrderBy(Function(c) CInt(Saved(c).Split(" "c)(0))).Select(Function(c) c.Key))
     End Sub
 
     <Fact>

@@ -127,6 +127,7 @@ Namespace Global.Janus.Windows.GridEX
             AddHandler _dgv.CurrentCellDirtyStateChanged, Sub(s, e) If _dgv.IsCurrentCellDirty AndAlso TypeOf _dgv.CurrentCell Is DataGridViewCheckBoxCell Then _dgv.CommitEdit(DataGridViewDataErrorContexts.Commit)
             AddHandler _dgv.ColumnHeaderMouseClick, AddressOf Dgv_ColumnHeaderMouseClick
             AddHandler _dgv.ColumnWidthChanged, AddressOf Dgv_ColumnWidthChanged
+            AddHandler _dgv.Resize, AddressOf Dgv_Resize
             AddHandler _dgv.MouseDown, AddressOf Dgv_MouseDown
             AddHandler _dgv.MouseUp, AddressOf Dgv_MouseUp
             AddHandler _dgv.DataError, Sub(s, e)
@@ -1614,6 +1615,15 @@ Namespace Global.Janus.Windows.GridEX
             RaiseEvent SizingColumn(Me, New SizingColumnEventArgs)
         End Sub
 
+        ''' <summary>A table that grows scrolls back as far as its rows leave room (Mono's table shows its rows from its scroll
+        ''' bar's position, kept while the bar is hidden).</summary>
+        Private Sub Dgv_Resize(sender As Object, e As EventArgs)
+            Dim bar = _dgv.Controls.OfType(Of VScrollBar)().FirstOrDefault()
+            If bar Is Nothing Then Return
+            Dim room = _dgv.ClientSize.Height - If(_dgv.ColumnHeadersVisible, _dgv.ColumnHeadersHeight, 0) - _dgv.Controls.OfType(Of HScrollBar)().Where(Function(b) b.Visible).Sum(Function(b) b.Height)
+            bar.Value = Math.Max(0, Math.Min(bar.Value, _dgv.Rows.GetRowsHeight(DataGridViewElementStates.Visible) - room))
+        End Sub
+
         ''' <summary>A press on a column header: dragging its border sizes the column (Mono sets the width after the button
         ''' is let go), dragging the header onto another one moves the column there (Mono's table does not).</summary>
         Private Sub Dgv_MouseDown(sender As Object, e As MouseEventArgs)
@@ -1634,15 +1644,17 @@ Namespace Global.Janus.Windows.GridEX
                             End Sub)
         End Sub
 
-        ''' <summary>Puts a column at the place of another (the columns between shift over), then raises ColumnMoved.</summary>
+        ''' <summary>Puts a column at the place of another (the columns between shift over), then raises ColumnMoved. Each
+        ''' column in turn is put after all the others (Mono's table renumbers its columns at each DisplayIndex set, two at
+        ''' one index keeping their earlier order).</summary>
         Private Sub MoveColumn(moved As DataGridViewColumn, target As DataGridViewColumn)
             Dim order = _dgv.Columns.Cast(Of DataGridViewColumn)().OrderBy(Function(c) c.DisplayIndex).ToList()
             Dim at = order.IndexOf(target)
             order.Remove(moved)
             order.Insert(at, moved)
             For i As Integer = 0 To order.Count - 1
-                order(i).DisplayIndex = i
-                If order(i).Index < _filterDgv.Columns.Count Then _filterDgv.Columns(order(i).Index).DisplayIndex = i
+                order(i).DisplayIndex = order.Count
+                If order(i).Index < _filterDgv.Columns.Count Then _filterDgv.Columns(order(i).Index).DisplayIndex = order.Count
                 Dim c = TryCast(order(i).Tag, GridEXColumn)
                 If c IsNot Nothing Then c.SetPositionQuiet(i)
             Next
