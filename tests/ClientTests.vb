@@ -43,27 +43,36 @@ Public Class ClientTests
         ' The type and the amount typed into the new-record row are one price, added when Enter leaves the row.
         Dialogs.Answer(Of frmClientCard)(Sub(c)
                                              c.tsbShowPricing.PerformClick()
-                                             AddPrice(c.gexJobPrice, "Courier", "12.50")
+                                             AddPrice(c.gexJobPrice, "Courier", "12")
                                              c.tsbClose.PerformClick()
                                          End Sub)
         f.tsbClientsCardView.PerformClick()
         WaitForClients(f)
-        Assert.Equal(12.5, CDbl(Scalar("SELECT prcAmount FROM Price p JOIN Clients c ON c.cliClientRID = p.prcClientRID JOIN Types t ON t.typTypeRID = p.prcTypeRID WHERE cliCompany = 'Zeta' AND typTypeName = 'Courier'")))
+        Assert.Equal(12.0, CDbl(Scalar("SELECT prcAmount FROM Price p JOIN Clients c ON c.cliClientRID = p.prcClientRID JOIN Types t ON t.typTypeRID = p.prcTypeRID WHERE cliCompany = 'Zeta' AND typTypeName = 'Courier'")))
         ' The same on the Clients tab; Enter from the last price into the new-record row, then a click back, adds nothing.
         f.tsbClientsPricing.PerformClick()
         Dialogs.ClickRow(f.gexJobPrice, 0)
         Dialogs.Raise(Dialogs.Table(f.gexJobPrice), "OnKeyDown", New KeyEventArgs(Keys.Enter))
         Dialogs.ClickRow(f.gexJobPrice, 0)
-        AddPrice(f.gexJobPrice, "Courier", "20")
-        Assert.Equal("Courier 12.5, Courier 20", Scalar("SELECT group_concat(IFNULL(typTypeName || ' ' || prcAmount, 'empty'), ', ') FROM (SELECT * FROM Price LEFT JOIN Types ON typTypeRID = prcTypeRID ORDER BY prcAmount)"))
+        AddPrice(f.gexJobPrice, "Courier", "20", click:=True)
+        Assert.Equal("Courier 12, Courier 20", Scalar("SELECT group_concat(IFNULL(typTypeName || ' ' || prcAmount, 'empty'), ', ') FROM (SELECT * FROM Price LEFT JOIN Types ON typTypeRID = prcTypeRID ORDER BY prcAmount)"))
     End Sub
 
-    ''' <summary>A type and an amount typed into the new-record row of a pricing grid, then Enter.</summary>
-    Private Shared Sub AddPrice(grid As Janus.Windows.GridEX.GridEX, type As String, amount As String)
-        Dim newRow = Dialogs.Table(grid).RowCount - 1
-        Dialogs.TypeIn(grid, "prcTypeRID", type, newRow, False)
-        Dialogs.TypeIn(grid, "prcAmount", amount, newRow, False)
-        Dialogs.Raise(Dialogs.Table(grid), "OnKeyDown", New KeyEventArgs(Keys.Enter))
+    ''' <summary>A type typed into the new-record row of a pricing grid, Tab Tab (or a click) to the amount, the amount typed, then Enter.</summary>
+    Private Shared Sub AddPrice(grid As Janus.Windows.GridEX.GridEX, type As String, amount As String, Optional click As Boolean = False)
+        Dim dgv = Dialogs.Table(grid)
+        Dim newRow = dgv.RowCount - 1
+        Dim amountCell = Dialogs.CellBounds(grid, newRow, "prcAmount").Location + New Drawing.Size(5, 5)
+        Dialogs.GoToCell(grid, "prcTypeRID", newRow)
+        Dialogs.TypeKeys(grid, type)
+        If click Then
+            Dialogs.Drag(dgv, amountCell, amountCell)
+        Else
+            Dialogs.Raise(dgv, "OnKeyDown", New KeyEventArgs(Keys.Tab))
+            Dialogs.Raise(dgv, "OnKeyDown", New KeyEventArgs(Keys.Tab))
+        End If
+        Dialogs.TypeKeys(grid, amount)
+        Dialogs.Raise(dgv, "OnKeyDown", New KeyEventArgs(Keys.Enter))
     End Sub
 
     <Fact>

@@ -162,6 +162,20 @@ Friend Module Dialogs
         Application.DoEvents()
     End Sub
 
+    ''' <summary>Types letters, digits and spaces into the grid as the user's keys do: each key's down, character and up
+    ''' messages go to the cell's editor, or to the grid's table until a key starts one; then the UI runs.</summary>
+    Friend Sub TypeKeys(grid As Janus.Windows.GridEX.GridEX, text As String)
+        Dim dgv = Table(grid)
+        Dim wndProc = GetType(Windows.Forms.Control).GetMethod("WndProc", BindingFlags.Instance Or BindingFlags.NonPublic)
+        For Each ch In text
+            For Each m In {&H100, &H102, &H101}
+                Dim target = If(dgv.EditingControl, dgv)
+                wndProc.Invoke(target, {Message.Create(target.Handle, m, New IntPtr(AscW(If(m = &H102, ch, Char.ToUpperInvariant(ch)))), IntPtr.Zero)})
+            Next
+        Next
+        Application.DoEvents()
+    End Sub
+
     ''' <summary>Answers the next file dialog (Mono's own dialog form) by typing the path and pressing Open or Save.</summary>
     Friend Sub AnswerFileDialog(path As String)
         Answer(Function(x) x.GetType().Name = "DialogForm",

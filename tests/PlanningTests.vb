@@ -7,7 +7,7 @@ Public Class PlanningTests
     <Fact>
     Public Sub SendAMessageToAVehicleAndReadAReply()
         Dim f = ProgramUnderTest.OpenMain()
-        Dim note As String = Nothing
+        Dim note As String = Nothing, counted As New List(Of String)
         Execute("INSERT INTO Vehicles (vehDisplayName, vehEngineType) VALUES ('Car 7', 9)")
         Execute("INSERT INTO Memos (mmoStatusID, mmoDateTime, mmoNote, mmoDisplayName, mmoBroadcastGrp) VALUES (2, '2026-12-14 09:00:00', 'On my way', 'Car 7', 0), (2, '2026-12-14 08:00:00', 'Arrived', 'Car 7', 0)")
         f.mnuRefreshOptions.PerformClick()
@@ -15,11 +15,20 @@ Public Class PlanningTests
             Sub(m)
                 Dialogs.Control(Of CheckBox)(m, "chkVehicles").Checked = True
                 Application.DoEvents()
-                Dialogs.TypeIn(Dialogs.Control(Of Janus.Windows.GridEX.GridEX)(m, "gexSendCard"), "MsgDetails", "Pick up at gate 3", commit:=False)
+                ' The counter shows the message's length as it is typed.
+                Dim card = Dialogs.Control(Of Janus.Windows.GridEX.GridEX)(m, "gexSendCard")
+                Dialogs.GoToCell(card, "MsgDetails")
+                For Each part In {"Pick up", " at gate 3"}
+                    Dialogs.TypeKeys(card, part)
+                    counted.Add(Dialogs.Control(Of Label)(m, "lblCharCount").Text)
+                Next
                 Dialogs.Control(Of Button)(m, "btnSend").PerformClick()
                 m.Close()
             End Sub)
-        f.mnuSendMessage.PerformClick()
+        Using Dialogs.WatchMessageBoxes()
+            f.mnuSendMessage.PerformClick()
+        End Using
+        Assert.Equal({"[7 chars]", "[17 chars]"}, counted)
         Assert.Equal("Car 7", Scalar("SELECT mmoDisplayName FROM Memos WHERE mmoNote = 'Pick up at gate 3' AND mmoVehicleID = 1"))
         Dialogs.Answer(Of frmMessages)(
             Sub(m)

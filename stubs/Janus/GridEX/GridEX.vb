@@ -137,6 +137,10 @@ Namespace Global.Janus.Windows.GridEX
             AddHandler _dgv.Click, Sub(s, e) OnClick(e)
             AddHandler _dgv.KeyPress, Sub(s, e) OnKeyPress(e)
             AddHandler _dgv.KeyUp, Sub(s, e) OnKeyUp(e)
+            AddHandler _dgv.EditingControlShowing, Sub(s, e)
+                                                       RemoveHandler e.Control.KeyUp, AddressOf Editor_KeyUp
+                                                       AddHandler e.Control.KeyUp, AddressOf Editor_KeyUp
+                                                   End Sub
             AddHandler _filterDgv.CellValueNeeded, Sub(s, e) e.Value = FilterValue(TryCast(_filterDgv.Columns(e.ColumnIndex).Tag, GridEXColumn))
             AddHandler _filterDgv.CellValuePushed, Sub(s, e) SetFilterValue(TryCast(_filterDgv.Columns(e.ColumnIndex).Tag, GridEXColumn), e.Value, True)
             AddHandler _filterDgv.CellEnter, Sub(s, e) _pos = -2
@@ -406,6 +410,8 @@ Namespace Global.Janus.Windows.GridEX
         Public Function GetValue(column As GridEXColumn) As Object
             Dim r = CurrentRow
             If r Is Nothing OrElse column Is Nothing Then Return Nothing
+            ' The cell being edited gives the text being typed.
+            If Not _inPush AndAlso column Is CurrentColumn AndAlso TypeOf _dgv.EditingControl Is TextBox Then Return _dgv.EditingControl.Text
             Return r.Cells(column).Value
         End Function
 
@@ -1460,6 +1466,11 @@ Namespace Global.Janus.Windows.GridEX
             Refetch()
         End Sub
 
+        ''' <summary>Keys typed into a cell's editor reach the grid's KeyUp as well.</summary>
+        Private Sub Editor_KeyUp(sender As Object, e As KeyEventArgs)
+            OnKeyUp(e)
+        End Sub
+
         Private Sub Dgv_KeyDown(sender As Object, e As KeyEventArgs)
             OnKeyDown(e)
             If e.KeyCode = Keys.Delete AndAlso Not _dgv.IsCurrentCellInEditMode AndAlso _allowDelete = InheritableBoolean.True AndAlso _view = View.TableView Then
@@ -1515,7 +1526,8 @@ Namespace Global.Janus.Windows.GridEX
             _pos = If(p > _items.Count, -1, p)
             If old <> _pos AndAlso old >= 0 Then
                 If _newItem IsNot Nothing AndAlso old = _items.Count Then
-                    BeginInvokeSafe(AddressOf CommitNew)
+                    ' Added once the table stays off its row (as an edit in the row ends, Mono's table passes through the row below).
+                    BeginInvokeSafe(Sub() If _pos <> _items.Count Then CommitNew())
                 ElseIf _rowDirty Then
                     ' RecordUpdated sees the row being left as the current row, as in Janus.
                     Dim target = _pos
