@@ -31,7 +31,7 @@ Public Class ClientTests
                                              Dialogs.TypeIn(c.gexClients, "cliCompany", "Acme")
                                              ' After the first save, a price and a second edit saved on Close belong to that one client.
                                              c.tsbShowPricing.PerformClick()
-                                             AddPrice(c.gexJobPrice, "Courier", "12.50")
+                                             AddPrice(c.gexJobPrice, "Courier", "12")
                                              Dialogs.TypeIn(c.gexClients, "cliContact", "Ann", commit:=False)
                                              c.tsbClose.PerformClick()
                                          End Sub)
