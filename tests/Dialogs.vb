@@ -156,9 +156,8 @@ Friend Module Dialogs
         Dim r = dgv.GetRowDisplayRectangle(row, True)
         Dim at As New IntPtr(((r.Top + r.Height \ 2) << 16) Or (r.Left + If(dgv.RowHeadersVisible, dgv.RowHeadersWidth, 0) + 10))
         Dim down As Integer = If(button = MouseButtons.Right, &H204, &H201)
-        Dim wndProc = GetType(Windows.Forms.Control).GetMethod("WndProc", BindingFlags.Instance Or BindingFlags.NonPublic)
-        wndProc.Invoke(dgv, {Message.Create(dgv.Handle, down, New IntPtr(If(button = MouseButtons.Right, 2, 1)), at)})
-        wndProc.Invoke(dgv, {Message.Create(dgv.Handle, down + 1, IntPtr.Zero, at)})
+        Send(dgv, down, New IntPtr(If(button = MouseButtons.Right, 2, 1)), at)
+        Send(dgv, down + 1, IntPtr.Zero, at)
         Application.DoEvents()
     End Sub
 
@@ -166,14 +165,17 @@ Friend Module Dialogs
     ''' messages go to the cell's editor, or to the grid's table until a key starts one; then the UI runs.</summary>
     Friend Sub TypeKeys(grid As Janus.Windows.GridEX.GridEX, text As String)
         Dim dgv = Table(grid)
-        Dim wndProc = GetType(Windows.Forms.Control).GetMethod("WndProc", BindingFlags.Instance Or BindingFlags.NonPublic)
         For Each ch In text
             For Each m In {&H100, &H102, &H101}
-                Dim target = If(dgv.EditingControl, dgv)
-                wndProc.Invoke(target, {Message.Create(target.Handle, m, New IntPtr(AscW(If(m = &H102, ch, Char.ToUpperInvariant(ch)))), IntPtr.Zero)})
+                Send(If(dgv.EditingControl, dgv), m, New IntPtr(AscW(If(m = &H102, ch, Char.ToUpperInvariant(ch)))), IntPtr.Zero)
             Next
         Next
         Application.DoEvents()
+    End Sub
+
+    ''' <summary>Hands a window message straight to the control's WndProc, as the message loop dispatches it.</summary>
+    Private Sub Send(c As Windows.Forms.Control, msg As Integer, wParam As IntPtr, lParam As IntPtr)
+        GetType(Windows.Forms.Control).GetMethod("WndProc", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {Message.Create(c.Handle, msg, wParam, lParam)})
     End Sub
 
     ''' <summary>Answers the next file dialog (Mono's own dialog form) by typing the path and pressing Open or Save.</summary>
