@@ -531,8 +531,11 @@ Public Class DataManager
                             Dim drClientDataset As DispatcherDS.ClientsRow = dtClientDataset.NewClientsRow
                             drClientDataset.SyncClientRecordData(client)
                             dtClientDataset.AddClientsRow(drClientDataset)
+                            DispatcherConn.Open()
                             If taClientDataset.Update(dtClientDataset) > 0 Then
-                                newClientRID = taClientDataset.GetMaxClientRID
+                                Using cmdIdentity As New OleDb.OleDbCommand("SELECT @@IDENTITY", DispatcherConn)
+                                    newClientRID = CInt(cmdIdentity.ExecuteScalar())
+                                End Using
                                 Return New DataInsertResult(True, newClientRID.GetValueOrDefault)
                             Else
                                 LogMessage("New Client [{1}] record could not be inserted into the database, insert failed ({0})", Reflection.MethodBase.GetCurrentMethod.Name.ToString, client.cliCompany)
@@ -548,6 +551,8 @@ Public Class DataManager
                 TimesTried += 1
                 If HandledException(ex, Reflection.MethodBase.GetCurrentMethod.Name.ToString, TimesTried) Then Continue Do
                 Return New DataInsertResult(False, newClientRID.GetValueOrDefault)
+            Finally
+                If DispatcherConn.State <> ConnectionState.Closed Then DispatcherConn.Close()
             End Try
         Loop
     End Function
