@@ -9,8 +9,8 @@ Imports System.Text
 Public Class DispatchGateClient
 
     ''' <summary>
-    ''' Binary deserialization runs neither field initializers nor constructors, so dgv is Nothing
-    ''' on a deserialized copy and earlier validation messages are not carried over. XmlSerializer
+    ''' Binary deserialization runs neither field initializers nor constructors, so dgv is recreated
+    ''' after binary deserialization and earlier validation messages are not carried over. XmlSerializer
     ''' does call the parameterless constructor, so an XML copy gets a new, empty validator.
     ''' </summary>
     <NonSerialized()> _
@@ -35,6 +35,11 @@ Public Class DispatchGateClient
     ''' </summary>
     Sub New()
 
+    End Sub
+
+    <Runtime.Serialization.OnDeserialized()> _
+    Private Sub RestoreValidator(ByVal context As Runtime.Serialization.StreamingContext)
+        If dgv Is Nothing Then dgv = New DispatchGateValidation
     End Sub
 
 #Region " Fields "
