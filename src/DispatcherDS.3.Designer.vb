@@ -408,6 +408,7 @@ Partial Public Class DispatcherDS
         
         Friend Sub SyncClientRecordData(ByVal client as DispatchGateClient)
             Try
+                Me.BeginEdit()
                 With client
                     
                     If (.cliAccountNumber IsNot Nothing) Then
@@ -607,8 +608,11 @@ Partial Public Class DispatcherDS
                     Me.cliDispatchCentreRID = .cliDispatchCentreRID
                     
                 End With
+                Me.EndEdit()
             Catch ex As Exception
+                Me.CancelEdit()
                 LogException(ex, System.Reflection.MethodBase.GetCurrentMethod.Name.ToString)
+                Throw
             End Try
         End Sub
         
