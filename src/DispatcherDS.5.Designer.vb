@@ -792,6 +792,7 @@ Partial Public Class DispatcherDS
 
             Catch ex As Exception
                 LogException(ex, Reflection.MethodBase.GetCurrentMethod.Name.ToString)
+                Throw
             End Try
         End Sub
     End Class
