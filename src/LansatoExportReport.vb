@@ -153,6 +153,8 @@ Public Class LansatoExportReport
                         .SQLOrderBy = TempExportReport.SQLOrderBy
                         .SQLSelect = TempExportReport.SQLSelect
                         .SQLWhere = TempExportReport.SQLWhere
+                        .SQLWhereEnglish = TempExportReport.SQLWhereEnglish
+                        .FileSaveLocation = TempExportReport.FileSaveLocation
                         .ToolTip = TempExportReport.ToolTip
                         .FilterText = TempExportReport.FilterText
                     End With
@@ -218,6 +220,8 @@ Public Class LansatoExportReport
                             .SQLOrderBy = TemporaryRpt.SQLOrderBy
                             .SQLSelect = TemporaryRpt.SQLSelect
                             .SQLWhere = TemporaryRpt.SQLWhere
+                            .SQLWhereEnglish = TemporaryRpt.SQLWhereEnglish
+                            .FileSaveLocation = TemporaryRpt.FileSaveLocation
                             .ToolTip = TemporaryRpt.ToolTip
                             .FilterText = TemporaryRpt.FilterText
                         End With
@@ -244,16 +248,17 @@ Public Class LansatoExportReport
             ' A missing file clears the icon. An exception is logged and leaves the previous
             ' IconData in place.
             If imageFileInfo.Exists Then
-                Dim TemporaryImage As Drawing.Image = Drawing.Image.FromFile(imageFileInfo.FullName)
-                Dim TemporaryConverter As New Drawing.ImageConverter
-                ' ImageConverter returns the image's bytes in its saved file format, so IconData
-                ' can be read back by Image.FromStream.
-                Dim TemporaryData As Byte() = CType(TemporaryConverter.ConvertTo(TemporaryImage, GetType(Byte())), Byte())
-                If TemporaryData IsNot Nothing Then
-                    Me.IconData = System.Convert.ToBase64String(TemporaryData)
-                Else
-                    Me.IconData = String.Empty
-                End If
+                Using TemporaryImage As Drawing.Image = Drawing.Image.FromFile(imageFileInfo.FullName)
+                    Dim TemporaryConverter As New Drawing.ImageConverter
+                    ' ImageConverter returns the image's bytes in its saved file format, so IconData
+                    ' can be read back by Image.FromStream.
+                    Dim TemporaryData As Byte() = CType(TemporaryConverter.ConvertTo(TemporaryImage, GetType(Byte())), Byte())
+                    If TemporaryData IsNot Nothing Then
+                        Me.IconData = System.Convert.ToBase64String(TemporaryData)
+                    Else
+                        Me.IconData = String.Empty
+                    End If
+                End Using
             Else
                 Me.IconData = String.Empty
             End If

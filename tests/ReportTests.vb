@@ -236,6 +236,25 @@ Public Class ReportTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub ExportReportKeepsItsFilterTextFromAFileAndTheDatabase()
+        Dim f = ProgramUnderTest.OpenMain()
+        Execute("INSERT INTO Jobs (jobJobNumber, jobPaymentBy) VALUES (1, 'Acme'), (2, 'Bolt')")
+        Dim rpt As New LansatoExportReport With {.Name = "Acme jobs", .SQLSelect = "SELECT jobJobNumber FROM Jobs", .SQLWhere = "WHERE jobPaymentBy = 'Acme'", .SQLWhereEnglish = "Client equals 'Acme'"}
+        rpt.ReportColumns.Add(New LansatoExportReportColumn("jobJobNumber", "Job", GetType(Integer)))
+        Dim oxml = Path.Combine(DataFolder, "acme.oxml")
+        rpt.SaveToFile(oxml)
+        Assert.Equal("Client equals 'Acme'", New LansatoExportReport(New FileInfo(oxml)).SQLWhereEnglish)
+        rpt.SaveToDatabase()
+        f.LoadReportsFromDatabase()
+        Dim xlsx = Path.Combine(DataFolder, "acme.xlsx")
+        Dialogs.AnswerFileDialog(xlsx)
+        Assert.StartsWith("1 record exported to", ExportFromMenu(f, "Acme jobs"))
+        Using book As New ClosedXML.Excel.XLWorkbook(xlsx)
+            Assert.Equal("Client equals 'Acme'", book.Worksheet(1).Cell(4, 2).GetString())
+        End Using
+    End Sub
+
     ''' <summary>Runs the export report from the Export menu; returns the program's closing message.</summary>
     Private Shared Function ExportFromMenu(f As frmMain, report As String) As String
         Dim info As String = Nothing
