@@ -138,6 +138,7 @@ Public NotInheritable Class LansatoExportReportUtilities
 
         Dim exportResult As New LansatoExportReportResult
         Dim elapsedTimer As New System.Diagnostics.Stopwatch()
+        Dim workbook As ClosedXML.Excel.XLWorkbook = Nothing
 
         Try
 
@@ -147,7 +148,7 @@ Public NotInheritable Class LansatoExportReportUtilities
 
             Dim report As LansatoExportReport = TryCast(e.Argument, LansatoExportReport)
             Dim reportData As New DataTable
-            Dim workbook As New ClosedXML.Excel.XLWorkbook(XLEventTracking.Disabled)
+            workbook = New ClosedXML.Excel.XLWorkbook(XLEventTracking.Disabled)
 
             exportResult.ReportName = report.Name
 
@@ -248,6 +249,9 @@ Public NotInheritable Class LansatoExportReportUtilities
         Finally
 
             elapsedTimer.Stop()
+            If workbook IsNot Nothing Then
+                workbook.Dispose()
+            End If
             exportResult.TimeElapsed = (elapsedTimer.ElapsedMilliseconds / 1000).ToString("0.00")
 
         End Try
