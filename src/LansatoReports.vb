@@ -507,8 +507,8 @@ Public Class LansatoReports
                             ' Any other count is only logged.
                             If tblReports.Update(tblReport) = 1 Then
                                 ' UpdateReportSelection and UpdateReportSortOrder log their
-                                ' own errors and do not throw, so this report still counts as
-                                ' saved.
+                                ' own errors and pass them on, so the outer Catch returns
+                                ' False.
                                 UpdateReportSelection(Report.ReportNumber, Report.SelectionCriteria)
                                 UpdateReportSortOrder(Report.ReportNumber, Report.SortOrder)
                                 LogMessage("Updated Report ID [{1}] Name [{2}] into database ({0})", System.Reflection.MethodBase.GetCurrentMethod().Name.ToString, Report.ReportNumber, Report.ReportDisplayName)
@@ -640,7 +640,7 @@ Public Class LansatoReports
                 ' exception part way leaves only the criteria inserted so far.
                 tblReportSelection.DeleteByReportID(reportID)
                 ' A Nothing collection throws here after the delete, so the report ends up
-                ' with no criteria. The exception is logged and not passed on.
+                ' with no criteria. The exception is logged and passed on to the caller.
                 For Each sel As LansatoReportSelection In selectionCriteria
                     LogMessage("Updated Report ID [{1}] Selection criteria {2} ({0})", System.Reflection.MethodBase.GetCurrentMethod().Name.ToString, reportID, sel.ToString)
 
@@ -656,6 +656,7 @@ Public Class LansatoReports
             End Using
         Catch ex As Exception
             LogException(ex, System.Reflection.MethodBase.GetCurrentMethod().Name.ToString)
+            Throw
         End Try
     End Sub
 
@@ -668,7 +669,7 @@ Public Class LansatoReports
             Using tblSortOrderSelection As New Lorrinix.dispatchGate.ZenveraLibDSTableAdapters.zenveraReportSortOrderTableAdapter
                 tblSortOrderSelection.Connection = ZenveraLibConn
                 ' As with selection criteria, the delete comes first, and a failure part way
-                ' leaves a partial sort order that is only logged.
+                ' leaves a partial sort order. The failure is logged and passed on.
                 tblSortOrderSelection.DeleteByReportID(reportID)
                 For Each sel As LansatoReportSortOrder In sortOrder
                     LogMessage("Updated Report ID [{1}] Sort order {2} ({0})", System.Reflection.MethodBase.GetCurrentMethod().Name.ToString, reportID, sel.ToString)
@@ -681,6 +682,7 @@ Public Class LansatoReports
             End Using
         Catch ex As Exception
             LogException(ex, System.Reflection.MethodBase.GetCurrentMethod().Name.ToString)
+            Throw
         End Try
     End Sub
 
