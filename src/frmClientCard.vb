@@ -116,7 +116,7 @@ Public Class frmClientCard
         Handles tsbPrintPreview.Click
 
         'Commit changes
-        If gexClients.EditMode = Janus.Windows.GridEX.EditMode.NoEdit Then gexClients.UpdateData()
+        If gexClients.EditMode = Janus.Windows.GridEX.EditMode.EditOn Then gexClients.UpdateData()
         'Print preview
         Dim guPrintDocument As New GridEXPrintDocument
         With guPrintDocument
@@ -255,6 +255,7 @@ Public Class frmClientCard
         Dim client As DispatchGateClient = TryCast(gexClients.CurrentRow.DataRow, DispatchGateClient)
 
         If Not client Is Nothing Then
+            Dim clientSaved As Boolean
             If isNewClient Then
                 LogMessage(
                     "Inserting new client data for Client [{1}] ({0})",
@@ -262,9 +263,8 @@ Public Class frmClientCard
                     client.cliCompany)
 
                 Dim result As DataInsertResult = DataManager.Instance.InsertClient(client)
-                ' Each client save overwrites this flag, so a failed save clears a True left by an
-                ' earlier pricing save.
-                m_DataChanged = result.Succeeded
+                ' A failed client save does not clear a True left by an earlier pricing save.
+                clientSaved = result.Succeeded
                 ' Read by the caller through NewClientRID.
                 m_NewClientRID = result.NewRID
                 ' Once inserted, the card's record is that client, so later saves update it.
@@ -276,11 +276,12 @@ Public Class frmClientCard
                     Reflection.MethodBase.GetCurrentMethod().Name.ToString,
                     client.cliClientRID)
 
-                m_DataChanged = DataManager.Instance.UpdateClient(client)
+                clientSaved = DataManager.Instance.UpdateClient(client)
             End If
+            If clientSaved Then m_DataChanged = True
 
             'Show error message if save failed
-            If Not m_DataChanged Then
+            If Not clientSaved Then
                 MessageBox.Show(
                     "A problem occurred updating the client, the changes were unable to be saved, please try again." & _
                     ICU.NewLine(2) & _

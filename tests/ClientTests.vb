@@ -43,6 +43,26 @@ Public Class ClientTests
     End Sub
 
     <Fact>
+    Public Sub ClientCardPreviewShowsTheEditInProgress()
+        Dim f = ShowClients("INSERT INTO Clients (cliCompany) VALUES ('Zeta')")
+        Dim caption As String = Nothing
+        ' The name typed is still in its cell when Print Preview is clicked.
+        Dialogs.Answer(Of frmClientCard)(Sub(c)
+                                             Dialogs.GoToCell(c.gexClients, "cliCompany")
+                                             Dialogs.TypeKeys(c.gexClients, "Acme")
+                                             Dialogs.Answer(Of frmPrintPreview)(Sub(p)
+                                                                                    caption = CType(p.ppPrintPreview.Document, Janus.Windows.GridEX.GridEXPrintDocument).GridEX.RootTable.Caption
+                                                                                    p.Close()
+                                                                                End Sub)
+                                             c.tsbPrintPreview.PerformClick()
+                                             c.tsbClose.PerformClick()
+                                         End Sub)
+        f.tsbClientsCardView.PerformClick()
+        WaitForClients(f)
+        Assert.Equal("Client: Acme", caption)
+    End Sub
+
+    <Fact>
     Public Sub ClientCardAddsSpecialPricing()
         Dim f = ShowClients("INSERT INTO Clients (cliCompany) VALUES ('Zeta'); INSERT INTO Types (typTypeName) VALUES ('Courier')")
         ' The type and the amount typed into the new-record row are one price, added when Enter leaves the row.
