@@ -20,10 +20,24 @@ Public Class frmDatabaseSettings
 
     ''' <summary>
     ''' Logs why the form is closing, such as the user or the owner closing it, with the handler
-    ''' name as {0}.
+    ''' name as {0}. Unless a restart was asked for, the settings are put back as they were at load.
     ''' </summary>
     Private Sub frmDatabaseSettings_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         LogMessage("Database Settings closing : {1} ({0})", MethodBase.GetCurrentMethod().Name.ToString, e.CloseReason.ToString)
+
+        If Not m_Restart Then
+
+            With SharedUserSettings
+
+                .DatabaseFolder = Me.initialValues.DatabaseFolder
+                .DatabaseType = Me.initialValues.DatabaseType
+                .SqlPasswordDecrypted = Me.initialValues.SQLPassword
+                .SqlUserIDDecrypted = Me.initialValues.SQLUser
+                .SqlServerName = Me.initialValues.SQLServerName
+
+            End With
+
+        End If
     End Sub
 
     Private Sub frmDatabaseSettings_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
@@ -205,16 +219,6 @@ Public Class frmDatabaseSettings
     End Sub
 
     Private Sub btnCancel_Click(sender As Object, e As EventArgs) Handles btnCancel.Click
-
-        With SharedUserSettings
-
-            .DatabaseFolder = Me.initialValues.DatabaseFolder
-            .DatabaseType = Me.initialValues.DatabaseType
-            .SqlPasswordDecrypted = Me.initialValues.SQLPassword
-            .SqlUserIDDecrypted = Me.initialValues.SQLUser
-            .SqlServerName = Me.initialValues.SQLServerName
-
-        End With
 
         Me.Close()
 

@@ -110,4 +110,25 @@ Public Class DatabaseTests
         Assert.Equal("", SavedSettings().SqlServerName)
         Assert.Equal(DatabaseType.MSAccess, CType(SavedSettings().DatabaseType, DatabaseType))
     End Sub
+
+    ''' <summary>Closing Set Database Location by its title bar undoes what the SQL Server browser saved, as Cancel does.</summary>
+    <Fact>
+    Public Sub DatabaseSettingsClosedByTheTitleBarKeepTheOldDatabase()
+        ProgramUnderTest.OpenDatabases()
+        Dialogs.Answer(Of frmDatabaseSettings)(Sub(f)
+                                                   Dialogs.Control(Of RadioButton)(f, "rdoSqlServer").Checked = True
+                                                   Dialogs.Answer(Of frmBrowseSqlServers)(Sub(b)
+                                                                                              Dialogs.Control(Of TextBox)(b, "txtSqlInstanceName").Text = "DGSQL"
+                                                                                              Dialogs.Control(Of Button)(b, "btnSave").PerformClick()
+                                                                                          End Sub)
+                                                   Dialogs.Control(Of Button)(f, "btnDBSelect").PerformClick()
+                                                   f.Close()
+                                               End Sub)
+        Using f As New frmDatabaseSettings
+            f.ShowDialog()
+            Assert.False(f.Restart)
+        End Using
+        Assert.Equal("", SavedSettings().SqlServerName)
+        Assert.Equal(DatabaseType.MSAccess, CType(SavedSettings().DatabaseType, DatabaseType))
+    End Sub
 End Class
