@@ -142,6 +142,8 @@ Public Class frmExportClients
                                 exportFileName = saveFileDialog.FileName
                                 Dim arguments As New ExportClientsArguments(exportFileName)
                                 .RunWorkerAsync(arguments)
+                            Else
+                                EnableImportControls(True)
                             End If
                         End Using
                     End If
@@ -313,7 +315,7 @@ Public Class frmExportClients
                             If HandledException(ex, System.Reflection.MethodBase.GetCurrentMethod.Name.ToString, retryAttempts) Then
                                 Continue While
                             Else
-                                Exit While
+                                Throw
                             End If
                         End Try
                     End While
@@ -338,6 +340,7 @@ Public Class frmExportClients
                                 If bgw.CancellationPending Then
                                     result.ResultsMessage = "Export cancelled"
                                     result.TotalExported = 0
+                                    currentRecord = 0
 
                                     ' Exit Try leaves the Using block, so the writer closes
                                     ' with the rows written so far still in the file, and the
@@ -438,8 +441,8 @@ Public Class frmExportClients
                 SetExportProcessLabelText(results & vbNewLine & result.ResultsMessage)
 
                 ' Button2 is the "Open" button, which opens the file with the program
-                ' associated with it.
-                Dim fileAction As DispatchGateEnums.DispatchGateDialogResult = DispatchGateInfoBox.Show(results, result.ResultsMessage, My.Resources.information, ProductTitle, "Close", "Open")
+                ' associated with it. It is hidden when no file was written.
+                Dim fileAction As DispatchGateEnums.DispatchGateDialogResult = DispatchGateInfoBox.Show(results, result.ResultsMessage, My.Resources.information, ProductTitle, "Close", "Open", String.IsNullOrEmpty(result.FilePath))
 
                 If fileAction = DispatchGateEnums.DispatchGateDialogResult.Button2 Then
                     Process.Start(result.FilePath)
