@@ -295,6 +295,10 @@ Public Class frmExportJobs
                                     ' Start the background worker
                                     bgwExport.RunWorkerAsync(FileArgs)
 
+                                Else
+
+                                    EnableImportControls(True)
+
                                 End If
 
                             End With
@@ -534,7 +538,7 @@ Public Class frmExportJobs
                             If HandledException(ex, System.Reflection.MethodBase.GetCurrentMethod().Name.ToString, tryCount) Then
                                 Continue Do
                             Else
-                                Exit Do
+                                Throw
                             End If
 
                         End Try
@@ -583,7 +587,9 @@ Public Class frmExportJobs
                                         ExportResults.ResultsMessage = "Export cancelled"
                                         ExportResults.TotalExported = 0
                                         ' The jump to ForceExit runs the Finally block on the way
-                                        ' out, which sets TotalExported again from RecordCount.
+                                        ' out, which sets TotalExported again from RecordCount, so that is
+                                        ' cleared too.
+                                        RecordCount = 0
                                         GoTo ForceExit
                                     End If
                                     BGW.ReportProgress(RecordCount)
@@ -623,7 +629,7 @@ Public Class frmExportJobs
 
                                 ' Every value is wrapped in double quotes and joined with ",". For
                                 ' example, the cells A, B and C produce the line "A","B","C".
-                                sw.WriteLine(String.Format("""{0}""", String.Join(""",""", dispatcherCells.ToArray)))
+                                sw.WriteLine(String.Format("""{0}""", String.Join(""",""", dispatcherCells.ConvertAll(Function(c) c.Replace("""", """""")).ToArray)))
                                 RecordCount += 1
 
                                 ' Update the status history if necessary
@@ -773,7 +779,7 @@ Public Class frmExportJobs
                                         If HandledException(ex, System.Reflection.MethodBase.GetCurrentMethod().Name.ToString, tryCount) Then
                                             Continue Do
                                         Else
-                                            Exit Do
+                                            Throw
                                         End If
 
                                     End Try
@@ -906,10 +912,10 @@ ForceExit:
                 Me.SetExportProcessLabelText(strExportResult & vbCrLf & ExportResult.ResultsMessage)
 
                 ' Display a message box to show the results
-                showInfoResult = DispatchGateInfoBox.Show(strExportResult, ExportResult.ResultsMessage, My.Resources.Resources.information, ProductTitle, "Close", "Open")
+                showInfoResult = DispatchGateInfoBox.Show(strExportResult, ExportResult.ResultsMessage, My.Resources.Resources.information, ProductTitle, "Close", "Open", String.IsNullOrEmpty(ExportResult.FilePath))
 
-                ' Button2 is the second button, "Open". It opens the exported file with the
-                ' program registered for its file type.
+                ' Button2 is the second button, "Open", hidden when no file was written. It opens
+                ' the exported file with the program registered for its file type.
                 If showInfoResult = DispatchGateEnums.DispatchGateDialogResult.Button2 Then
 
                     ' Open the exported file

@@ -118,6 +118,19 @@ Public Class ImportExportTests
     End Sub
 
     <Fact>
+    Public Sub ExportJobsDoublesQuotesInValues()
+        Dim main = ProgramUnderTest.OpenMain(Sub() NewJobs("Ann ""A"" Lee"))
+        Dim csv = Path.Combine(DataFolder, "quoted.csv")
+        RunMenu(Of frmExportJobs)(main.mnuExportJobs, Sub(f)
+                                                         f.cboExportStatus.SelectedValue = CInt(DispatchGateEnums.JobStatus.NewJob)
+                                                         SetPositions(f.gexJobsFieldPositions, "jobFromClient")
+                                                         Dialogs.AnswerFileDialog(csv)
+                                                         f.btnExport.PerformClick()
+                                                     End Sub)
+        Assert.Equal({"""From Client""", """Ann """"A"""" Lee"""}, File.ReadAllLines(csv))
+    End Sub
+
+    <Fact>
     Public Sub ImportClientsConvertsTypedValuesAndListsTheInvalidOnes()
         Dim main = ProgramUnderTest.OpenMain()
         Dim csv = Path.Combine(DataFolder, "typed.csv")
