@@ -76,7 +76,6 @@ Public Class frmGridColumnPosition
                         jsta.FillTopByWhere(dt, 15, "jobJobRID > 0", MethodBase.GetCurrentMethod.Name.ToString)
                     End If
                 End Using
-                gexColumnPosition.DataSource = dt
             Catch ex As Exception
                 attempts += 1
                 If HandledException(ex, MethodBase.GetCurrentMethod.Name.ToString, attempts) Then
@@ -168,6 +167,7 @@ Public Class frmGridColumnPosition
         LoadColumnPositionData()
     End Sub
     Private Sub bgwPositions_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwPositions.RunWorkerCompleted
+        gexColumnPosition.DataSource = dt
         bgwPositions.Dispose()
         gexColumnPosition.Cursor = Cursors.Default
     End Sub
