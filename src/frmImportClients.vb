@@ -300,7 +300,7 @@ Public Class frmImportClients
         Dim errorBuilder As New StringBuilder
         Dim duplicateBuilder As New StringBuilder
         Dim truncatedBuilder As New StringBuilder
-        Dim linesRead, insertCount As Integer
+        Dim linesRead, insertCount, failedCount As Integer
 
         ' The selected fields to be imported and their index position
         Dim dtClientFields As ZenveraLibDS.zenveraImportExportDefDataTable
@@ -545,11 +545,12 @@ Public Class frmImportClients
                                         ' so insertValues must stay in the same order as the
                                         ' column list. Every Case adds a column, a placeholder and
                                         ' a value together, or none of them.
-                                        Dim oc As New OleDbCommand(importSql, agentConn)
-                                        For Each insertValue As Object In insertValues
-                                            oc.Parameters.AddWithValue("?", insertValue)
-                                        Next
-                                        oc.ExecuteNonQuery()
+                                        Using oc As New OleDbCommand(importSql, agentConn)
+                                            For Each insertValue As Object In insertValues
+                                                oc.Parameters.AddWithValue("?", insertValue)
+                                            Next
+                                            oc.ExecuteNonQuery()
+                                        End Using
                                     Catch exOLE As OleDbException
                                         ' Only these two codes are examined further. Contains is
                                         ' case-sensitive, so the match depends on the provider's
@@ -562,6 +563,7 @@ Public Class frmImportClients
                                                 ElseIf exOLE.Message.Contains("zero-length") Then
                                                     result.ZeroLengthCount += 1
                                                 Else
+                                                    failedCount += 1
                                                     LogException(exOLE, MethodBase.GetCurrentMethod().Name.ToString())
                                                 End If
                                             ' Ends the import on the first such error. Earlier
@@ -571,12 +573,14 @@ Public Class frmImportClients
                                                 LogMessage("Errored Line number {1} Import Dial List SQL [{2}] ({0})", MethodBase.GetCurrentMethod().Name.ToString(), linesRead, importSql)
                                                 LogException(exOLE, MethodBase.GetCurrentMethod().Name.ToString())
                                                 result.ErrorMessage = exOLE.Message.ToString
+                                                failedCount += 1
 
-                                                Exit Try
+                                                Exit For
                                         End Select
                                     Catch ex As Exception
                                         ' Other failures are logged and the loop moves on to the
                                         ' next line.
+                                        failedCount += 1
                                         LogException(ex, MethodBase.GetCurrentMethod().Name.ToString())
                                     End Try
 
@@ -597,8 +601,8 @@ Public Class frmImportClients
                                 ' data rows, 3 of them duplicates and 2 empty, 100 are read and 95
                                 ' imported.
                                 result.LinesReadCount = insertCount
-                                ' Total imported is all lines read minus title line, duplicates and zero length lines.
-                                result.TotalImported = result.LinesReadCount - result.DuplicateCount - result.ZeroLengthCount
+                                ' Total imported is all lines read minus title line, duplicates, zero length lines and failed inserts.
+                                result.TotalImported = result.LinesReadCount - result.DuplicateCount - result.ZeroLengthCount - failedCount
                                 ' The percentage is unused; the handler reads the counts from the
                                 ' result object.
                                 worker.ReportProgress(0, result)
@@ -625,8 +629,8 @@ Public Class frmImportClients
 
             ' Update line read count and total imported count in cases where cancel prompted while we were processing lines.
             result.LinesReadCount = insertCount
-            ' Total imported is all lines read minus title line, duplicates and zero length lines.
-            result.TotalImported = result.LinesReadCount - result.DuplicateCount - result.ZeroLengthCount
+            ' Total imported is all lines read minus title line, duplicates, zero length lines and failed inserts.
+            result.TotalImported = result.LinesReadCount - result.DuplicateCount - result.ZeroLengthCount - failedCount
 
             result.DuplicateDataMessage = duplicateBuilder.ToString()
             result.TruncatedDataMessage = truncatedBuilder.ToString()
