@@ -574,9 +574,11 @@ Public Class frmImportJobs
                                             rowZeroLength += 1
                                     End Select
                                 Catch ex As Exception
-                                    ' An exception from CreateNewJob is only logged here. The row
-                                    ' is not added to rowZeroLength or to logError.
+                                    ' An exception from CreateNewJob is logged here, and the row
+                                    ' is added to rowZeroLength and to logError.
                                     LogException(ex, System.Reflection.MethodBase.GetCurrentMethod().Name.ToString)
+                                    logError.AppendFormat("Line {0} Create job failed [{1}]{2}", lineCount.ToString, ex.Message, vbCrLf)
+                                    rowZeroLength += 1
                                 End Try
                             End If
                         End If
@@ -593,6 +595,7 @@ Public Class frmImportJobs
                                 ' type. The UI thread therefore reads the same object this loop
                                 ' keeps changing, not a snapshot of it.
                                 resultsObject.LinesReadCount = fileIndex
+                                resultsObject.TotalImported = resultsObject.LinesReadCount - resultsObject.ZeroLengthCount - rowZeroLength
                                 'progress to the UI
                                 worker.ReportProgress(0, resultsObject)
                             End If
@@ -615,7 +618,7 @@ CleanExit:
             resultsObject.LinesReadCount = fileIndex
             ' Rows with nothing mapped and rows whose creation returned a non-success result are
             ' subtracted. For example, 100 read, 3 empty and 2 failed gives 95. Rows where
-            ' CreateNewJob threw are not subtracted.
+            ' CreateNewJob threw are subtracted as well.
             resultsObject.TotalImported = resultsObject.LinesReadCount - resultsObject.ZeroLengthCount - rowZeroLength
             resultsObject.TruncatedDataMessage = invalidData.ToString
         End Try
