@@ -95,9 +95,12 @@ Public Class frmInputBox
             ' Matches lblPrompt's MinimumSize height. The label auto-sizes within a 246 px width,
             ' so it only grows when the prompt wraps. For example, 52 px adds 15 px to the panel.
             Dim originalHeight As Integer = 37
+            Static appliedGrowth As Integer = 0
 
-            If lblPrompt.Height > originalHeight Then
-                pnlInput.Height += (lblPrompt.Height - originalHeight)
+            Dim growth As Integer = Math.Max(0, lblPrompt.Height - originalHeight)
+            If growth <> appliedGrowth Then
+                pnlInput.Height += (growth - appliedGrowth)
+                appliedGrowth = growth
             End If
 
         Catch ex As Exception
