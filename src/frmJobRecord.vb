@@ -402,7 +402,7 @@ Public Class frmJobRecord
     End Sub
 
     Private Sub tsmPrintPreview_Click(sender As System.Object, e As System.EventArgs) Handles tsmPrintPreview.Click, tsbPrint.Click
-        If gexJobRecord.EditMode = EditMode.EditOff Then
+        If gexJobRecord.EditMode <> EditMode.EditOff Then
             gexJobRecord.UpdateData()
         End If
         Dim gxpd As New GridEXPrintDocument
@@ -737,6 +737,7 @@ Public Class frmJobRecord
         Select Case e.Column.Key
             Case "requiredtime", "requireddate"
                 SetRequiredDate()
+                CalculateEndDate()
             Case "jobDTRequired"
                 SetRequiredDateAndTime()
                 CalculateEndDate()
@@ -777,7 +778,7 @@ Public Class frmJobRecord
             ' hold whole minutes.
             Select Case grid.CurrentColumn.Key
                 Case "leadtime", "duration"
-                    If Not Char.IsDigit(e.KeyChar) Then e.Handled = True
+                    If Not Char.IsDigit(e.KeyChar) AndAlso Not Char.IsControl(e.KeyChar) Then e.Handled = True
             End Select
         End If
     End Sub
@@ -908,9 +909,11 @@ Public Class frmJobRecord
         Dim timeAmount As Nullable(Of Integer) = ClassHelper.DBNullToNothing(gexJobRecord.GetValue("leadtime"))
         Dim requiredTime As Nullable(Of Date) = ClassHelper.DBNullToNothing(gexJobRecord.GetValue("jobDTRequired"))
         ' Calculate dispatch date/time.
-        Dim dispatchDate As Date = requiredTime.GetValueOrDefault().AddMinutes(-timeAmount.GetValueOrDefault())
-        gexJobRecord.SetValue("jobDTDispatch", dispatchDate)
-        SetDispatchDateAndTime()
+        If requiredTime.HasValue Then
+            Dim dispatchDate As Date = requiredTime.Value.AddMinutes(-timeAmount.GetValueOrDefault())
+            gexJobRecord.SetValue("jobDTDispatch", dispatchDate)
+            SetDispatchDateAndTime()
+        End If
     End Sub
 
     Private Sub UpdateSiteAddress(destination As String)

@@ -170,6 +170,27 @@ Public Class DispatchTests
     End Sub
 
     <Fact>
+    Public Sub EditedRequiredTimeMovesTheEndTime()
+        Dim job As Integer
+        Dim f = ProgramUnderTest.OpenMain(Sub()
+                                              job = NewJob()
+                                              Execute("UPDATE Jobs SET jobDTRequired = '" & Date.Today.ToString("yyyy-MM-dd") & " 10:00:00', jobDTEndTime = '" & Date.Today.ToString("yyyy-MM-dd") & " 11:00:00' WHERE jobJobNumber = " & job)
+                                              ' The job card's layout shows the required time's own cell.
+                                              ZenveraScalar("INSERT INTO zenveraFieldSource (fsrDisplayName, fsrTableName, fsrFieldName, fsrFieldType, fsrListOrder, fsrFieldID, fsrNonDbField) VALUES ('Time Required', 'Jobs', 'requiredtime', 'DateTime', 999, 999, 1)")
+                                              ZenveraScalar("INSERT INTO zenveraFieldLabels (flbFieldID, flbFieldTip, flbFieldReadOnly, flbLayRID) VALUES (999, '', 0, 1)")
+                                              ZenveraScalar("INSERT INTO zenveraGridOptions (grdGridName, grdFormName, grdColVisible, grdColWidth, grdVisibleList, grdColPosition, grdLayRID, grdFieldID) VALUES ('gexJobRecord', '', 1, 150, 1, 3, 1, 999)")
+                                          End Sub)
+        Dialogs.Answer(Of frmJobRecord)(Sub(j)
+                                            Dialogs.TypeIn(j.gexJobRecord, "requiredtime", "12:00")
+                                            j.tsbSaveClose.PerformClick()
+                                        End Sub)
+        Dialogs.Raise(Dialogs.Table(f.gexToDispatch), "OnCellDoubleClick", New DataGridViewCellEventArgs(1, 0))
+        ' The job keeps its one-hour length: the end time moves with the required time.
+        Assert.Equal(Date.Today.AddHours(12), CDate(JobValue(job, "jobDTRequired")))
+        Assert.Equal(Date.Today.AddHours(13), CDate(JobValue(job, "jobDTEndTime")))
+    End Sub
+
+    <Fact>
     Public Sub CopyJobMakesANewJob()
         Dim job As Integer
         Dim f = ProgramUnderTest.OpenMain(Sub()

@@ -38,4 +38,26 @@ Public Class PrintTests
         Assert.True(printed())
     End Sub
 
+    <Fact>
+    Public Sub JobPrintPreviewShowsTheNoteBeingTyped()
+        Dim job As New DispatchGateJobRecord With {.jobPaymentBy = "Acme", .jobSusRID = DispatchGateEnums.JobStatus.NewJob, .jobDTRequired = Date.Now}
+        ProgramUnderTest.OpenMain(Sub() IDJ.CreateNewJob(job))
+        Dim printed As String = Nothing
+        Dialogs.Answer(Of frmJobRecord)(Sub(j)
+                                            Dialogs.GoToCell(j.gexJobRecord, "jobNotes")
+                                            Dialogs.TypeKeys(j.gexJobRecord, "fragile")
+                                            ' The preview prints the job's record.
+                                            Dialogs.Answer(Of frmPrintPreview)(Sub(p)
+                                                                                   printed = CType(j.gexJobRecord.GetRow(0).DataRow, DispatchGateJobRecord).jobNotes
+                                                                                   p.Close()
+                                                                               End Sub)
+                                            j.tsbPrint.PerformClick()
+                                            j.tsbSaveClose.PerformClick()
+                                        End Sub)
+        Using f As New frmJobRecord(job)
+            f.ShowDialog()
+        End Using
+        Assert.Equal("fragile", printed)
+    End Sub
+
 End Class
