@@ -25,6 +25,13 @@ Public Class frmJobZones
         ' Log the event.
         LogMessage("Job Zones closing : {1} ({0})", System.Reflection.MethodBase.GetCurrentMethod.Name.ToString, CType(e.CloseReason, System.Windows.Forms.CloseReason).ToString)
 
+        ' Stop the refresh timer so no further loads run after the form has gone.
+        If Not e.Cancel Then
+            tmrRefresh.Stop()
+            tmrRefresh.Dispose()
+            tmrRefresh = Nothing
+        End If
+
     End Sub
 
     ''' <summary>
@@ -80,6 +87,11 @@ Public Class frmJobZones
     ''' </summary>
     Private Sub bgwLoadData_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles bgwLoadData.DoWork
 
+        ' The bound tables are only touched on the UI thread, in RunWorkerCompleted.
+        Dim dtZone As New DataTable
+        Dim dtVehicle As New DataTable
+        e.Result = New DataTable() {dtZone, dtVehicle}
+
         Try
 
             'Set up the SQL.
@@ -106,10 +118,6 @@ Public Class frmJobZones
                 Using comm As New System.Data.OleDb.OleDbCommand(builder.ToString, conn)
                     Using da As New System.Data.OleDb.OleDbDataAdapter(comm)
 
-                        ' Clearing the table makes the fill replace the previous rows instead of
-                        ' appending to them.
-                        dtByZone.Clear()
-
                         Dim success As Boolean = False
                         Dim tryCount As Integer = 0
 
@@ -122,7 +130,10 @@ Public Class frmJobZones
                                 ' The connection is opened here and closed again in the Catch, so
                                 ' a retry never calls Open on a connection that is already open.
                                 conn.Open()
-                                da.Fill(dtByZone)
+                                ' Clearing the table makes a retry replace the rows of a failed
+                                ' fill instead of appending to them.
+                                dtZone.Clear()
+                                da.Fill(dtZone)
                                 conn.Close()
 
                                 ' We got there, no error, so set the success flag to exit.
@@ -169,8 +180,6 @@ Public Class frmJobZones
                 Using comm As New System.Data.OleDb.OleDbCommand(builder.ToString, conn)
                     Using da As New System.Data.OleDb.OleDbDataAdapter(comm)
 
-                        dtByVehicle.Clear()
-
                         Dim success As Boolean = False
                         Dim tryCount As Integer = 0
 
@@ -178,7 +187,8 @@ Public Class frmJobZones
                             Try
 
                                 conn.Open()
-                                da.Fill(dtByVehicle)
+                                dtVehicle.Clear()
+                                da.Fill(dtVehicle)
                                 conn.Close()
 
                                 ' We got there, no error, so set the success flag to exit.
@@ -218,8 +228,16 @@ Public Class frmJobZones
     ''' </summary>
     Private Sub bgwLoadData_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwLoadData.RunWorkerCompleted
 
+        Dim tables As DataTable() = TryCast(e.Result, DataTable())
+        If tables IsNot Nothing Then
+            dtByZone.Clear()
+            dtByZone.Merge(tables(0))
+            dtByVehicle.Clear()
+            dtByVehicle.Merge(tables(1))
+        End If
+
         btnRefresh.Enabled = True
-        tmrRefresh.Enabled = True
+        If tmrRefresh IsNot Nothing Then tmrRefresh.Enabled = True
 
         ' Dispose of the background worker.
         bgwLoadData.Dispose()
