@@ -171,6 +171,7 @@ Partial Public Class frmMain
                         Exit Do
                     End Using
                 Else
+                    If dtPattern IsNot Nothing Then dtPattern.Clear()
                     gexRecurrencePattern.RootTable.Caption = String.Format("Recurrence Pattern")
                 End If
                 Exit Do
@@ -390,7 +391,6 @@ Partial Public Class frmMain
 
                     If updating.Version > SharedUserSettings.UpdateLatestAppliedVersion Then
                         LogMessage("New auto update version [{1}] found ({0})", System.Reflection.MethodBase.GetCurrentMethod.Name.ToString, updating.Version)
-                        SharedUserSettings.UpdateLatestAppliedVersion = updating.Version
                         If updating.Files.Count > 0 Then
                             LogMessage("Auto update has {1} file(s) to update ({0})", System.Reflection.MethodBase.GetCurrentMethod.Name.ToString, updating.Files.Count)
                             LogMessage("Auto update source folder [{1}] ({0})", System.Reflection.MethodBase.GetCurrentMethod.Name.ToString, updating.FilesSourceFolderPath)
@@ -412,6 +412,7 @@ Partial Public Class frmMain
                                 p.StartInfo.FileName = Path.Combine(My.Application.Info.DirectoryPath, "LorrinixAutoUpdater.exe")
                                 p.StartInfo.Arguments = String.Format("""{0}""", updateFilePath)
                                 p.Start()
+                                SharedUserSettings.UpdateLatestAppliedVersion = updating.Version
                                 LogMessage("Exiting to allow auto update ({0})", System.Reflection.MethodBase.GetCurrentMethod.Name.ToString)
 
                                 Return True
@@ -419,6 +420,7 @@ Partial Public Class frmMain
                                 LogException(ex, System.Reflection.MethodBase.GetCurrentMethod.Name.ToString)
                             End Try
                         Else
+                            SharedUserSettings.UpdateLatestAppliedVersion = updating.Version
                             LogMessage("Auto update has no files to update no auto update done ({0})", System.Reflection.MethodBase.GetCurrentMethod.Name.ToString, updating.Files.Count)
                         End If
                     Else
