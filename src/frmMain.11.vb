@@ -302,6 +302,7 @@ Partial Public Class frmMain
         If ctls.Length > 0 Then
             ' The new user control passed in is not placed on any tab in this branch.
             tcReports.SelectedTab = DirectCast(ctls(0), TabPage)
+            ucGridRpt.Dispose()
 
         Else
             Dim tab As New System.Windows.Forms.TabPage(ucGridRpt.Report.DisplayName)
@@ -341,6 +342,7 @@ Partial Public Class frmMain
                 ' Tabs are removed by the same GridKeyName key that CreateReportUserControl gave
                 ' them.
                 tcReports.TabPages.RemoveByKey(grid.Report.GridKeyName)
+                ctls(0).Dispose()
             End If
         End If
     End Sub
@@ -444,7 +446,9 @@ Partial Public Class frmMain
 
             'clear out any buttons on the toolstrip
             Dim idx As Integer = tsReports.Items.IndexOfKey("tssCrystal")
-            ' Everything from the "tssCrystal" separator back to index 0 is treated as generated.
+            If idx = -1 Then idx = tsReports.Items.IndexOfKey("tssExport")
+            ' Everything from the "tssCrystal" separator (or "tssExport" when there is none) back
+            ' to index 0 is treated as generated.
             ' Export buttons are inserted ahead of the Crystal buttons further down, so they fall
             ' inside this range too and are cleared with them.
             If idx > -1 Then
@@ -589,21 +593,29 @@ Partial Public Class frmMain
                 ' request can take up to 1 s to be noticed.
                 Thread.Sleep(1000)
 
-                ' Assigning Nothing sets the colour to Color.Empty, which puts the strip back to
-                ' its default background.
-                If tsToDispatch.BackColor = DEFAULT_WARNING_COLOR Then
-                    tsToDispatch.BackColor = Nothing
-                Else
-                    tsToDispatch.BackColor = DEFAULT_WARNING_COLOR
-                End If
+                Me.Invoke(New MethodInvoker(AddressOf ToggleEscalationAlertColor))
 
             End While
 
             ' The colour is cleared after the loop ends, so a cancel never leaves the warning
             ' colour showing.
-            tsToDispatch.BackColor = Nothing
+            Me.Invoke(New MethodInvoker(AddressOf ClearEscalationAlertColor))
         End If
 
+    End Sub
+
+    Private Sub ToggleEscalationAlertColor()
+        ' Assigning Nothing sets the colour to Color.Empty, which puts the strip back to
+        ' its default background.
+        If tsToDispatch.BackColor = DEFAULT_WARNING_COLOR Then
+            tsToDispatch.BackColor = Nothing
+        Else
+            tsToDispatch.BackColor = DEFAULT_WARNING_COLOR
+        End If
+    End Sub
+
+    Private Sub ClearEscalationAlertColor()
+        tsToDispatch.BackColor = Nothing
     End Sub
 
     Private Sub bgwEscalationAlert_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwEscalationAlert.RunWorkerCompleted
