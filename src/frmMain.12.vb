@@ -305,6 +305,7 @@ Partial Public Class frmMain
         ' If the tab is already open, it is only brought to the front and no second copy is added.
         If foundArr.Length > 0 Then
             tcReports.SelectedTab = CType(foundArr(0), TabPage)
+            rptMaintFrm.Dispose()
         Else
             Dim page As New TabPage(uc)
             page.Name = uc
@@ -331,6 +332,8 @@ Partial Public Class frmMain
             Dim foundArr() As Control = tcReports.Controls.Find("Report Maintenance", False)
             If foundArr.Length > 0 Then
                 tcReports.TabPages.RemoveByKey("Report Maintenance")
+                RemoveHandler uc.CloseClick, AddressOf ucCrMaint_CloseClick
+                foundArr(0).Dispose()
             End If
         End If
     End Sub
@@ -508,6 +511,7 @@ Partial Public Class frmMain
         Dim foundArr() As Control = tcReports.Controls.Find(uc, False)
         If foundArr.Length > 0 Then
             tcReports.SelectedTab = CType(foundArr(0), TabPage)
+            exportReportMaintFrm.Dispose()
         Else
             Dim page As New TabPage(uc)
             page.Name = uc
@@ -530,6 +534,8 @@ Partial Public Class frmMain
             Dim foundArr() As Control = tcReports.Controls.Find("Export Report Maintenance", False)
             If foundArr.Length > 0 Then
                 tcReports.TabPages.RemoveByKey("Export Report Maintenance")
+                RemoveHandler uc.CloseClick, AddressOf ucExMaint_CloseClick
+                foundArr(0).Dispose()
             End If
         End If
     End Sub
