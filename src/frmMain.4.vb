@@ -243,7 +243,13 @@ Partial Public Class frmMain
 
                 Case tabTimeline.Name
 
-                    ' A new timeline control is created and added on every selection of this tab.
+                    ' A new timeline control replaces the old one on every selection of this tab.
+                    For Each oldUC As ucTimeline In tabTimeline.Controls.OfType(Of ucTimeline)().ToList()
+                        RemoveHandler oldUC.CloseClick, AddressOf ucTimeline_CloseClick
+                        tabTimeline.Controls.Remove(oldUC)
+                        oldUC.Dispose()
+                    Next
+
                     Dim tmlUC As New ucTimeline
                     tmlUC.Dock = DockStyle.Fill
 
