@@ -116,8 +116,11 @@ Public Class frmMessages
             Try
                 Using taMessages As New MemosTableAdapter
                     taMessages.Connection = DispatcherConn
-                    taMessages.FillByReceived(dtReceived)
-                    taMessages.FillBySent(dtSent)
+                    Dim received As New MemosDataTable
+                    Dim sent As New MemosDataTable
+                    taMessages.FillByReceived(received)
+                    taMessages.FillBySent(sent)
+                    e.Result = New MemosDataTable() {received, sent}
                 End Using
                 Exit Do
             Catch ex As Exception
@@ -136,6 +139,16 @@ Public Class frmMessages
         btnRefresh.Enabled = True
 
         bgwLoadMessagesData.Dispose()
+
+        If e.Error Is Nothing AndAlso Not e.Cancelled Then
+            Dim tables As MemosDataTable() = TryCast(e.Result, MemosDataTable())
+            If tables IsNot Nothing Then
+                dtReceived.Clear()
+                dtReceived.Merge(tables(0))
+                dtSent.Clear()
+                dtSent.Merge(tables(1))
+            End If
+        End If
 
         ' Rebinding after the fill makes the grids pick up the reloaded rows.
         gexSentGrid.DataSource = dtSent
@@ -384,10 +397,10 @@ Public Class frmMessages
             ' Row is negative when the card shows no record.
             If gexReceivedCard.Row >= 0 Then
                 Dim displayName As String = gexReceivedCard.GetValue("mmoDisplayName").ToString
-                ' FindString matches by prefix and returns -1 when nothing matches. The check
-                ' therefore passes if any listed vehicle name starts with the sender's name. Only
+                ' FindStringExact matches the whole name and returns -1 when nothing matches. The
+                ' check therefore passes only if a listed vehicle has the sender's name. Only
                 ' vehicles with a device are listed (see LoadDropDownData).
-                If Not String.IsNullOrEmpty(displayName) AndAlso Not cboVehicles.FindString(displayName).Equals(-1) Then
+                If Not String.IsNullOrEmpty(displayName) AndAlso Not cboVehicles.FindStringExact(displayName).Equals(-1) Then
                     ' Checking the box first enables cboVehicles and the editor before the name is
                     ' set. Switching tabs then clears receivedTabSelected through
                     ' SelectedIndexChanged.

@@ -45,6 +45,27 @@ Public Class PlanningTests
     End Sub
 
     <Fact>
+    Public Sub ReplyToASenderWithoutADeviceIsRefusedEvenIfAListedNameStartsWithIt()
+        Dim f = ProgramUnderTest.OpenMain()
+        Execute("INSERT INTO Vehicles (vehDisplayName, vehEngineType) VALUES ('Car 12', 9), ('Car 1', 0)")
+        Execute("INSERT INTO Memos (mmoStatusID, mmoDateTime, mmoNote, mmoDisplayName, mmoBroadcastGrp) VALUES (2, '2026-12-14 09:00:00', 'On my way', 'Car 1', 0)")
+        f.mnuRefreshOptions.PerformClick()
+        Dim replying As Boolean
+        Dialogs.Answer(Of frmMessages)(
+            Sub(m)
+                WaitFor(Function() Dialogs.Control(Of Janus.Windows.GridEX.GridEX)(m, "gexReceivedCard").Row >= 0)
+                Dialogs.Control(Of Button)(m, "btnReply").PerformClick()
+                replying = Dialogs.Control(Of CheckBox)(m, "chkVehicles").Checked
+                m.Close()
+            End Sub)
+        Using Dialogs.WatchMessageBoxes()
+            f.tsbReceivedMessage.PerformClick()
+        End Using
+        Assert.False(replying)
+        Assert.StartsWith("You can not reply", Assert.Single(Dialogs.Messages))
+    End Sub
+
+    <Fact>
     Public Sub ZoneWindowsCountActiveJobsByZoneAndVehicle()
         Dim f = ProgramUnderTest.OpenMain()
         Execute("INSERT INTO Zones (zonRID, zonDisplayName) VALUES (4, 'North')")
