@@ -6,6 +6,7 @@ Partial Class frmRecurrencePattern
     Private isNewPattern As Boolean
     Private deletePattern As Boolean
     Private formHasInitialized As Boolean
+    Private appliedInitiate As Decimal
     Private Const CP_NOCLOSE_BUTTON As Integer = &H200
 
     Friend Sub New(ByVal rp As DispatchGateRecurringPattern, ByVal addingNewPattern As Boolean)
@@ -173,6 +174,7 @@ Partial Class frmRecurrencePattern
             ' three groups disabled.
             chkDisabled.Checked = .repDisabled
             dtpNextOccurrence.Value = .repNextOccurrence.GetValueOrDefault(syncDateTime)
+            appliedInitiate = nudInitiate.Value
             'reformat last occurrence to short form
             If (.repLastOccurrence.HasValue) Then lblLastOccurrenceDate.Text = .repLastOccurrence.Value.ToString("g")
 
@@ -295,14 +297,16 @@ Partial Class frmRecurrencePattern
                     End If
                 End If
 
-                ' m_DataChanged holds the result of the last data-layer call. An exception is only
-                ' logged, skips this message, and leaves the flag unchanged.
+                ' m_DataChanged holds the result of the last data-layer call. An exception is
+                ' logged, clears the flag and shows the same message.
                 If (Not m_DataChanged) Then
                     MessageBox.Show("A problem occurred updating the recurrence pattern, the changes were unable to be saved, please try again." & ICU.NewLine(2) & "If you require assistance please contact software support.", ProductTitle, MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
                 End If
             End If
         Catch ex As Exception
             LogException(ex, MethodBase.GetCurrentMethod().Name.ToString)
+            m_DataChanged = False
+            MessageBox.Show("A problem occurred updating the recurrence pattern, the changes were unable to be saved, please try again." & ICU.NewLine(2) & "If you require assistance please contact software support.", ProductTitle, MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
         End Try
     End Sub
 
@@ -350,7 +354,8 @@ Partial Class frmRecurrencePattern
             ' The date comes from the next-occurrence picker and the time from the required-time
             ' picker, with seconds dropped. So a change to either source control rebuilds the
             ' value from scratch.
-            Dim nextRecurrence As New Date(dtpNextOccurrence.Value.Year, dtpNextOccurrence.Value.Month, dtpNextOccurrence.Value.Day, _
+            Dim requiredDate As Date = dtpNextOccurrence.Value.AddMinutes(appliedInitiate)
+            Dim nextRecurrence As New Date(requiredDate.Year, requiredDate.Month, requiredDate.Day, _
                                            dtpRequiredTime.Value.Hour, dtpRequiredTime.Value.Minute, 0)
             'subtract initiate(preload) minutes
             nextRecurrence = nextRecurrence.AddMinutes(-nudInitiate.Value)
@@ -366,6 +371,7 @@ Partial Class frmRecurrencePattern
                                           nextRecurrence.Hour, nextRecurrence.Minute, 0)
             End If
             dtpNextOccurrence.Value = nextRecurrence
+            appliedInitiate = nudInitiate.Value
         Catch ex As Exception
             LogException(ex, MethodBase.GetCurrentMethod().Name.ToString)
         End Try

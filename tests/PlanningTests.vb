@@ -182,6 +182,34 @@ Public Class PlanningTests
     End Sub
 
     <Fact>
+    Public Sub EditingAPatternKeepsTheDayOfItsNextOccurrence()
+        Dim f = ProgramUnderTest.OpenMain()
+        Dim day = Date.Today.AddDays(5)
+        Execute("INSERT INTO RecurringJobs (jobPaymentBy, jobSusRID) VALUES ('Acme Freight', 1)")
+        f.mnuShowRecurringJobs.PerformClick()
+        WaitFor(Function() f.gexRecurring.RowCount > 0)
+        f.gexRecurring.Row = 0
+        ' Required at 00:10, created 30 minutes before: at 23:40 the evening before.
+        Dialogs.Answer(Of frmRecurrencePattern)(
+            Sub(p)
+                Dialogs.Control(Of DateTimePicker)(p, "dtpNextOccurrence").Value = day
+                Dialogs.Control(Of DateTimePicker)(p, "dtpRequiredTime").Value = day.AddMinutes(10)
+                Dialogs.Control(Of NumericUpDown)(p, "nudInitiate").Value = 30
+                Dialogs.Control(Of Button)(p, "btnOK").PerformClick()
+            End Sub)
+        f.tsbRecurringAddPattern.PerformClick()
+        WaitFor(Function() Dialogs.Table(f.gexRecurrencePattern).RowCount > 0)
+        ' Opened again, the required time moves to 00:20 on the same day.
+        Dialogs.Answer(Of frmRecurrencePattern)(
+            Sub(p)
+                Dialogs.Control(Of DateTimePicker)(p, "dtpRequiredTime").Value = day.AddMinutes(20)
+                Dialogs.Control(Of Button)(p, "btnOK").PerformClick()
+            End Sub)
+        Dialogs.Raise(Dialogs.Table(f.gexRecurrencePattern), "OnCellDoubleClick", New DataGridViewCellEventArgs(1, 0))
+        Assert.Equal(day.AddMinutes(-10), CDate(Scalar("SELECT repNextOccurrence FROM RecurrencePattern")))
+    End Sub
+
+    <Fact>
     Public Sub TimelineGroupByAndOptionsRegroupAndHideJobs()
         Dim f = ProgramUnderTest.OpenMain()
         Dim day = Date.Today.ToString("yyyy-MM-dd")
