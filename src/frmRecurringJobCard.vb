@@ -230,19 +230,23 @@ Public Class frmRecurringJobCard
 
                 Dim InsertResult As DataInsertResult = DataManager.Instance.InsertRecurringJob(job)
 
-                ' DataChanged holds the outcome of the latest job save and overwrites any earlier
-                ' value. Pattern saves only ever set it to True.
-                Me.m_DataChanged = InsertResult.Succeeded
+                ' DataChanged is only ever set to True by a successful job save, as with
+                ' pattern saves.
+                If InsertResult.Succeeded Then
+                    Me.m_DataChanged = True
 
-                ' Save the newly created RID.
-                job.jobJobRID = InsertResult.NewRID
+                    ' Save the newly created RID.
+                    job.jobJobRID = InsertResult.NewRID
 
-                ' We have a new recurring job so update the variable to indicate that an update process takes place going forward
-                Me.isNewRecurringJob = False
+                    ' We have a new recurring job so update the variable to indicate that an update process takes place going forward
+                    Me.isNewRecurringJob = False
+                End If
             Else
                 LogMessage("Updating recurring job data for Recurring Job RID [{1}] ({0})", System.Reflection.MethodBase.GetCurrentMethod().Name.ToString(), job.jobJobRID)
 
-                Me.m_DataChanged = DataManager.Instance.UpdateRecurringJob(job)
+                If DataManager.Instance.UpdateRecurringJob(job) Then
+                    Me.m_DataChanged = True
+                End If
             End If
         End If
     End Sub
