@@ -33,6 +33,11 @@ Public Class frmVehicleZones
         modLogging.LogMessage("Vehicle Zones closing : {1} ({0})", System.Reflection.MethodBase.GetCurrentMethod().Name.ToString, e.CloseReason.ToString())
     End Sub
 
+    Private Sub frmVehicleZones_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        Me.tmrRefresh.Dispose()
+        Me.tmrRefresh = Nothing
+    End Sub
+
     ''' <summary>
     ''' Form load event to do runtime actions
     ''' </summary>
@@ -99,6 +104,9 @@ Public Class frmVehicleZones
     ''' <remarks></remarks>
     Private Sub bgwLoadVehicleZonesData_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles bgwLoadVehicleZonesData.DoWork
 
+        Dim zoneTable As DataTable = Nothing
+        Dim vehicleTable As DataTable = Nothing
+
         Try
 
             'Vehicles by zone
@@ -112,10 +120,11 @@ Public Class frmVehicleZones
             Using Conn As New OleDbConnection(modDatabaseLocation.DispatcherConn.ConnectionString)
                 Using Comm As New OleDbCommand(sql.ToString, Conn)
                     Using Adp As New OleDbDataAdapter(Comm)
-                        ' The table is cleared and refilled in place so the grid bound to it in
-                        ' Load keeps the same DataTable. If every attempt below fails, the grid is
+                        ' Rows are read into a new table here; RunWorkerCompleted clears and refills
+                        ' the bound table in place so the grid bound to it in Load keeps the same
+                        ' DataTable. If every attempt below fails, the grid is
                         ' left empty until the next successful load.
-                        Me.dtByZone.Clear()
+                        zoneTable = New DataTable
 
                         Dim tries As Integer = 0
                         ' The loop repeats only while HandledException returns True for the
@@ -124,7 +133,8 @@ Public Class frmVehicleZones
                             Try
                                 Conn.Open()
 
-                                Adp.Fill(Me.dtByZone)
+                                zoneTable.Clear()
+                                Adp.Fill(zoneTable)
 
                                 Conn.Close()
                                 Exit While
@@ -173,15 +183,16 @@ Public Class frmVehicleZones
             Using Conn As New OleDbConnection(modDatabaseLocation.DispatcherConn.ConnectionString)
                 Using Comm As New OleDbCommand(sql.ToString, Conn)
                     Using Adp As New OleDbDataAdapter(Comm)
-                        ' The same in-place refill and retry rules as the zone query apply here.
-                        Me.dtByVehicle.Clear()
+                        ' The same refill and retry rules as the zone query apply here.
+                        vehicleTable = New DataTable
 
                         Dim tries As Integer = 0
                         While True
                             Try
                                 Conn.Open()
 
-                                Adp.Fill(Me.dtByVehicle)
+                                vehicleTable.Clear()
+                                Adp.Fill(vehicleTable)
 
                                 Conn.Close()
                                 Exit While
@@ -208,11 +219,22 @@ Public Class frmVehicleZones
             modLogging.LogException(ex, System.Reflection.MethodBase.GetCurrentMethod().Name.ToString)
         End Try
 
+        e.Result = New DataTable() {zoneTable, vehicleTable}
+
     End Sub
 
     Private Sub bgwLoadVehicleZonesData_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwLoadVehicleZonesData.RunWorkerCompleted
+        Dim tables As DataTable() = CType(e.Result, DataTable())
+        If tables(0) IsNot Nothing Then
+            Me.dtByZone.Clear()
+            Me.dtByZone.Merge(tables(0))
+        End If
+        If tables(1) IsNot Nothing Then
+            Me.dtByVehicle.Clear()
+            Me.dtByVehicle.Merge(tables(1))
+        End If
         Me.btnRefresh.Enabled = True
-        Me.tmrRefresh.Enabled = True
+        If Me.tmrRefresh IsNot Nothing Then Me.tmrRefresh.Enabled = True
         Me.bgwLoadVehicleZonesData.Dispose()
     End Sub
 
