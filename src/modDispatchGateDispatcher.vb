@@ -418,6 +418,7 @@ Module modDispatchGateDispatcher
                 col.FilterEditType = Janus.Windows.GridEX.FilterEditType.Combo
             End If
         Catch ex As Exception
+            LogException(ex, MethodBase.GetCurrentMethod.Name.ToString)
         End Try
     End Sub
 
@@ -501,60 +502,60 @@ Module modDispatchGateDispatcher
             previewData = New DataTable()
             previewData.Locale = System.Globalization.CultureInfo.InvariantCulture
             If Not String.IsNullOrEmpty(filePath) Then
-                Dim parser As New FileIO.TextFieldParser(filePath)
-                With parser
-                    ' Fields are comma separated and lines starting with ';' are skipped. Quoted
-                    ' fields may contain commas. Spaces around values are kept as typed.
-                    .Delimiters = CSV_DELIMITERS
-                    .CommentTokens = CSV_COMMENTS
-                    .HasFieldsEnclosedInQuotes = True
-                    .TextFieldType = FileIO.FieldType.Delimited
-                    .TrimWhiteSpace = False
-                End With
-                'make sure not to read blank rows from end of csv file..
-                If Not parser.EndOfData Then
-                    ' LineNumber is taken before ReadFields, so the error message names the line
-                    ' where the failing record starts.
-                    LineNumber = parser.LineNumber
-                    CurrentLine = parser.ReadFields()
-                    'add a column for each field in header row
-                    Dim NumberOfColumns = CurrentLine.Length
-                    ' The first record's field count fixes N for both tables. Preview columns are
-                    ' named 1 to N, import columns 0 to N-1. A later record with more than N
-                    ' fields makes Rows.Add throw and fails the whole load. One with fewer fields
-                    ' leaves its remaining columns empty.
-                    For i As Integer = 1 To NumberOfColumns
-                        Dim column As New DataColumn(i.ToString)
-                        previewData.Columns.Add(column)
-                    Next
-                    For i As Integer = 0 To NumberOfColumns - 1
-                        Dim column As New DataColumn(i.ToString)
-                        importData.Columns.Add(column)
-                    Next
-                    ' The header row goes into both tables as an ordinary data row. Callers must
-                    ' skip row 0 themselves.
-                    previewData.Rows.Add(CurrentLine)
-                    importData.Rows.Add(CurrentLine)
-                End If
-                ' Up to two more records go to both tables. The loop below adds the rest to
-                ' importData only, so the preview never exceeds three rows.
-                For FirstRows As Integer = 1 To 2
+                Using parser As New FileIO.TextFieldParser(filePath)
+                    With parser
+                        ' Fields are comma separated and lines starting with ';' are skipped. Quoted
+                        ' fields may contain commas. Spaces around values are kept as typed.
+                        .Delimiters = CSV_DELIMITERS
+                        .CommentTokens = CSV_COMMENTS
+                        .HasFieldsEnclosedInQuotes = True
+                        .TextFieldType = FileIO.FieldType.Delimited
+                        .TrimWhiteSpace = False
+                    End With
+                    'make sure not to read blank rows from end of csv file..
                     If Not parser.EndOfData Then
+                        ' LineNumber is taken before ReadFields, so the error message names the line
+                        ' where the failing record starts.
                         LineNumber = parser.LineNumber
                         CurrentLine = parser.ReadFields()
+                        'add a column for each field in header row
+                        Dim NumberOfColumns = CurrentLine.Length
+                        ' The first record's field count fixes N for both tables. Preview columns are
+                        ' named 1 to N, import columns 0 to N-1. A later record with more than N
+                        ' fields makes Rows.Add throw and fails the whole load. One with fewer fields
+                        ' leaves its remaining columns empty.
+                        For i As Integer = 1 To NumberOfColumns
+                            Dim column As New DataColumn(i.ToString)
+                            previewData.Columns.Add(column)
+                        Next
+                        For i As Integer = 0 To NumberOfColumns - 1
+                            Dim column As New DataColumn(i.ToString)
+                            importData.Columns.Add(column)
+                        Next
+                        ' The header row goes into both tables as an ordinary data row. Callers must
+                        ' skip row 0 themselves.
                         previewData.Rows.Add(CurrentLine)
                         importData.Rows.Add(CurrentLine)
                     End If
-                Next
-                While Not parser.EndOfData
-                    LineNumber = parser.LineNumber
-                    CurrentLine = parser.ReadFields()
-                    importData.Rows.Add(CurrentLine)
-                End While
-                grid.DataSource = previewData
-                grid.RetrieveStructure()
-                grid.Refresh()
-                parser.Close()
+                    ' Up to two more records go to both tables. The loop below adds the rest to
+                    ' importData only, so the preview never exceeds three rows.
+                    For FirstRows As Integer = 1 To 2
+                        If Not parser.EndOfData Then
+                            LineNumber = parser.LineNumber
+                            CurrentLine = parser.ReadFields()
+                            previewData.Rows.Add(CurrentLine)
+                            importData.Rows.Add(CurrentLine)
+                        End If
+                    Next
+                    While Not parser.EndOfData
+                        LineNumber = parser.LineNumber
+                        CurrentLine = parser.ReadFields()
+                        importData.Rows.Add(CurrentLine)
+                    End While
+                    grid.DataSource = previewData
+                    grid.RetrieveStructure()
+                    grid.Refresh()
+                End Using
             Else
                 ' With no file path the grid is bound to an empty table. An import table with no
                 ' columns and no rows is returned.
