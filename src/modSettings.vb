@@ -231,7 +231,14 @@ Public Class DispatcherSettings
           s.AppendLine()
           ' GetValue runs each getter. HeaderFont and RowFont build a Font, which throws when the
           ' family is not installed and arrives wrapped in TargetInvocationException.
-          s.AppendFormat("{0}: {1}", childProp.Name, childProp.GetValue(Me, Nothing))
+          Dim propValue As Object = childProp.GetValue(Me, Nothing)
+          s.AppendFormat("{0}: {1}", childProp.Name, propValue)
+          If TypeOf propValue Is Font Then
+            Dim propFont As Font = DirectCast(propValue, Font)
+            Dim propFamily As FontFamily = propFont.FontFamily
+            propFont.Dispose()
+            propFamily.Dispose()
+          End If
         End If
       Next
       ToString = s.ToString()
