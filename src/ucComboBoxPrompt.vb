@@ -115,7 +115,7 @@ Public Class ucComboBoxPrompt : Implements IReportPrompt
 
     Public Function GetFilterCritera() As ReportCriteria Implements IReportPrompt.GetFilterCritera
         Dim repCrit As New ReportCriteria
-        If Not String.IsNullOrEmpty(cboTextNumeric.SelectedValue) Then
+        If Not IsDBNull(cboTextNumeric.SelectedValue) AndAlso Not String.IsNullOrEmpty(cboTextNumeric.SelectedValue) Then
             With repCrit
                 Dim enclosingChar As String = "'"
                 ' Data types starting with "n" are left unquoted; others are wrapped in single
@@ -127,13 +127,13 @@ Public Class ucComboBoxPrompt : Implements IReportPrompt
                     Case "="
                         .SQLWhere = String.Format("{0} = {2}{1}{2}", fieldName, cboTextNumeric.SelectedValue.ToString.Replace("'", "''"), enclosingChar)
                         .EnglishWhere = String.Format("{0} equals '{1}'", displayName, cboTextNumeric.Text, enclosingChar)
-                    ' Both ">" and ">=" produce the inclusive ">=" clause, and "<" likewise
-                    ' produces "<=" below.
+                    ' ">" and ">=" are used in the clause as configured, and "<" and "<="
+                    ' likewise below.
                     Case ">=", ">"
-                        .SQLWhere = String.Format("{0} >= {2}{1}{2}", fieldName, cboTextNumeric.SelectedValue.ToString.Replace("'", "''"), enclosingChar)
+                        .SQLWhere = String.Format("{0} {3} {2}{1}{2}", fieldName, cboTextNumeric.SelectedValue.ToString.Replace("'", "''"), enclosingChar, [operator])
                         .EnglishWhere = String.Format("{0} greater than '{1}'", displayName, cboTextNumeric.Text, enclosingChar)
                     Case "<=", "<"
-                        .SQLWhere = String.Format("{0} <= {2}{1}{2}", fieldName, cboTextNumeric.SelectedValue.ToString.Replace("'", "''"), enclosingChar)
+                        .SQLWhere = String.Format("{0} {3} {2}{1}{2}", fieldName, cboTextNumeric.SelectedValue.ToString.Replace("'", "''"), enclosingChar, [operator])
                         .EnglishWhere = String.Format("{0} less than '{1}'", displayName, cboTextNumeric.Text, enclosingChar)
                     ' Any other comparison, including an empty one, yields empty clauses and a
                     ' logged message.
