@@ -203,6 +203,7 @@ Public Class ucCrystalMaintenance
         ' Pending edits are saved first because the reload after the insert would discard them.
         If Not UpdateChanges() Then
             MessageBox.Show("An error may have occurred saving report changes, please check the log files.", ProductTitle, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            Exit Sub
         End If
         ' The new report exists only in the database until LoadReportData refills the grid.
         Me.ZenveraReportsTableAdapter.Insert("New Report", "Menu Group", "Report Description", 0, 0, Nothing, Nothing)
@@ -218,6 +219,7 @@ Public Class ucCrystalMaintenance
         End If
         If Not UpdateChanges() Then
             MessageBox.Show("An error may have occurred saving report changes, please check the log files.", ProductTitle, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            Exit Sub
         End If
         Try
             ' Read after the save, from whatever row is current. If there is no value, the user is
@@ -251,6 +253,7 @@ Public Class ucCrystalMaintenance
         End If
         If Not UpdateChanges() Then
             MessageBox.Show("An error may have occurred saving report changes, please check the log files.", ProductTitle, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            Exit Sub
         End If
         Try
             Dim repNumber As Integer? = Me.gexCrystalMaintenance.GetValue("rptReportNumber")
