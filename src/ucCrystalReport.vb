@@ -356,7 +356,7 @@ Public Class ucCrystalReport
                     strSQLCriteria.AppendFormat(" {0}", GetOrderBy(m_crReport))
 
                     'load the data
-                    If Not String.IsNullOrEmpty(strSQLCriteria.ToString) Then
+                    If Not String.IsNullOrEmpty(GetSelectQuery(m_crReport)) Then
                         ' StringBuilder.Replace changes the builder itself, so the query that runs
                         ' also has its line feeds turned into spaces, not just the logged text.
                         modLogging.LogMessage("Report ID [{1}] Select [{2}] ({0})", New Object() {System.Reflection.MethodBase.GetCurrentMethod().Name.ToString(), m_report.ReportNumber, strSQLCriteria.Replace(vbLf, " ").ToString})
@@ -698,6 +698,7 @@ Public Class ucCrystalReport
             Catch ex As Exception
                 LogException(ex, System.Reflection.MethodBase.GetCurrentMethod().Name.ToString())
                 System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.Default
+                MessageBox.Show("An error occurred exporting the report." & ICU.NewLine(1) & ex.Message, ProductTitle, MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
         End If
     End Sub
@@ -743,6 +744,7 @@ Public Class ucCrystalReport
             Catch ex As Exception
                 LogException(ex, System.Reflection.MethodBase.GetCurrentMethod().Name.ToString())
                 System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.Default
+                MessageBox.Show("An error occurred exporting the report." & ICU.NewLine(1) & ex.Message, ProductTitle, MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
         End If
     End Sub
