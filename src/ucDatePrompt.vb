@@ -91,23 +91,23 @@ Public Class ucDatePrompt
                             .EnglishWhere = String.Format("{0} equals {1}", displayName, compareDate.ToString("g"))
                         End If
 
-                    ' The strict and non-strict operators produce the same inclusive SQL
-                    ' comparison.
+                    ' ">" starts after the chosen day (or minute) and "<" ends before it; ">=" and
+                    ' "<=" include it.
                     Case ">=", ">"
                         If m_ReportSelection.rpsDataType.Equals("d") Then
-                            .SQLWhere = String.Format("{0} >= {1}{2} 00:00:00{1}", fieldName, SqlDateDelimiter, compareDate.ToString("yyyy-MM-dd"))
+                            .SQLWhere = String.Format("{0} {3} {1}{2} {4}{1}", fieldName, SqlDateDelimiter, compareDate.ToString("yyyy-MM-dd"), [operator], If([operator] = ">", "23:59:59", "00:00:00"))
                             .EnglishWhere = String.Format("{0} greater than {1}", displayName, compareDate.ToString("d"))
                         Else
-                            .SQLWhere = String.Format("{0} >= {1}{2}:00{1}", fieldName, SqlDateDelimiter, compareDate.ToString("yyyy-MM-dd HH:mm"))
+                            .SQLWhere = String.Format("{0} {3} {1}{2}:{4}{1}", fieldName, SqlDateDelimiter, compareDate.ToString("yyyy-MM-dd HH:mm"), [operator], If([operator] = ">", "59", "00"))
                             .EnglishWhere = String.Format("{0} greater than {1}", displayName, compareDate.ToString("g"))
                         End If
 
                     Case "<=", "<"
                         If m_ReportSelection.rpsDataType.Equals("d") Then
-                            .SQLWhere = String.Format("{0} <= {1}{2} 00:00:00{1}", fieldName, SqlDateDelimiter, compareDate.ToString("yyyy-MM-dd"))
+                            .SQLWhere = String.Format("{0} {3} {1}{2} {4}{1}", fieldName, SqlDateDelimiter, compareDate.ToString("yyyy-MM-dd"), [operator], If([operator] = "<", "00:00:00", "23:59:59"))
                             .EnglishWhere = String.Format("{0} less than {1}", displayName, compareDate.ToString("d"))
                         Else
-                            .SQLWhere = String.Format("{0} <= {1}{2}:00{1}", fieldName, SqlDateDelimiter, compareDate.ToString("yyyy-MM-dd HH:mm"))
+                            .SQLWhere = String.Format("{0} {3} {1}{2}:{4}{1}", fieldName, SqlDateDelimiter, compareDate.ToString("yyyy-MM-dd HH:mm"), [operator], If([operator] = "<", "00", "59"))
                             .EnglishWhere = String.Format("{0} less than {1}", displayName, compareDate.ToString("g"))
                         End If
 
