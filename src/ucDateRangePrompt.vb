@@ -189,6 +189,7 @@ Public Class ucDateRangePrompt
             If Not m_ReportSelection.rpsDataType.Equals("dr") Then
                 dtpTime2.Enabled = chk.Checked
             End If
+            ValidateDateValue2()
         End If
     End Sub
 
