@@ -22,13 +22,13 @@ Public Class ucDateTimeEditor
             If Not String.IsNullOrEmpty(customDateFormat) Then
                 Me.DatePicker.CustomFormat = customDateFormat
             Else
-                Me.DatePicker.CustomFormat = "d"
+                Me.DatePicker.CustomFormat = "dd/MM/yyyy"
             End If
             'TIME
             If Not String.IsNullOrEmpty(customTimeFormat) Then
                 Me.TimePicker.CustomFormat = customTimeFormat
             Else
-                Me.TimePicker.CustomFormat = "t"
+                Me.TimePicker.CustomFormat = "HH:mm"
             End If
         Catch
         End Try
