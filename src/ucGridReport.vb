@@ -153,7 +153,7 @@ Public Class ucGridReport
                     Case 3
                         m_report.Sort4Col = gcs.Column.Index + 1
                     Case Else
-                        LogMessage("Ignoring sort key index [{1}] not saving to database ({0})", System.Reflection.MethodBase.GetCurrentMethod().Name.ToString)
+                        LogMessage("Ignoring sort key index [{1}] not saving to database ({0})", System.Reflection.MethodBase.GetCurrentMethod().Name.ToString, gcs.Index)
                 End Select
             Next
             'group cols
@@ -169,7 +169,7 @@ Public Class ucGridReport
                     Case 3
                         m_report.Group4Col = ggs.Column.Index + 1
                     Case Else
-                        LogMessage("Ignoring group key index [{1}] not saving to database ({0})", System.Reflection.MethodBase.GetCurrentMethod().Name.ToString)
+                        LogMessage("Ignoring group key index [{1}] not saving to database ({0})", System.Reflection.MethodBase.GetCurrentMethod().Name.ToString, ggs.Index)
                 End Select
             Next
             Using daGridReports As New ZenveraLibDSTableAdapters.zenveraGridReportsTableAdapter
@@ -269,7 +269,9 @@ Public Class ucGridReport
             End If
             whereClause.Append(" ORDER BY jobJobRID")
             LogMessage("Loading report data [{1}] ({0})", System.Reflection.MethodBase.GetCurrentMethod().Name.ToString, whereClause.ToString.Trim)
-            daJobsView.FillByWhere(Me.dt, whereClause.ToString.Trim, System.Reflection.MethodBase.GetCurrentMethod().Name.ToString)
+            Dim dtNew As DispatcherDS.JobsStatusLinkedDataTable = New DispatcherDS.JobsStatusLinkedDataTable
+            daJobsView.FillByWhere(dtNew, whereClause.ToString.Trim, System.Reflection.MethodBase.GetCurrentMethod().Name.ToString)
+            e.Result = dtNew
         End Using
     End Sub
 
@@ -277,6 +279,9 @@ Public Class ucGridReport
         Try
             Me.tmrGridReportLoading.Enabled = False
             UpdateToolStripLabel(Me.tslReportsStatus, String.Empty, DEFAULT_LOADING_COLOR, Nothing, False)
+            If e.Error Is Nothing AndAlso Not e.Cancelled Then
+                Me.dt = CType(e.Result, DispatcherDS.JobsStatusLinkedDataTable)
+            End If
             Me.gexGridReport.DataSource = Me.dt
             If Me.gexGridReport.Row >= 0 Then
                 Me.gexGridReport.Row = 0
