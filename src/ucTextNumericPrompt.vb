@@ -93,21 +93,21 @@ Public Class ucTextNumericPrompt
 							.SQLWhere = String.Format("{0} LIKE '{1}%'", fieldName, txtTextNumeric.Text.Replace("'", "''"))
 							.EnglishWhere = String.Format("{0} starts with '{1}'", displayName, txtTextNumeric.Text)
 						End If
-					' Both operators give an inclusive comparison.
+					' Each operator is applied as configured.
 					Case ">=", ">"
 						If (m_ReportSelection.rpsDataType.StartsWith("n")) Then
-							.SQLWhere = String.Format("{0} >= {1}", fieldName, ToSqlNumber(txtTextNumeric.Text))
+							.SQLWhere = String.Format("{0} {2} {1}", fieldName, ToSqlNumber(txtTextNumeric.Text), [operator])
 							.EnglishWhere = String.Format("{0} greater than {1}", displayName, txtTextNumeric.Text)
 						Else
-							.SQLWhere = String.Format("{0} >= '{1}'", fieldName, txtTextNumeric.Text.Replace("'", "''"))
+							.SQLWhere = String.Format("{0} {2} '{1}'", fieldName, txtTextNumeric.Text.Replace("'", "''"), [operator])
 							.EnglishWhere = String.Format("{0} greater than '{1}'", displayName, txtTextNumeric.Text)
 						End If
 					Case "<=", "<"
 						If (m_ReportSelection.rpsDataType.StartsWith("n")) Then
-							.SQLWhere = String.Format("{0} <= {1}", fieldName, ToSqlNumber(txtTextNumeric.Text))
+							.SQLWhere = String.Format("{0} {2} {1}", fieldName, ToSqlNumber(txtTextNumeric.Text), [operator])
 							.EnglishWhere = String.Format("{0} less than {1}", displayName, txtTextNumeric.Text)
 						Else
-							.SQLWhere = String.Format("{0} <= '{1}'", fieldName, txtTextNumeric.Text.Replace("'", "''"))
+							.SQLWhere = String.Format("{0} {2} '{1}'", fieldName, txtTextNumeric.Text.Replace("'", "''"), [operator])
 							.EnglishWhere = String.Format("{0} less than '{1}'", displayName, txtTextNumeric.Text)
 						End If
 					Case Else

@@ -189,6 +189,34 @@ Public Class ReportTests
     End Sub
 
     <Fact>
+    Public Sub StrictPromptsLeaveOutTheChosenValueAndLessOrEqualKeepsTheChosenDay()
+        Dim f = ProgramUnderTest.OpenMain()
+        Execute("INSERT INTO Jobs (jobJobNumber, jobPaymentBy, jobDTRequired) VALUES (1, 'Acme', '2026-12-10 09:00:00'), (2, 'Bolt', '2026-12-10 10:00:00'), " &
+                "(3, 'Cole', '2026-12-10 11:00:00'), (4, 'Acme', '2026-12-11 08:00:00')")
+        AddCrystalReport(8, "Title=Jobs" & vbLf & "txoDatabaseName=Dispatcher" & vbLf & "txoSelectQuery=SELECT jobJobNumber FROM Jobs" & vbLf & "txoOrderBy=ORDER BY jobJobNumber" & vbLf)
+        ZenveraScalar("UPDATE zenveraReportSelection SET rpsSelectionDisplayName = 'Job', rpsFieldName = 'jobJobNumber', rpsDataType = 'n', rpsControlSQLOptions = '>' WHERE rpsReportNumber = 8")
+        ZenveraScalar("INSERT INTO zenveraReportSelection (rpsReportNumber, rpsSelectionDisplayName, rpsListOrder, rpsFieldName, rpsDataType, rpsControlSQL, rpsControlSQLDatabase, rpsControlSQLOptions) VALUES " &
+                       "(8, 'Required', 2, 'jobDTRequired', 'd', '', 'Dispatcher', '<='), (8, 'Client list', 3, 'jobPaymentBy', 'cbo', 'SELECT DISTINCT jobPaymentBy FROM Jobs', 'Dispatcher', '<;jobPaymentBy;jobPaymentBy')")
+        f.LoadReportsFromDatabase()
+        f.mnuShowReports.PerformClick()
+        CType(f.tsReports.Items("8"), ToolStripButton).PerformClick()
+        Dim uc = f.tcReports.SelectedTab.Controls.OfType(Of ucCrystalReport)().Single()
+        Dialogs.Answer(Of frmReportFilter)(
+            Sub(r)
+                r.Controls.Find("txtTextNumeric", True).Single().Text = "1"
+                Dim required = AllControls(r).OfType(Of ucDatePrompt)().Single()
+                required.chkEnableDate.Checked = True
+                required.dtpDate.Value = New Date(2026, 12, 10)
+                AllControls(r).OfType(Of ucComboBoxPrompt)().Single().cboTextNumeric.SelectedValue = "Cole"
+                Dialogs.Control(Of Button)(r, "btnApply").PerformClick()
+            End Sub)
+        uc.tsbRefresh.PerformClick()
+        Dialogs.WaitFor(Function() uc.crViewer.ReportSource IsNot Nothing)
+        Dim rows = Grid(uc.crViewer).Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow)
+        Assert.Equal({"2"}, rows.Select(Function(r) CStr(r.Cells(0).FormattedValue)))
+    End Sub
+
+    <Fact>
     Public Sub ExportReportMaintenanceSavesATypedReportToAFileAndTheDatabase()
         Dim f = ProgramUnderTest.OpenMain()
         Execute("INSERT INTO Jobs (jobJobNumber, jobNumericLong1) VALUES (1, 1500)")
