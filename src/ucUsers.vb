@@ -92,6 +92,7 @@ Public Class ucUsers
                     ' Dispatch centres depend on user logins, so the option is forced off whenever
                     ' logins are off.
                     Options.optUseDispatchCentre = False
+                    SetGridColumnVisibilty()
                 End If
                 chkPasswordProtectClients.Checked = Options.optProtectClients
 
