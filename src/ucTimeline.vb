@@ -1341,6 +1341,7 @@ RetryCommand:
             Case "requiredtime", "requireddate"
 
                 SetRequiredDate()
+                CalculateEndDate()
 
             Case "jobDTRequired"
 
@@ -1539,7 +1540,7 @@ RetryCommand:
                 Case "leadtime", "duration"
 
                     ' Only digits are accepted in the minute columns.
-                    If Not Char.IsDigit(e.KeyChar) Then e.Handled = True
+                    If Not Char.IsDigit(e.KeyChar) AndAlso Not Char.IsControl(e.KeyChar) Then e.Handled = True
 
             End Select
 
@@ -1864,11 +1865,15 @@ RetryCommand:
 
         Dim i As Integer? = ClassHelper.DBNullToNothing(gexJobRecord.GetValue("leadtime"))
         Dim dr As Date? = ClassHelper.DBNullToNothing(gexJobRecord.GetValue("jobDTRequired"))
-        Dim dn As Date = dr.GetValueOrDefault.AddMinutes(0 - i.GetValueOrDefault)
+        If dr.HasValue Then
 
-        gexJobRecord.SetValue("jobDTDispatch", dn)
+            Dim dn As Date = dr.Value.AddMinutes(0 - i.GetValueOrDefault)
 
-        SetDispatchDateAndTime()
+            gexJobRecord.SetValue("jobDTDispatch", dn)
+
+            SetDispatchDateAndTime()
+
+        End If
 
     End Sub
 
