@@ -45,6 +45,27 @@ Public Class PlanningTests
     End Sub
 
     <Fact>
+    Public Sub ReplyToASenderWithoutADeviceIsRefusedEvenIfAListedNameStartsWithIt()
+        Dim f = ProgramUnderTest.OpenMain()
+        Execute("INSERT INTO Vehicles (vehDisplayName, vehEngineType) VALUES ('Car 12', 9), ('Car 1', 0)")
+        Execute("INSERT INTO Memos (mmoStatusID, mmoDateTime, mmoNote, mmoDisplayName, mmoBroadcastGrp) VALUES (2, '2026-12-14 09:00:00', 'On my way', 'Car 1', 0)")
+        f.mnuRefreshOptions.PerformClick()
+        Dim replying As Boolean
+        Dialogs.Answer(Of frmMessages)(
+            Sub(m)
+                WaitFor(Function() Dialogs.Control(Of Janus.Windows.GridEX.GridEX)(m, "gexReceivedCard").Row >= 0)
+                Dialogs.Control(Of Button)(m, "btnReply").PerformClick()
+                replying = Dialogs.Control(Of CheckBox)(m, "chkVehicles").Checked
+                m.Close()
+            End Sub)
+        Using Dialogs.WatchMessageBoxes()
+            f.tsbReceivedMessage.PerformClick()
+        End Using
+        Assert.False(replying)
+        Assert.StartsWith("You can not reply", Assert.Single(Dialogs.Messages))
+    End Sub
+
+    <Fact>
     Public Sub ZoneWindowsCountActiveJobsByZoneAndVehicle()
         Dim f = ProgramUnderTest.OpenMain()
         Execute("INSERT INTO Zones (zonRID, zonDisplayName) VALUES (4, 'North')")
@@ -158,6 +179,34 @@ Public Class PlanningTests
             End Sub)
         f.tsbRecurringAddPattern.PerformClick()
         Assert.Equal(Date.Today.AddDays(1).AddHours(8.5), CDate(Scalar("SELECT repNextOccurrence FROM RecurrencePattern")))
+    End Sub
+
+    <Fact>
+    Public Sub EditingAPatternKeepsTheDayOfItsNextOccurrence()
+        Dim f = ProgramUnderTest.OpenMain()
+        Dim day = Date.Today.AddDays(5)
+        Execute("INSERT INTO RecurringJobs (jobPaymentBy, jobSusRID) VALUES ('Acme Freight', 1)")
+        f.mnuShowRecurringJobs.PerformClick()
+        WaitFor(Function() f.gexRecurring.RowCount > 0)
+        f.gexRecurring.Row = 0
+        ' Required at 00:10, created 30 minutes before: at 23:40 the evening before.
+        Dialogs.Answer(Of frmRecurrencePattern)(
+            Sub(p)
+                Dialogs.Control(Of DateTimePicker)(p, "dtpNextOccurrence").Value = day
+                Dialogs.Control(Of DateTimePicker)(p, "dtpRequiredTime").Value = day.AddMinutes(10)
+                Dialogs.Control(Of NumericUpDown)(p, "nudInitiate").Value = 30
+                Dialogs.Control(Of Button)(p, "btnOK").PerformClick()
+            End Sub)
+        f.tsbRecurringAddPattern.PerformClick()
+        WaitFor(Function() Dialogs.Table(f.gexRecurrencePattern).RowCount > 0)
+        ' Opened again, the required time moves to 00:20 on the same day.
+        Dialogs.Answer(Of frmRecurrencePattern)(
+            Sub(p)
+                Dialogs.Control(Of DateTimePicker)(p, "dtpRequiredTime").Value = day.AddMinutes(20)
+                Dialogs.Control(Of Button)(p, "btnOK").PerformClick()
+            End Sub)
+        Dialogs.Raise(Dialogs.Table(f.gexRecurrencePattern), "OnCellDoubleClick", New DataGridViewCellEventArgs(1, 0))
+        Assert.Equal(day.AddMinutes(-10), CDate(Scalar("SELECT repNextOccurrence FROM RecurrencePattern")))
     End Sub
 
     <Fact>
