@@ -1,4 +1,4 @@
-' Clients (jobs 27, 28, 32): the Clients tab of frmMain, the client card with its special pricing, File>Delete>Delete Clients.
+' Clients: the Clients tab of frmMain, the client card with its special pricing, File>Delete>Delete Clients.
 Public Class ClientTests
 
     ''' <summary>Lets the Clients tab finish loading in the background (the program reloads it after a card saves).</summary>

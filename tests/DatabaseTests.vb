@@ -1,7 +1,7 @@
 Imports Lorrinix.dispatchGate.modDispatchGateDispatcher
 Imports Lorrinix.dispatchGate.DispatchGateEnums
 
-' Choosing the database at start-up (job 2) and changing it later (job 50).
+' Choosing the database at start-up and changing it later.
 Public Class DatabaseTests
 
     ''' <summary>A stand-in SQL Server named DGSQL whose dispatchGate catalog holds both databases.</summary>

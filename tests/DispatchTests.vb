@@ -3,7 +3,7 @@ Imports Janus.Windows.GridEX
 Imports Lorrinix.dispatchGate.modDispatchGateDispatcher
 Imports Lorrinix.dispatchGateJob
 
-' Dispatching (jobs 1, 6-18, 21-25): frmMain opened as the program opens it, each job started from
+' Dispatching: frmMain opened as the program opens it, each job started from
 ' the menu item, toolbar button or grid event the user starts it with.
 Public Class DispatchTests
 

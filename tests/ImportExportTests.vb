@@ -1,7 +1,7 @@
 Imports Janus.Windows.GridEX
 Imports Lorrinix.dispatchGateJob
 
-' File>Import and Tools>Export (jobs 30, 31, 33, 34): clients and jobs to and from CSV files, each started from
+' File>Import and Tools>Export: clients and jobs to and from CSV files, each started from
 ' its frmMain menu item and driven in the form it opens.
 Public Class ImportExportTests
 

@@ -1,6 +1,6 @@
 Imports Lorrinix.dispatchGate.modDispatchGateDispatcher
 
-' Planning jobs (19 messages, 20 zones, 26 timeline, 35-36 recurring jobs): each through the frmMain
+' Planning (messages, zones, timeline, recurring jobs): each through the frmMain
 ' menu item or button that starts it, the dialog it opens answered as a user would.
 Public Class PlanningTests
 

@@ -2,7 +2,7 @@ Imports Janus.Windows.GridEX
 Imports Lorrinix.dispatchGate.modDispatchGateDispatcher
 Imports Lorrinix.dispatchGateJob
 
-' Print preview of a board (job 16), from frmMain's To Dispatch toolbar. Mono's preview control draws the pages
+' Print preview of a board, from frmMain's To Dispatch toolbar. Mono's preview control draws the pages
 ' only with a printer: the test run needs CUPS running with a printer (cups-pdf's PDF queue).
 Public Class PrintTests
 

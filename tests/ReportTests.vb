@@ -1,6 +1,6 @@
 Imports Lorrinix.dispatchGate.modDispatchGateDispatcher
 
-' Reports (jobs 37-41): each through the frmMain menu item, toolbar button or key that starts it,
+' Reports: each through the frmMain menu item, toolbar button or key that starts it,
 ' the prompts it opens answered as a user would.
 Public Class ReportTests
 

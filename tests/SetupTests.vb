@@ -1,8 +1,8 @@
 Imports Janus.Windows.GridEX
 Imports Lorrinix.dispatchGate.modDispatchGateDispatcher
 
-' Setup and administration (jobs 42-49, 51, 53): each through the frmMain menu item or key that
-' starts it, the dialog it opens answered as a user would; then the rules those jobs rest on.
+' Setup and administration: each through the frmMain menu item or key that
+' starts it, the dialog it opens answered as a user would; then the rules those tasks rest on.
 Public Class SetupTests
 
     ''' <summary>Setup>Admin Login answered with the admin account (unlocks the Setup items).</summary>

@@ -1,7 +1,7 @@
 Imports Lorrinix.dispatchGate.modDispatchGateDispatcher
 Imports Lorrinix.dispatchGate.DispatchGateEnums
 
-' Start-up (jobs 1, 3, 4), About (54) and Change Password (52).
+' Start-up, About and Change Password.
 Public Class StartTests
 
     <Fact>
