@@ -322,7 +322,7 @@ Public Class LansatoReports
                 For Each Selection As Lorrinix.dispatchGate.ZenveraLibDS.zenveraReportSelectionRow In tableReportSelection.Rows()
                     Dim newSelection As New LansatoReportSelection(Selection.rpsSelectionDisplayName, _
                                                                     Selection.rpsDataType, _
-                                                                    CInt(CStr(Selection.rpsListOrder)), _
+                                                                    Selection.rpsListOrder, _
                                                                     Selection.rpsFieldName, _
                                                                     Selection.rpsControlSQL, _
                                                                     Selection.rpsControlSQLDatabase.ToString, _
