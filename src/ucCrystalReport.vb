@@ -377,7 +377,7 @@ Public Class ucCrystalReport
                             cn.Open()
                             Dim da As New OleDbDataAdapter(strSQLCriteria.ToString, cn)
                             ' Timeout is 300 seconds for the main query.
-                            da.SelectCommand.CommandTimeout = 300
+                            da.SelectCommand.CommandTimeout = LONG_COMMAND_TIMEOUT_SECONDS
                             da.Fill(dt)
                             cn.Close()
                         End If
