@@ -123,7 +123,7 @@ Public Class frmExportClients
                     If .IsBusy Then
                         MessageBox.Show("The Clients Export is already running. Please wait until it has completed to start another export.", My.Application.Info.Title, MessageBoxButtons.OK, MessageBoxIcon.Information)
                     Else
-                        EnableImportControls(False)
+                        EnableExportControls(False)
 
                         ' Both flags must be set before RunWorkerAsync. ReportProgress and
                         ' CancelAsync throw when their flag is off.
@@ -143,7 +143,7 @@ Public Class frmExportClients
                                 Dim arguments As New ExportClientsArguments(exportFileName)
                                 .RunWorkerAsync(arguments)
                             Else
-                                EnableImportControls(True)
+                                EnableExportControls(True)
                             End If
                         End Using
                     End If
@@ -459,7 +459,7 @@ Public Class frmExportClients
             Me.bgwExport.Dispose()
             ' Controls are re-enabled in Finally, so they come back even if showing the result
             ' fails.
-            EnableImportControls(True)
+            EnableExportControls(True)
         End Try
     End Sub
 
@@ -469,7 +469,7 @@ Public Class frmExportClients
         Me.lblExportProgress.Visible = text.Length > 0
     End Sub
 
-    Private Sub EnableImportControls(ByVal enabled As Boolean)
+    Private Sub EnableExportControls(ByVal enabled As Boolean)
         Me.btnExport.Enabled = enabled
         Me.btnReset.Enabled = enabled
         Me.grpExportFieldPositions.Enabled = enabled

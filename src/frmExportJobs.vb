@@ -264,7 +264,7 @@ Public Class frmExportJobs
                     Else
 
                         ' Set which buttons are enabled or disabled to prevent any actions while the export process is running
-                        EnableImportControls(False)
+                        EnableExportControls(False)
 
                         ' Set the background worker to report it's progress and the ability to
                         ' cancel the operation as it will be run in a separate thread
@@ -297,7 +297,7 @@ Public Class frmExportJobs
 
                                 Else
 
-                                    EnableImportControls(True)
+                                    EnableExportControls(True)
 
                                 End If
 
@@ -941,7 +941,7 @@ ForceExit:
             Me.bgwExport.Dispose()
             ' This runs in Finally, so the buttons and option groups are enabled again even if
             ' showing the results throws.
-            EnableImportControls(True)
+            EnableExportControls(True)
 
         End Try
 
@@ -971,7 +971,7 @@ ForceExit:
     End Sub
 
     ' ########################################################################################################################################
-    Private Sub EnableImportControls(ByVal enabled As Boolean)
+    Private Sub EnableExportControls(ByVal enabled As Boolean)
         ' ########################################################################################################################################
 
         ' Set which buttons are enabled or disabled to prevent any actions while the export process is running
