@@ -302,7 +302,7 @@ Public Class frmImportJobs
     ''' </summary>
     Private Sub bgwImport_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles bgwImport.DoWork
         Dim resultsObject As New ImportJobsResult
-        Dim rowZeroLength As Integer
+        Dim failedCreateCount As Integer
         Dim fileIndex As Integer
         Dim lineCount As Integer
         Dim tmpField As String = String.Empty
@@ -571,14 +571,14 @@ Public Class frmImportJobs
                                             ' Failed creations are counted apart from
                                             ' ZeroLengthCount, so the summary line "zero length"
                                             ' covers only empty rows.
-                                            rowZeroLength += 1
+                                            failedCreateCount += 1
                                     End Select
                                 Catch ex As Exception
                                     ' An exception from CreateNewJob is logged here, and the row
-                                    ' is added to rowZeroLength and to logError.
+                                    ' is added to failedCreateCount and to logError.
                                     LogException(ex, System.Reflection.MethodBase.GetCurrentMethod().Name.ToString)
                                     logError.AppendFormat("Line {0} Create job failed [{1}]{2}", lineCount.ToString, ex.Message, vbCrLf)
-                                    rowZeroLength += 1
+                                    failedCreateCount += 1
                                 End Try
                             End If
                         End If
@@ -595,7 +595,7 @@ Public Class frmImportJobs
                                 ' type. The UI thread therefore reads the same object this loop
                                 ' keeps changing, not a snapshot of it.
                                 resultsObject.LinesReadCount = fileIndex
-                                resultsObject.TotalImported = resultsObject.LinesReadCount - resultsObject.ZeroLengthCount - rowZeroLength
+                                resultsObject.TotalImported = resultsObject.LinesReadCount - resultsObject.ZeroLengthCount - failedCreateCount
                                 'progress to the UI
                                 worker.ReportProgress(0, resultsObject)
                             End If
@@ -619,7 +619,7 @@ CleanExit:
             ' Rows with nothing mapped and rows whose creation returned a non-success result are
             ' subtracted. For example, 100 read, 3 empty and 2 failed gives 95. Rows where
             ' CreateNewJob threw are subtracted as well.
-            resultsObject.TotalImported = resultsObject.LinesReadCount - resultsObject.ZeroLengthCount - rowZeroLength
+            resultsObject.TotalImported = resultsObject.LinesReadCount - resultsObject.ZeroLengthCount - failedCreateCount
             resultsObject.TruncatedDataMessage = invalidData.ToString
         End Try
         ' The outer Catch handles every exception, so a result object is normally returned even
