@@ -332,8 +332,9 @@ Public Class ucCrystalReport
                 cn = GetDbConnection(m_crReport)
                 If cn IsNot Nothing Then
                     'get the select query
+                    Dim selectQuery As String = GetSelectQuery(m_crReport)
                     Dim strSQLCriteria As New StringBuilder
-                    strSQLCriteria.AppendFormat("{0}", GetSelectQuery(m_crReport))
+                    strSQLCriteria.AppendFormat("{0}", selectQuery)
 
                     ' The stored where clause must include its own WHERE keyword, because it is
                     ' appended as is. User criteria carry no keyword and are joined with AND.
@@ -356,7 +357,7 @@ Public Class ucCrystalReport
                     strSQLCriteria.AppendFormat(" {0}", GetOrderBy(m_crReport))
 
                     'load the data
-                    If Not String.IsNullOrEmpty(GetSelectQuery(m_crReport)) Then
+                    If Not String.IsNullOrEmpty(selectQuery) Then
                         ' StringBuilder.Replace changes the builder itself, so the query that runs
                         ' also has its line feeds turned into spaces, not just the logged text.
                         modLogging.LogMessage("Report ID [{1}] Select [{2}] ({0})", New Object() {System.Reflection.MethodBase.GetCurrentMethod().Name.ToString(), m_report.ReportNumber, strSQLCriteria.Replace(vbLf, " ").ToString})
