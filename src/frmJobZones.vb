@@ -27,7 +27,6 @@ Public Class frmJobZones
 
         ' Stop the refresh timer so no further loads run after the form has gone.
         If Not e.Cancel Then
-            tmrRefresh.Stop()
             tmrRefresh.Dispose()
             tmrRefresh = Nothing
         End If

@@ -269,7 +269,7 @@ Public Class ucGridReport
             End If
             whereClause.Append(" ORDER BY jobJobRID")
             LogMessage("Loading report data [{1}] ({0})", System.Reflection.MethodBase.GetCurrentMethod().Name.ToString, whereClause.ToString.Trim)
-            Dim dtNew As DispatcherDS.JobsStatusLinkedDataTable = New DispatcherDS.JobsStatusLinkedDataTable
+            Dim dtNew As New DispatcherDS.JobsStatusLinkedDataTable
             daJobsView.FillByWhere(dtNew, whereClause.ToString.Trim, System.Reflection.MethodBase.GetCurrentMethod().Name.ToString)
             e.Result = dtNew
         End Using
