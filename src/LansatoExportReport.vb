@@ -124,6 +124,7 @@ Public Class LansatoExportReport
             End Using
         Catch ex As Exception
             LogException(ex, MethodBase.GetCurrentMethod().Name.ToString())
+            Throw
         End Try
     End Sub
 

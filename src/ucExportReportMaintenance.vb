@@ -465,13 +465,12 @@ Public Class ucExportReportMaintenance
 
             If dialog.ShowDialog = DialogResult.OK Then
 
-                ' The report picked for deletion replaces the one being edited, even if the user
-                ' then answers No. The controls still show the earlier report until something
-                ' reloads them.
-                Me.ixr = dialog.SelectedReport
-                If Me.ixr IsNot Nothing Then
+                ' The report picked for deletion is kept apart from the one being edited, so the
+                ' controls and ixr still belong together whatever the user answers.
+                Dim reportToDelete As LansatoExportReport = dialog.SelectedReport
+                If reportToDelete IsNot Nothing Then
 
-                    If MessageBox.Show(String.Format("The report [{0}] will be deleted, do you want to continue?", ixr.Name), _
+                    If MessageBox.Show(String.Format("The report [{0}] will be deleted, do you want to continue?", reportToDelete.Name), _
                     ProductTitle, _
                     MessageBoxButtons.YesNo, _
                     MessageBoxIcon.Question) = System.Windows.Forms.DialogResult.Yes Then
@@ -484,7 +483,7 @@ Public Class ucExportReportMaintenance
 
                             ' Rows are matched on the report object type and the report name, not
                             ' on a file path.
-                            result = dlgAdapter.DeleteByTypeIdName(DispatchGateEnums.LorrinixObjectsType.ExportReport, ixr.Name)
+                            result = dlgAdapter.DeleteByTypeIdName(DispatchGateEnums.LorrinixObjectsType.ExportReport, reportToDelete.Name)
                             ' The result is the affected row count, and any non-zero count
                             ' converts to True. So the main form's report list is reloaded only
                             ' when at least one row was deleted.

@@ -136,6 +136,25 @@ Public Class ReportTests
         Dim saved As New LansatoExportReport("Zones list")
         Assert.Equal({"SELECT zonDisplayName FROM Zones", "", "ORDER BY ..."}, {saved.SQLSelect, saved.SQLWhere, saved.SQLOrderBy})
         Assert.Equal({"Zone 1 zonDisplayName"}, saved.SelectionPromptCriteria.Select(Function(p) p.rpsSelectionDisplayName & " " & p.rpsListOrder & " " & p.rpsFieldName))
+        ' Another report picked for deletion and kept (No): the next save still writes only the report on screen, without the other's icon.
+        Dim other As New LansatoExportReport With {.Name = "Other", .IconData = "b3RoZXI="}
+        other.SaveToDatabase()
+        Dialogs.Answer(Of frmExportReportList)(Sub(d)
+                                                   d.lstReports.SelectedIndex = d.lstReports.FindStringExact("Other")
+                                                   d.btnOK.PerformClick()
+                                               End Sub)
+        Using Dialogs.WatchMessageBoxes(DialogResult.No)
+            uc.tsbDeleteFromDatabase.PerformClick()
+            uc.tsbSaveToDatabase.PerformClick()
+        End Using
+        Assert.Equal({"The report [Other] will be deleted, do you want to continue?", "Report saved to database."}, Dialogs.Messages)
+        Assert.Equal({"", "b3RoZXI="}, {New LansatoExportReport("Zones list").IconData, New LansatoExportReport("Other").IconData})
+        ' A save the database refuses is not shown as done.
+        Execute("ALTER TABLE LorrinixObjects RENAME TO LorrinixObjectsOld")
+        Using Dialogs.WatchMessageBoxes()
+            uc.tsbSaveToDatabase.PerformClick()
+        End Using
+        Assert.Empty(Dialogs.Messages)
     End Sub
 
     <Fact>
